@@ -48,8 +48,8 @@ Public Class FrmPrintJSBFD
             ' Dates are embedded as text in the current culture's format, so the database must
             ' parse that format. BETWEEN includes both ends.
             dv = db.RunSelectSQL(sql & " WHERE zt='0' AND rq BETWEEN '" & dtBegin.ToString & "' AND '" & dtEnd.ToString & "'")
-        ElseIf Left(FrmLY_JSCX.strSK, 2) = "61" Then
-            dv = db.RunSelectSQL(sql & " WHERE rylb='" & Left(FrmLY_JSCX.strSK, 2) & "' AND zt='0' AND rq BETWEEN '" & dtBegin.ToString & "' AND '" & dtEnd.ToString & "'")
+        ElseIf Microsoft.VisualBasic.Left(FrmLY_JSCX.strSK, 2) = "61" Then
+            dv = db.RunSelectSQL(sql & " WHERE rylb='" & Microsoft.VisualBasic.Left(FrmLY_JSCX.strSK, 2) & "' AND zt='0' AND rq BETWEEN '" & dtBegin.ToString & "' AND '" & dtEnd.ToString & "'")
         Else
             dv = db.RunSelectSQL(sql & " WHERE rylb <> '61' AND zt='0' AND rq BETWEEN '" & dtBegin.ToString & "' AND '" & dtEnd.ToString & "'")
         End If

@@ -378,4 +378,9 @@ Public Class FrmPrintJSD_LYZG
         ' The local report is released as the form closes, since it is not used again after that.
         Me.ReportViewer1.LocalReport.Dispose()
     End Sub
+
+    '住院天数：出院日期减入院日期，当天出院算一天
+    Private Function getHOD(ByVal dtRYRQ As Date, ByVal dtCYRQ As Date) As Integer
+        Return Math.Max(1, CInt(DateDiff(DateInterval.Day, dtRYRQ.Date, dtCYRQ.Date)))
+    End Function
 End Class

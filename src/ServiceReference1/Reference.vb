@@ -55,6 +55,9 @@ Namespace ServiceReference1
         End Sub
     End Class
     
+    ' HelloWorldResponseBody and SafeVerifyServerResponseBody are declared in full in NhService/Reference.vb
+    ' (same namespace ServiceReference1); these partial copies would merge into them twice over.
+#If False Then
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
@@ -93,6 +96,7 @@ Namespace ServiceReference1
             Me.SafeVerifyServerResult = SafeVerifyServerResult
         End Sub
     End Class
+#End If
     
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _

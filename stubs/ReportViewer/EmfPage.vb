@@ -1,0 +1,120 @@
+' Stand-in for the page renderer of Microsoft.Reporting.WinForms ("Image" format): lays the report's text out on
+' pages and writes each page as an EMF whose text is filled outlines (EMR_POLYPOLYGON16), since the metafile
+' player of Mono's System.Drawing draws polygons but no text records. Units are tenths of a millimetre.
+Namespace Microsoft.Reporting.WinForms
+
+    Friend Class EmfPage
+        Const Em As Single = 32, LineH As Integer = 45, Gap As Integer = 40
+        Private Shared ReadOnly Family As FontFamily = PickFamily()
+        Private ReadOnly m_w, m_h As Integer
+        Private ReadOnly m_texts As New List(Of Tuple(Of String, Single, Single))
+
+        Private Sub New(w As Integer, h As Integer)
+            m_w = w : m_h = h
+        End Sub
+
+        Private Shared Function PickFamily() As FontFamily
+            For Each n In {"WenQuanYi Micro Hei", "SimSun", "Microsoft YaHei"}
+                If FontFamily.Families.Any(Function(f) f.Name = n) Then Return New FontFamily(n)
+            Next
+            Return FontFamily.GenericSansSerif
+        End Function
+
+        ' "21cm", "8.5in", "210mm", "72pt" in tenths of a millimetre.
+        Friend Shared Function Tenths(s As String) As Integer
+            s = s.Trim().ToLowerInvariant()
+            Dim unitLen = If(s.Length > 1 AndAlso Char.IsLetter(s(s.Length - 1)), 2, 0)
+            Dim n = Double.Parse(s.Substring(0, s.Length - unitLen).Replace(","c, "."c), Globalization.CultureInfo.InvariantCulture)
+            Select Case s.Substring(s.Length - unitLen)
+                Case "cm" : Return CInt(n * 100)
+                Case "mm" : Return CInt(n * 10)
+                Case "pt" : Return CInt(n * 254 / 72)
+                Case Else : Return CInt(n * 254)
+            End Select
+        End Function
+
+        Private Shared Function Width(text As String) As Integer
+            Using b As New Bitmap(1, 1), g = Graphics.FromImage(b), f As New Font(Family, Em, GraphicsUnit.Pixel)
+                Return CInt(g.MeasureString(text, f, PointF.Empty, StringFormat.GenericTypographic).Width)
+            End Using
+        End Function
+
+        ' The title, the parameters in as many columns as fit, then each data set as aligned columns.
+        Friend Shared Function Layout(c As ReportContent, w As Integer, h As Integer, ml As Integer, mt As Integer, mr As Integer, mb As Integer) As List(Of EmfPage)
+            Dim pages As New List(Of EmfPage) From {New EmfPage(w, h)}
+            Dim top = mt + Gap, y = top
+            Dim put = Sub(cells As IList(Of String), xs As IList(Of Integer))
+                          If y + LineH > h - mb AndAlso pages.Last().m_texts.Count > 0 Then pages.Add(New EmfPage(w, h)) : y = top
+                          For i = 0 To cells.Count - 1
+                              If cells(i) <> "" Then pages.Last().m_texts.Add(Tuple.Create(cells(i), CSng(xs(i)), CSng(y)))
+                          Next
+                          y += LineH
+                      End Sub
+            Dim left = ml + Gap, avail = w - mr - Gap - left
+            put({c.Title}, {left})
+            If c.Parameters.Count > 0 Then
+                Dim colW = c.Parameters.Max(Function(p) Width(p)) + Gap
+                Dim cols = Math.Max(1, avail \ colW)
+                Dim xs = Enumerable.Range(0, cols).Select(Function(i) left + i * colW).ToList()
+                For r = 0 To (c.Parameters.Count - 1) \ cols
+                    put(c.Parameters.Skip(r * cols).Take(cols).ToList(), xs)
+                Next
+            End If
+            For Each t In c.Tables
+                put({"[" & t.Item1 & "]"}, {left})
+                Dim xs As New List(Of Integer) From {left}
+                For i = 0 To t.Item2(0).Length - 2
+                    Dim k = i
+                    xs.Add(xs(i) + t.Item2.Max(Function(row) Width(row(k))) + Gap)
+                Next
+                For Each row In t.Item2
+                    put(row, xs)
+                Next
+            Next
+            Return pages
+        End Function
+
+        ' One EMF: header (108 bytes), a black solid brush selected, non-zero fill, one
+        ' EMR_POLYPOLYGON16 per text run (its flattened glyph outlines), end of file.
+        Friend Sub Write(s As Stream)
+            Dim body As New MemoryStream, bw As New BinaryWriter(body), count = 0
+            Dim rec = Sub(v As Integer())
+                          For Each x In v : bw.Write(x) : Next
+                          count += 1
+                      End Sub
+            rec({39, 24, 1, 0, 0, 0})         ' EMR_CREATEBRUSHINDIRECT: object 1, BS_SOLID, black
+            rec({37, 12, 1})                  ' EMR_SELECTOBJECT 1
+            If Environment.GetEnvironmentVariable("FILLMODE") IsNot Nothing Then rec({19, 12, 2})
+            For Each t In m_texts
+                Using gp As New GraphicsPath
+                    gp.AddString(t.Item1, Family, 0, Em, New PointF(t.Item2, t.Item3), StringFormat.GenericTypographic)
+                    If gp.PointCount = 0 Then Continue For
+                    gp.Flatten(Nothing, 0.3F)
+                    Dim pts = gp.PathPoints, types = gp.PathTypes, starts As New List(Of Integer)
+                    For i = 0 To pts.Length - 1
+                        If (types(i) And 7) = 0 Then starts.Add(i)
+                    Next
+                    For i = 0 To starts.Count - 1
+                        Dim n = If(i = starts.Count - 1, pts.Length, starts(i + 1)) - starts(i)
+                        rec({86, 28 + 4 * n, 0, 0, m_w, m_h, n})
+                        For j = starts(i) To starts(i) + n - 1
+                            bw.Write(CShort(Math.Round(pts(j).X))) : bw.Write(CShort(Math.Round(pts(j).Y)))
+                        Next
+                    Next
+                End Using
+            Next
+            rec({14, 20, 0, 16, 20})          ' EMR_EOF
+            Dim hw As New BinaryWriter(s)
+            For Each x In {1, 108, 0, 0, m_w - 1, m_h - 1, 0, 0, m_w * 10, m_h * 10, &H464D4520, &H10000, CInt(108 + body.Length), count + 1}
+                hw.Write(x)
+            Next
+            hw.Write(CShort(2)) : hw.Write(CShort(0))   ' nHandles (object 0 is the file itself), reserved
+            For Each x In {0, 0, 0, 10000, 10000, 1000, 1000, 0, 0, 0, 1000000, 1000000}
+                hw.Write(x)                 ' description, palette, device 10000 px = 1000 mm, pixel format, OpenGL, micrometres
+            Next
+            body.WriteTo(s)
+            hw.Flush()
+        End Sub
+    End Class
+
+End Namespace

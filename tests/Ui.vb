@@ -1,0 +1,71 @@
+' Test harness: opens forms as the program's start does, clicks their buttons, and answers the
+' message boxes and dialogs they show, keeping their texts.
+Imports System.Reflection
+Imports System.Windows.Forms
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module Ui
+    Public Messages As New List(Of String)
+    Public Answers As New Queue(Of DialogResult)
+    Public Dialogs As New List(Of Form)
+    Private Const Flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+
+    Public Function Open(ParamArray args As String()) As Form
+        Messages.Clear() : Dialogs.Clear() : Answers.Clear()
+        Dim f As Form = Nothing
+        Answering(Sub() f = NhInterface.My.MyApplication.Start(args) : f.Show())
+        Return f
+    End Function
+
+    Public Function Ctl(Of T)(f As Form, name As String) As T
+        Dim p = f.GetType().GetProperty(name, Flags)
+        Return CType(If(p IsNot Nothing, p.GetValue(f), f.GetType().GetField(name, Flags).GetValue(f)), Object)
+    End Function
+
+    Public Sub Click(f As Form, name As String)
+        Dim c = Ctl(Of Object)(f, name)
+        Answering(Sub() c.GetType().GetMethod("OnClick", Flags).Invoke(c, {EventArgs.Empty}))
+    End Sub
+
+    Public Sub Key(f As Form, name As String, ch As Char)
+        Dim c As Control = Ctl(Of Control)(f, name)
+        Answering(Sub() GetType(Control).GetMethod("OnKeyPress", Flags).Invoke(c, {New KeyPressEventArgs(ch)}))
+    End Sub
+
+    Public Sub Close(f As Form)
+        Answering(Sub() f.Close())
+    End Sub
+
+    Public Function Sql(text As String) As DataView
+        Return New NhInterface.Database().RunSelectSQL(text)
+    End Function
+
+    ''' <summary>Runs the action while a timer answers every modal form that it opens.</summary>
+    Private Sub Answering(action As Action)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub() AnswerDialogs()
+        t.Start()
+        Try
+            action()
+            Application.DoEvents()
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        Finally
+            t.Stop()
+        End Try
+    End Sub
+
+    Private Sub AnswerDialogs()
+        For Each d As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not d.Modal OrElse Not d.Visible Then Continue For
+            If d.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(d.GetType().GetField("msgbox_text", Flags).GetValue(d)))
+                d.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
+            Else
+                Dialogs.Add(d)
+                d.Close()
+            End If
+        Next
+    End Sub
+End Module
