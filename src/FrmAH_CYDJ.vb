@@ -202,7 +202,7 @@ Partial Public Class FrmAH_CYDJ
         Try
             ' The typed text is matched anywhere in the pinyin input code. The grid opens only
             ' when at least one diagnosis matches.
-            dv = db.RunSelectSQL("SELECT [icdAllno] AS 编码,[icdName] AS 名称 FROM [nh_ah_jbxx] WHERE [nputcodePy] LIKE '%" & Replace(txtJBBM.Text, "'", "''") & "%'")
+            dv = db.RunSelectSQL("SELECT [icdAllno] AS 编码,[icdName] AS 名称 FROM [nh_ah_jbxx] WHERE [inputcodePy] LIKE '%" & Replace(txtJBBM.Text, "'", "''") & "%'")
             If dv.Count > 0 Then
                 dgvJB.DataSource = dv.Table
                 dgvJB.Visible = True

@@ -535,7 +535,7 @@ Partial Public Class FrmAH_MZBX
         Try
             ' The typed text is matched anywhere in the pinyin input code. Quotes are doubled, but
             ' % and _ still act as LIKE wildcards.
-            dv = db.RunSelectSQL("SELECT [icdAllno] AS 编码,[icdName] AS 名称 FROM [nh_ah_jbxx] WHERE [nputcodePy] LIKE '%" & Replace(txtJBMC.Text, "'", "''") & "%'")
+            dv = db.RunSelectSQL("SELECT [icdAllno] AS 编码,[icdName] AS 名称 FROM [nh_ah_jbxx] WHERE [inputcodePy] LIKE '%" & Replace(txtJBMC.Text, "'", "''") & "%'")
             If dv.Count > 0 Then
                 dgvJB.DataSource = dv.Table
                 dgvJB.Visible = True

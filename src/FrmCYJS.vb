@@ -88,6 +88,7 @@ Public Class FrmCYJS
                     ' strJBBM starts as the stored diagnosis code and is replaced only when a row
                     ' is picked from dgvJB.
                     strJBBM = dv(0)("jbbm").ToString()
+                    txtJBMC.Text = dv(0)("jbmc").ToString
 
                     '11-21修改
                     Dim dv4 As New DataView
@@ -292,12 +293,12 @@ Public Class FrmCYJS
                 ' Trial settlement: same arguments as the final settlement in btnCYJS minus one
                 ' "0". It shows the compensated and self-paid amounts without finalising.
                 fhr = jk.ZYFYFuHeTest(Database.strYYBM, Me.txtZYH.Text, "0", "0", "0", "-1", "", "0", "", Database.strUID)
-                If Result.falsemessage = "" Then
+                If fhr.falsemessage = "" Then
                     txtBCFY.Text = fhr.bcfy
                     txtZFFY.Text = fhr.zffy
                     MsgBox("住院预结算成功。")
                 Else
-                    MessageBox.Show(Result.falsemessage, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show(fhr.falsemessage, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
             Else
@@ -330,12 +331,12 @@ Public Class FrmCYJS
                 ' Final settlement for the admission; the trial run above should be used first to
                 ' check the split.
                 fhr = jk.ZYFYFuHe(Database.strYYBM, Me.txtZYH.Text, "0", "0", "0", "-1", "", "0", "", "0", Database.strUID)
-                If Result.falsemessage = "" Then
+                If fhr.falsemessage = "" Then
                     txtBCFY.Text = fhr.bcfy
                     txtZFFY.Text = fhr.zffy
                     MsgBox("病人出院结算成功。")
                 Else
-                    MessageBox.Show(Result.falsemessage, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show(fhr.falsemessage, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
             Else
@@ -401,14 +402,14 @@ Public Class FrmCYJS
                 Dim bcpz As New NhService.BCPZ
                 ' The voucher's total, compensation and self-paid amounts overwrite the locally
                 ' summed total from the lookup.
-                bcpz = jk.BCPZPrint(Database.strYYBM, Me.txtZYH.Text)
-                If Result.falsemessage = "" Then
+                bcpz = jk.BCPZPrint(Me.txtZYH.Text, Database.strYYBM)
+                If bcpz.falsemessage = "" Then
                     txtHJ.Text = bcpz.hj
                     txtBCFY.Text = bcpz.hsbc
                     txtZFFY.Text = bcpz.zffy
                     MsgBox("查询住院凭证成功。")
                 Else
-                    MessageBox.Show(Result.falsemessage, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show(bcpz.falsemessage, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
             Else

@@ -150,7 +150,6 @@ Partial Class FrmGS_CYBC
         '
         'dgvJB
         '
-        Me.dgvJB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvJB.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJB.Location = New System.Drawing.Point(609, 59)
         Me.dgvJB.Name = "dgvJB"
@@ -793,7 +792,6 @@ Partial Class FrmGS_CYBC
         '
         'dgvJTCY
         '
-        Me.dgvJTCY.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvJTCY.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJTCY.Location = New System.Drawing.Point(609, 59)
         Me.dgvJTCY.Name = "dgvJTCY"
@@ -807,7 +805,6 @@ Partial Class FrmGS_CYBC
         '
         'dgvBCLB
         '
-        Me.dgvBCLB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvBCLB.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvBCLB.Location = New System.Drawing.Point(609, 59)
         Me.dgvBCLB.Name = "dgvBCLB"
@@ -1057,7 +1054,6 @@ Partial Class FrmGS_CYBC
         '
         'dgvZYXX
         '
-        Me.dgvZYXX.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvZYXX.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvZYXX.Location = New System.Drawing.Point(609, 59)
         Me.dgvZYXX.Name = "dgvZYXX"

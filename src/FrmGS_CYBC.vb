@@ -525,12 +525,12 @@ Public Class FrmGS_CYBC
                 strResult = GsExecute.Update_Data_String("sqlp", Microsoft.VisualBasic.Left(cboDQ.Text, 6) + "&" + dv(0)("jzbh").ToString() + "&" + GsExecute.strUSER_NAME)
                 If Microsoft.VisualBasic.Left(strResult, 1).ToString = "0" Then
                     Dim arrTmp() As String = strResult.Split(";")
-                    ' Field 1 holds twelve values split by "//". They go into the columns in the
+                    ' Field 1 holds fourteen values split by "//". They go into the columns in the
                     ' listed order after rq, so both lists must stay aligned.
                     strSCCS = System.Text.RegularExpressions.Regex.Split(arrTmp(1), "//")
                     Dim sql As String
                     ' rq is the local time of this desk, not a time from the reply.
-                    sql = "INSERT INTO [NH_zhlp_gs] ([rq],[zyh],[rycs],[jyslh],[jydm],[nd],[tcqy],[rylsh],[lpje],[hbdm],[lpyy],[lpts],[dbhg],[lplx],[lpsj]) VALUES ('" & Format(Now, "yyyy-MM-dd HH:mm:ss").ToString & "','" & SqlStr(strSCCS(0).ToString) & "','" & SqlStr(strSCCS(1).ToString) & "','" & SqlStr(strSCCS(2).ToString) & "','" & SqlStr(strSCCS(3).ToString) & "','" & SqlStr(strSCCS(4).ToString) & "','" & SqlStr(strSCCS(5).ToString) & "','" & SqlStr(strSCCS(6).ToString) & "','" & SqlStr(strSCCS(7).ToString) & "','" & SqlStr(strSCCS(8).ToString) & "','" & SqlStr(strSCCS(9).ToString) & "','" & SqlStr(strSCCS(10).ToString) & "','" & SqlStr(strSCCS(11).ToString) & "')"
+                    sql = "INSERT INTO [NH_zhlp_gs] ([rq],[zyh],[rycs],[jyslh],[jydm],[nd],[tcqy],[rylsh],[lpje],[hbdm],[lpyy],[lpts],[dbhg],[lplx],[lpsj]) VALUES ('" & Format(Now, "yyyy-MM-dd HH:mm:ss").ToString & "','" & SqlStr(strSCCS(0).ToString) & "','" & SqlStr(strSCCS(1).ToString) & "','" & SqlStr(strSCCS(2).ToString) & "','" & SqlStr(strSCCS(3).ToString) & "','" & SqlStr(strSCCS(4).ToString) & "','" & SqlStr(strSCCS(5).ToString) & "','" & SqlStr(strSCCS(6).ToString) & "','" & SqlStr(strSCCS(7).ToString) & "','" & SqlStr(strSCCS(8).ToString) & "','" & SqlStr(strSCCS(9).ToString) & "','" & SqlStr(strSCCS(10).ToString) & "','" & SqlStr(strSCCS(11).ToString) & "','" & SqlStr(strSCCS(12).ToString) & "','" & SqlStr(strSCCS(13).ToString) & "')"
                     db.RunDelOrInsSQL(sql)
                     MessageBox.Show("滞后理赔(保险公司)成功。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
                 Else

@@ -582,7 +582,6 @@ Partial Class FrmGS_MZBC
         '
         'dgvJB
         '
-        Me.dgvJB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvJB.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJB.Location = New System.Drawing.Point(156, 84)
         Me.dgvJB.Name = "dgvJB"
@@ -910,7 +909,6 @@ Partial Class FrmGS_MZBC
         '
         'dgvJTCY
         '
-        Me.dgvJTCY.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvJTCY.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJTCY.Location = New System.Drawing.Point(156, 84)
         Me.dgvJTCY.Name = "dgvJTCY"
@@ -945,7 +943,6 @@ Partial Class FrmGS_MZBC
         '
         'dgvGRXX
         '
-        Me.dgvGRXX.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvGRXX.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvGRXX.Dock = System.Windows.Forms.DockStyle.Right
         Me.dgvGRXX.Location = New System.Drawing.Point(643, 0)
@@ -959,7 +956,6 @@ Partial Class FrmGS_MZBC
         '
         'dgvBCLB
         '
-        Me.dgvBCLB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvBCLB.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvBCLB.Location = New System.Drawing.Point(156, 84)
         Me.dgvBCLB.Name = "dgvBCLB"

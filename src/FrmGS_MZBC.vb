@@ -187,8 +187,8 @@ Public Class FrmGS_MZBC
 
     Private Sub FrmYBBX_SD_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         Try
-            ' Opens with the serial passed in through Database.strZYH and loads it at once.
-            txtLSH.Text = Database.strZYH
+            ' Opens with the serial passed in through Database.strLSH and loads it at once.
+            txtLSH.Text = Database.strLSH
             btnCX_Click(Nothing, Nothing)
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -431,7 +431,6 @@ Partial Class FrmGS_RYDJ
         '
         'dgvJB
         '
-        Me.dgvJB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvJB.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJB.Location = New System.Drawing.Point(599, 50)
         Me.dgvJB.Name = "dgvJB"
@@ -678,7 +677,6 @@ Partial Class FrmGS_RYDJ
         '
         'dgvJTCY
         '
-        Me.dgvJTCY.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvJTCY.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJTCY.Location = New System.Drawing.Point(599, 50)
         Me.dgvJTCY.Name = "dgvJTCY"
@@ -692,7 +690,6 @@ Partial Class FrmGS_RYDJ
         '
         'dgvGRXX
         '
-        Me.dgvGRXX.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvGRXX.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvGRXX.Location = New System.Drawing.Point(599, 50)
         Me.dgvGRXX.Name = "dgvGRXX"

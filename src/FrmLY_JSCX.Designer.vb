@@ -25,13 +25,13 @@ Partial Class FrmLY_JSCX
         Me.Label4 = New System.Windows.Forms.Label()
         Me.cboRYLB = New System.Windows.Forms.ComboBox()
         Me.btnFind = New System.Windows.Forms.Button()
-        Me.btnDC = New System.Windows.Forms.Button()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.cboLX = New System.Windows.Forms.ComboBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.cboYLLB = New System.Windows.Forms.ComboBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.cboQH = New System.Windows.Forms.ComboBox()
+        Me.btnDC = New System.Windows.Forms.Button()
         Me.btnPrint = New System.Windows.Forms.Button()
         Me.btnBFD = New System.Windows.Forms.Button()
         Me.btnPrintXQ = New System.Windows.Forms.Button()
@@ -164,7 +164,7 @@ Partial Class FrmLY_JSCX
         Me.TabControl1.Location = New System.Drawing.Point(0, 0)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(1024, 600)
+        Me.TabControl1.Size = New System.Drawing.Size(1040, 600)
         Me.TabControl1.TabIndex = 0
         '
         'TabJSXX
@@ -174,7 +174,7 @@ Partial Class FrmLY_JSCX
         Me.TabJSXX.Location = New System.Drawing.Point(4, 26)
         Me.TabJSXX.Name = "TabJSXX"
         Me.TabJSXX.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabJSXX.Size = New System.Drawing.Size(1008, 541)
+        Me.TabJSXX.Size = New System.Drawing.Size(1032, 570)
         Me.TabJSXX.TabIndex = 0
         Me.TabJSXX.Text = "结算信息"
         Me.TabJSXX.UseVisualStyleBackColor = True
@@ -191,7 +191,7 @@ Partial Class FrmLY_JSCX
         Me.dgvInfo.ReadOnly = True
         Me.dgvInfo.RowTemplate.Height = 23
         Me.dgvInfo.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.dgvInfo.Size = New System.Drawing.Size(1002, 465)
+        Me.dgvInfo.Size = New System.Drawing.Size(1026, 494)
         Me.dgvInfo.TabIndex = 0
         '
         'Panel1
@@ -205,13 +205,13 @@ Partial Class FrmLY_JSCX
         Me.Panel1.Controls.Add(Me.Label4)
         Me.Panel1.Controls.Add(Me.cboRYLB)
         Me.Panel1.Controls.Add(Me.btnFind)
-        Me.Panel1.Controls.Add(Me.btnDC)
         Me.Panel1.Controls.Add(Me.Label5)
         Me.Panel1.Controls.Add(Me.cboLX)
         Me.Panel1.Controls.Add(Me.Label6)
         Me.Panel1.Controls.Add(Me.cboYLLB)
         Me.Panel1.Controls.Add(Me.Label7)
         Me.Panel1.Controls.Add(Me.cboQH)
+        Me.Panel1.Controls.Add(Me.btnDC)
         Me.Panel1.Controls.Add(Me.btnPrint)
         Me.Panel1.Controls.Add(Me.btnBFD)
         Me.Panel1.Controls.Add(Me.btnPrintXQ)
@@ -219,7 +219,7 @@ Partial Class FrmLY_JSCX
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel1.Location = New System.Drawing.Point(3, 3)
         Me.Panel1.Name = "Panel1"
-        Me.Panel1.Size = New System.Drawing.Size(1002, 70)
+        Me.Panel1.Size = New System.Drawing.Size(1026, 70)
         Me.Panel1.TabIndex = 1
         '
         'Label1
@@ -237,13 +237,13 @@ Partial Class FrmLY_JSCX
         Me.dtpBegin.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpBegin.Location = New System.Drawing.Point(75, 8)
         Me.dtpBegin.Name = "dtpBegin"
-        Me.dtpBegin.Size = New System.Drawing.Size(160, 23)
+        Me.dtpBegin.Size = New System.Drawing.Size(178, 23)
         Me.dtpBegin.TabIndex = 1
         '
         'Label2
         '
         Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(247, 12)
+        Me.Label2.Location = New System.Drawing.Point(265, 12)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(63, 14)
         Me.Label2.TabIndex = 2
@@ -253,15 +253,15 @@ Partial Class FrmLY_JSCX
         '
         Me.dtpEnd.CustomFormat = "yyyy-MM-dd HH:mm:ss"
         Me.dtpEnd.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        Me.dtpEnd.Location = New System.Drawing.Point(316, 8)
+        Me.dtpEnd.Location = New System.Drawing.Point(334, 8)
         Me.dtpEnd.Name = "dtpEnd"
-        Me.dtpEnd.Size = New System.Drawing.Size(160, 23)
+        Me.dtpEnd.Size = New System.Drawing.Size(178, 23)
         Me.dtpEnd.TabIndex = 3
         '
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Location = New System.Drawing.Point(488, 12)
+        Me.Label3.Location = New System.Drawing.Point(524, 12)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(49, 14)
         Me.Label3.TabIndex = 4
@@ -271,7 +271,7 @@ Partial Class FrmLY_JSCX
         '
         Me.cboCZY.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboCZY.FormattingEnabled = True
-        Me.cboCZY.Location = New System.Drawing.Point(543, 8)
+        Me.cboCZY.Location = New System.Drawing.Point(579, 8)
         Me.cboCZY.Name = "cboCZY"
         Me.cboCZY.Size = New System.Drawing.Size(90, 22)
         Me.cboCZY.TabIndex = 5
@@ -279,7 +279,7 @@ Partial Class FrmLY_JSCX
         'Label4
         '
         Me.Label4.AutoSize = True
-        Me.Label4.Location = New System.Drawing.Point(645, 12)
+        Me.Label4.Location = New System.Drawing.Point(681, 12)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(63, 14)
         Me.Label4.TabIndex = 6
@@ -290,28 +290,19 @@ Partial Class FrmLY_JSCX
         Me.cboRYLB.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboRYLB.FormattingEnabled = True
         Me.cboRYLB.Items.AddRange(New Object() {"全部", "职工", "11-在职", "21-退休", "31-离休", "61-居民"})
-        Me.cboRYLB.Location = New System.Drawing.Point(714, 8)
+        Me.cboRYLB.Location = New System.Drawing.Point(750, 8)
         Me.cboRYLB.Name = "cboRYLB"
         Me.cboRYLB.Size = New System.Drawing.Size(90, 22)
         Me.cboRYLB.TabIndex = 7
         '
         'btnFind
         '
-        Me.btnFind.Location = New System.Drawing.Point(816, 7)
+        Me.btnFind.Location = New System.Drawing.Point(852, 7)
         Me.btnFind.Name = "btnFind"
         Me.btnFind.Size = New System.Drawing.Size(87, 23)
         Me.btnFind.TabIndex = 8
         Me.btnFind.Text = "查询"
         Me.btnFind.UseVisualStyleBackColor = True
-        '
-        'btnDC
-        '
-        Me.btnDC.Location = New System.Drawing.Point(909, 7)
-        Me.btnDC.Name = "btnDC"
-        Me.btnDC.Size = New System.Drawing.Size(87, 23)
-        Me.btnDC.TabIndex = 9
-        Me.btnDC.Text = "复制"
-        Me.btnDC.UseVisualStyleBackColor = True
         '
         'Label5
         '
@@ -319,7 +310,7 @@ Partial Class FrmLY_JSCX
         Me.Label5.Location = New System.Drawing.Point(6, 42)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(35, 14)
-        Me.Label5.TabIndex = 10
+        Me.Label5.TabIndex = 9
         Me.Label5.Text = "类型"
         '
         'cboLX
@@ -330,7 +321,7 @@ Partial Class FrmLY_JSCX
         Me.cboLX.Location = New System.Drawing.Point(47, 38)
         Me.cboLX.Name = "cboLX"
         Me.cboLX.Size = New System.Drawing.Size(80, 22)
-        Me.cboLX.TabIndex = 11
+        Me.cboLX.TabIndex = 10
         '
         'Label6
         '
@@ -338,7 +329,7 @@ Partial Class FrmLY_JSCX
         Me.Label6.Location = New System.Drawing.Point(139, 42)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(63, 14)
-        Me.Label6.TabIndex = 12
+        Me.Label6.TabIndex = 11
         Me.Label6.Text = "医疗类别"
         '
         'cboYLLB
@@ -348,16 +339,16 @@ Partial Class FrmLY_JSCX
         Me.cboYLLB.Items.AddRange(New Object() {"全部", "11-普通门诊", "12-急诊抢救", "13-门诊慢性病", "14-药店购药", "16-转省内门诊大病", "17-转省外门诊大病", "18-特殊疾病门诊", "21-普通住院", "23-转省平台住院", "26-转省内住院", "27-转省外就医", "28-单病种住院", "29-无责任人意外伤害", "52-生育住院", "99-所有类别"})
         Me.cboYLLB.Location = New System.Drawing.Point(208, 38)
         Me.cboYLLB.Name = "cboYLLB"
-        Me.cboYLLB.Size = New System.Drawing.Size(150, 22)
-        Me.cboYLLB.TabIndex = 13
+        Me.cboYLLB.Size = New System.Drawing.Size(140, 22)
+        Me.cboYLLB.TabIndex = 12
         '
         'Label7
         '
         Me.Label7.AutoSize = True
-        Me.Label7.Location = New System.Drawing.Point(370, 42)
+        Me.Label7.Location = New System.Drawing.Point(360, 42)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(35, 14)
-        Me.Label7.TabIndex = 14
+        Me.Label7.TabIndex = 13
         Me.Label7.Text = "县区"
         '
         'cboQH
@@ -365,14 +356,23 @@ Partial Class FrmLY_JSCX
         Me.cboQH.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboQH.FormattingEnabled = True
         Me.cboQH.Items.AddRange(New Object() {"全部", "371301-市辖区", "371302-兰山区", "371311-罗庄区", "371312-河东区", "371321-沂南县", "371322-郯城县", "371323-沂水县", "371324-苍山县", "371325-费县", "371326-平邑县", "371327-莒南县", "371328-蒙阴县", "371329-临沭县", "371330-经济开发区", "371331-高新开发区", "371333-临港产业区", "371336-蒙山旅游区"})
-        Me.cboQH.Location = New System.Drawing.Point(411, 38)
+        Me.cboQH.Location = New System.Drawing.Point(401, 38)
         Me.cboQH.Name = "cboQH"
-        Me.cboQH.Size = New System.Drawing.Size(150, 22)
-        Me.cboQH.TabIndex = 15
+        Me.cboQH.Size = New System.Drawing.Size(140, 22)
+        Me.cboQH.TabIndex = 14
+        '
+        'btnDC
+        '
+        Me.btnDC.Location = New System.Drawing.Point(553, 37)
+        Me.btnDC.Name = "btnDC"
+        Me.btnDC.Size = New System.Drawing.Size(87, 23)
+        Me.btnDC.TabIndex = 15
+        Me.btnDC.Text = "复制"
+        Me.btnDC.UseVisualStyleBackColor = True
         '
         'btnPrint
         '
-        Me.btnPrint.Location = New System.Drawing.Point(573, 37)
+        Me.btnPrint.Location = New System.Drawing.Point(646, 37)
         Me.btnPrint.Name = "btnPrint"
         Me.btnPrint.Size = New System.Drawing.Size(87, 23)
         Me.btnPrint.TabIndex = 16
@@ -381,7 +381,7 @@ Partial Class FrmLY_JSCX
         '
         'btnBFD
         '
-        Me.btnBFD.Location = New System.Drawing.Point(666, 37)
+        Me.btnBFD.Location = New System.Drawing.Point(739, 37)
         Me.btnBFD.Name = "btnBFD"
         Me.btnBFD.Size = New System.Drawing.Size(87, 23)
         Me.btnBFD.TabIndex = 17
@@ -390,7 +390,7 @@ Partial Class FrmLY_JSCX
         '
         'btnPrintXQ
         '
-        Me.btnPrintXQ.Location = New System.Drawing.Point(759, 37)
+        Me.btnPrintXQ.Location = New System.Drawing.Point(832, 37)
         Me.btnPrintXQ.Name = "btnPrintXQ"
         Me.btnPrintXQ.Size = New System.Drawing.Size(87, 23)
         Me.btnPrintXQ.TabIndex = 18
@@ -399,7 +399,7 @@ Partial Class FrmLY_JSCX
         '
         'btnClose
         '
-        Me.btnClose.Location = New System.Drawing.Point(852, 37)
+        Me.btnClose.Location = New System.Drawing.Point(925, 37)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(87, 23)
         Me.btnClose.TabIndex = 19
@@ -412,7 +412,7 @@ Partial Class FrmLY_JSCX
         Me.TabCX.Location = New System.Drawing.Point(4, 26)
         Me.TabCX.Name = "TabCX"
         Me.TabCX.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabCX.Size = New System.Drawing.Size(1008, 541)
+        Me.TabCX.Size = New System.Drawing.Size(1032, 570)
         Me.TabCX.TabIndex = 1
         Me.TabCX.Text = "中心查询"
         Me.TabCX.UseVisualStyleBackColor = True
@@ -431,7 +431,7 @@ Partial Class FrmLY_JSCX
         Me.tcCX.Location = New System.Drawing.Point(3, 3)
         Me.tcCX.Name = "tcCX"
         Me.tcCX.SelectedIndex = 0
-        Me.tcCX.Size = New System.Drawing.Size(1002, 535)
+        Me.tcCX.Size = New System.Drawing.Size(1026, 564)
         Me.tcCX.TabIndex = 0
         '
         'TabPage1
@@ -441,7 +441,7 @@ Partial Class FrmLY_JSCX
         Me.TabPage1.Location = New System.Drawing.Point(4, 26)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage1.Size = New System.Drawing.Size(1008, 541)
+        Me.TabPage1.Size = New System.Drawing.Size(1018, 534)
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "信息对帐"
         Me.TabPage1.UseVisualStyleBackColor = True
@@ -457,7 +457,7 @@ Partial Class FrmLY_JSCX
         Me.dgvDZ.ReadOnly = True
         Me.dgvDZ.RowTemplate.Height = 23
         Me.dgvDZ.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.dgvDZ.Size = New System.Drawing.Size(988, 459)
+        Me.dgvDZ.Size = New System.Drawing.Size(1012, 488)
         Me.dgvDZ.TabIndex = 0
         '
         'Panel2
@@ -471,7 +471,7 @@ Partial Class FrmLY_JSCX
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel2.Location = New System.Drawing.Point(3, 3)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(1002, 40)
+        Me.Panel2.Size = New System.Drawing.Size(1010, 40)
         Me.Panel2.TabIndex = 1
         '
         'Label8
@@ -533,7 +533,7 @@ Partial Class FrmLY_JSCX
         Me.TabPage2.Location = New System.Drawing.Point(4, 26)
         Me.TabPage2.Name = "TabPage2"
         Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage2.Size = New System.Drawing.Size(1008, 541)
+        Me.TabPage2.Size = New System.Drawing.Size(1018, 534)
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "费用汇总"
         Me.TabPage2.UseVisualStyleBackColor = True
@@ -549,7 +549,7 @@ Partial Class FrmLY_JSCX
         Me.dgvHZ.ReadOnly = True
         Me.dgvHZ.RowTemplate.Height = 23
         Me.dgvHZ.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.dgvHZ.Size = New System.Drawing.Size(988, 459)
+        Me.dgvHZ.Size = New System.Drawing.Size(1012, 488)
         Me.dgvHZ.TabIndex = 0
         '
         'Panel3
@@ -566,7 +566,7 @@ Partial Class FrmLY_JSCX
         Me.Panel3.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel3.Location = New System.Drawing.Point(3, 3)
         Me.Panel3.Name = "Panel3"
-        Me.Panel3.Size = New System.Drawing.Size(1002, 40)
+        Me.Panel3.Size = New System.Drawing.Size(1010, 40)
         Me.Panel3.TabIndex = 1
         '
         'Label10
@@ -584,13 +584,13 @@ Partial Class FrmLY_JSCX
         Me.dtpBegin_hz.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpBegin_hz.Location = New System.Drawing.Point(75, 8)
         Me.dtpBegin_hz.Name = "dtpBegin_hz"
-        Me.dtpBegin_hz.Size = New System.Drawing.Size(160, 23)
+        Me.dtpBegin_hz.Size = New System.Drawing.Size(178, 23)
         Me.dtpBegin_hz.TabIndex = 1
         '
         'Label9
         '
         Me.Label9.AutoSize = True
-        Me.Label9.Location = New System.Drawing.Point(247, 12)
+        Me.Label9.Location = New System.Drawing.Point(265, 12)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(63, 14)
         Me.Label9.TabIndex = 2
@@ -600,15 +600,15 @@ Partial Class FrmLY_JSCX
         '
         Me.dtpEnd_hz.CustomFormat = "yyyy-MM-dd HH:mm:ss"
         Me.dtpEnd_hz.Format = System.Windows.Forms.DateTimePickerFormat.Custom
-        Me.dtpEnd_hz.Location = New System.Drawing.Point(316, 8)
+        Me.dtpEnd_hz.Location = New System.Drawing.Point(334, 8)
         Me.dtpEnd_hz.Name = "dtpEnd_hz"
-        Me.dtpEnd_hz.Size = New System.Drawing.Size(160, 23)
+        Me.dtpEnd_hz.Size = New System.Drawing.Size(178, 23)
         Me.dtpEnd_hz.TabIndex = 3
         '
         'Label11
         '
         Me.Label11.AutoSize = True
-        Me.Label11.Location = New System.Drawing.Point(488, 12)
+        Me.Label11.Location = New System.Drawing.Point(524, 12)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(49, 14)
         Me.Label11.TabIndex = 4
@@ -616,14 +616,14 @@ Partial Class FrmLY_JSCX
         '
         'txtZQH_hz
         '
-        Me.txtZQH_hz.Location = New System.Drawing.Point(543, 8)
+        Me.txtZQH_hz.Location = New System.Drawing.Point(579, 8)
         Me.txtZQH_hz.Name = "txtZQH_hz"
-        Me.txtZQH_hz.Size = New System.Drawing.Size(100, 23)
+        Me.txtZQH_hz.Size = New System.Drawing.Size(90, 23)
         Me.txtZQH_hz.TabIndex = 5
         '
         'btnHZCX_hz
         '
-        Me.btnHZCX_hz.Location = New System.Drawing.Point(655, 7)
+        Me.btnHZCX_hz.Location = New System.Drawing.Point(681, 7)
         Me.btnHZCX_hz.Name = "btnHZCX_hz"
         Me.btnHZCX_hz.Size = New System.Drawing.Size(87, 23)
         Me.btnHZCX_hz.TabIndex = 6
@@ -632,7 +632,7 @@ Partial Class FrmLY_JSCX
         '
         'btnYLFCX
         '
-        Me.btnYLFCX.Location = New System.Drawing.Point(748, 7)
+        Me.btnYLFCX.Location = New System.Drawing.Point(774, 7)
         Me.btnYLFCX.Name = "btnYLFCX"
         Me.btnYLFCX.Size = New System.Drawing.Size(87, 23)
         Me.btnYLFCX.TabIndex = 7
@@ -641,7 +641,7 @@ Partial Class FrmLY_JSCX
         '
         'btnClose_hz
         '
-        Me.btnClose_hz.Location = New System.Drawing.Point(841, 7)
+        Me.btnClose_hz.Location = New System.Drawing.Point(867, 7)
         Me.btnClose_hz.Name = "btnClose_hz"
         Me.btnClose_hz.Size = New System.Drawing.Size(87, 23)
         Me.btnClose_hz.TabIndex = 8
@@ -656,7 +656,7 @@ Partial Class FrmLY_JSCX
         Me.TabPage3.Location = New System.Drawing.Point(4, 26)
         Me.TabPage3.Name = "TabPage3"
         Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage3.Size = New System.Drawing.Size(1008, 541)
+        Me.TabPage3.Size = New System.Drawing.Size(1018, 534)
         Me.TabPage3.TabIndex = 2
         Me.TabPage3.Text = "待遇审批"
         Me.TabPage3.UseVisualStyleBackColor = True
@@ -681,14 +681,13 @@ Partial Class FrmLY_JSCX
         Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupBox1.Location = New System.Drawing.Point(3, 83)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(988, 419)
+        Me.GroupBox1.Size = New System.Drawing.Size(1012, 448)
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "审批信息上报"
         '
         'dgvJB
         '
-        Me.dgvJB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.dgvJB.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJB.Location = New System.Drawing.Point(75, 49)
         Me.dgvJB.Name = "dgvJB"
@@ -825,7 +824,7 @@ Partial Class FrmLY_JSCX
         Me.Panel5.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel5.Location = New System.Drawing.Point(3, 43)
         Me.Panel5.Name = "Panel5"
-        Me.Panel5.Size = New System.Drawing.Size(1002, 40)
+        Me.Panel5.Size = New System.Drawing.Size(1010, 40)
         Me.Panel5.TabIndex = 1
         '
         'Label17
@@ -891,7 +890,7 @@ Partial Class FrmLY_JSCX
         Me.Panel4.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel4.Location = New System.Drawing.Point(3, 3)
         Me.Panel4.Name = "Panel4"
-        Me.Panel4.Size = New System.Drawing.Size(1002, 40)
+        Me.Panel4.Size = New System.Drawing.Size(1010, 40)
         Me.Panel4.TabIndex = 2
         '
         'Label13
@@ -946,7 +945,7 @@ Partial Class FrmLY_JSCX
         Me.TabPage4.Location = New System.Drawing.Point(4, 26)
         Me.TabPage4.Name = "TabPage4"
         Me.TabPage4.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage4.Size = New System.Drawing.Size(1008, 541)
+        Me.TabPage4.Size = New System.Drawing.Size(1018, 534)
         Me.TabPage4.TabIndex = 3
         Me.TabPage4.Text = "明细查询"
         Me.TabPage4.UseVisualStyleBackColor = True
@@ -992,7 +991,7 @@ Partial Class FrmLY_JSCX
         Me.TabPage5.Location = New System.Drawing.Point(4, 26)
         Me.TabPage5.Name = "TabPage5"
         Me.TabPage5.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage5.Size = New System.Drawing.Size(1008, 541)
+        Me.TabPage5.Size = New System.Drawing.Size(1018, 534)
         Me.TabPage5.TabIndex = 4
         Me.TabPage5.Text = "通知消息"
         Me.TabPage5.UseVisualStyleBackColor = True
@@ -1008,7 +1007,7 @@ Partial Class FrmLY_JSCX
         Me.dgvTZ.ReadOnly = True
         Me.dgvTZ.RowTemplate.Height = 23
         Me.dgvTZ.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.dgvTZ.Size = New System.Drawing.Size(988, 459)
+        Me.dgvTZ.Size = New System.Drawing.Size(1012, 488)
         Me.dgvTZ.TabIndex = 0
         '
         'Panel6
@@ -1020,7 +1019,7 @@ Partial Class FrmLY_JSCX
         Me.Panel6.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel6.Location = New System.Drawing.Point(3, 3)
         Me.Panel6.Name = "Panel6"
-        Me.Panel6.Size = New System.Drawing.Size(1002, 40)
+        Me.Panel6.Size = New System.Drawing.Size(1010, 40)
         Me.Panel6.TabIndex = 1
         '
         'Label15
@@ -1038,12 +1037,12 @@ Partial Class FrmLY_JSCX
         Me.dtpRQ_tz.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpRQ_tz.Location = New System.Drawing.Point(47, 8)
         Me.dtpRQ_tz.Name = "dtpRQ_tz"
-        Me.dtpRQ_tz.Size = New System.Drawing.Size(160, 23)
+        Me.dtpRQ_tz.Size = New System.Drawing.Size(178, 23)
         Me.dtpRQ_tz.TabIndex = 1
         '
         'btnCX_tz
         '
-        Me.btnCX_tz.Location = New System.Drawing.Point(219, 7)
+        Me.btnCX_tz.Location = New System.Drawing.Point(237, 7)
         Me.btnCX_tz.Name = "btnCX_tz"
         Me.btnCX_tz.Size = New System.Drawing.Size(87, 23)
         Me.btnCX_tz.TabIndex = 2
@@ -1052,7 +1051,7 @@ Partial Class FrmLY_JSCX
         '
         'btnClose_tz
         '
-        Me.btnClose_tz.Location = New System.Drawing.Point(312, 7)
+        Me.btnClose_tz.Location = New System.Drawing.Point(330, 7)
         Me.btnClose_tz.Name = "btnClose_tz"
         Me.btnClose_tz.Size = New System.Drawing.Size(87, 23)
         Me.btnClose_tz.TabIndex = 3
@@ -1066,7 +1065,7 @@ Partial Class FrmLY_JSCX
         Me.TabPage6.Location = New System.Drawing.Point(4, 26)
         Me.TabPage6.Name = "TabPage6"
         Me.TabPage6.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage6.Size = New System.Drawing.Size(1008, 541)
+        Me.TabPage6.Size = New System.Drawing.Size(1018, 534)
         Me.TabPage6.TabIndex = 5
         Me.TabPage6.Text = "结算查询"
         Me.TabPage6.UseVisualStyleBackColor = True
@@ -1082,7 +1081,7 @@ Partial Class FrmLY_JSCX
         Me.dgvJS.ReadOnly = True
         Me.dgvJS.RowTemplate.Height = 23
         Me.dgvJS.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.dgvJS.Size = New System.Drawing.Size(988, 459)
+        Me.dgvJS.Size = New System.Drawing.Size(1012, 488)
         Me.dgvJS.TabIndex = 0
         '
         'Panel7
@@ -1097,7 +1096,7 @@ Partial Class FrmLY_JSCX
         Me.Panel7.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel7.Location = New System.Drawing.Point(3, 3)
         Me.Panel7.Name = "Panel7"
-        Me.Panel7.Size = New System.Drawing.Size(1002, 40)
+        Me.Panel7.Size = New System.Drawing.Size(1010, 40)
         Me.Panel7.TabIndex = 1
         '
         'Label16
@@ -1166,7 +1165,7 @@ Partial Class FrmLY_JSCX
         Me.TabPage7.Location = New System.Drawing.Point(4, 26)
         Me.TabPage7.Name = "TabPage7"
         Me.TabPage7.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage7.Size = New System.Drawing.Size(1008, 541)
+        Me.TabPage7.Size = New System.Drawing.Size(1018, 534)
         Me.TabPage7.TabIndex = 6
         Me.TabPage7.Text = "审核扣款"
         Me.TabPage7.UseVisualStyleBackColor = True
@@ -1182,7 +1181,7 @@ Partial Class FrmLY_JSCX
         Me.dgvKK.ReadOnly = True
         Me.dgvKK.RowTemplate.Height = 23
         Me.dgvKK.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.dgvKK.Size = New System.Drawing.Size(988, 459)
+        Me.dgvKK.Size = New System.Drawing.Size(1012, 488)
         Me.dgvKK.TabIndex = 0
         '
         'Panel8
@@ -1194,7 +1193,7 @@ Partial Class FrmLY_JSCX
         Me.Panel8.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel8.Location = New System.Drawing.Point(3, 3)
         Me.Panel8.Name = "Panel8"
-        Me.Panel8.Size = New System.Drawing.Size(1002, 40)
+        Me.Panel8.Size = New System.Drawing.Size(1010, 40)
         Me.Panel8.TabIndex = 1
         '
         'Label26
@@ -1240,7 +1239,7 @@ Partial Class FrmLY_JSCX
         Me.TabPage8.Location = New System.Drawing.Point(4, 26)
         Me.TabPage8.Name = "TabPage8"
         Me.TabPage8.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPage8.Size = New System.Drawing.Size(1008, 541)
+        Me.TabPage8.Size = New System.Drawing.Size(1018, 534)
         Me.TabPage8.TabIndex = 7
         Me.TabPage8.Text = "未通过项目"
         Me.TabPage8.UseVisualStyleBackColor = True
@@ -1256,7 +1255,7 @@ Partial Class FrmLY_JSCX
         Me.dgvWTG.ReadOnly = True
         Me.dgvWTG.RowTemplate.Height = 23
         Me.dgvWTG.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.dgvWTG.Size = New System.Drawing.Size(988, 459)
+        Me.dgvWTG.Size = New System.Drawing.Size(1012, 488)
         Me.dgvWTG.TabIndex = 0
         '
         'Panel9
@@ -1266,7 +1265,7 @@ Partial Class FrmLY_JSCX
         Me.Panel9.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel9.Location = New System.Drawing.Point(3, 3)
         Me.Panel9.Name = "Panel9"
-        Me.Panel9.Size = New System.Drawing.Size(1002, 40)
+        Me.Panel9.Size = New System.Drawing.Size(1010, 40)
         Me.Panel9.TabIndex = 1
         '
         'btnFind_wtg
@@ -1314,7 +1313,7 @@ Partial Class FrmLY_JSCX
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1024, 600)
+        Me.ClientSize = New System.Drawing.Size(1040, 600)
         Me.Controls.Add(Me.TabControl1)
         Me.Name = "FrmLY_JSCX"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -841,12 +841,8 @@ Partial Public Class FrmLY_JSCX
 
             dtTemp.Columns.Clear()
             dtTemp.Clear()
-            dtTemp.Columns.Add("通知编号")
-            dtTemp.Columns.Add("通知主题")
-            dtTemp.Columns.Add("详细内容")
-            dtTemp.Columns.Add("发布机构")
-            dtTemp.Columns.Add("开始日期")
-            dtTemp.Columns.Add("终止日期")
+            dtTemp.Columns.Add("项目")
+            dtTemp.Columns.Add("内容")
             Dim strTemp2() As String
             ' Each notice becomes six rows in the table, one per field.
             For i As Integer = 0 To UBound(strSCCS)
@@ -1341,7 +1337,7 @@ Partial Public Class FrmLY_JSCX
                     ' Deletion is a status change: zt becomes '撤消' and the row stays in
                     ' yb_ly_jsxx2016. The allocation query keeps only zt='0', so the settlement
                     ' drops out of that report.
-                    db.RunDelOrInsSQL("UPDATE [yb_ly_jsxx2016] SET [zt]='撤消' WHERE id='" & Replace(dgvInfo.Item("id", num).Value.ToString, "'", "''") & "'")
+                    db.RunDelOrInsSQL("UPDATE [yb_ly_jsxx2016] SET [zt]='撤消' WHERE id='" & Replace(dgvInfo.Item("ID", num).Value.ToString, "'", "''") & "'")
                     ' The grid row index is also used as the index into dv.Table, so the two must
                     ' list rows in the same order.
                     dv.Table.Rows.RemoveAt(num)

@@ -274,7 +274,7 @@ Private Shared Function CardTrans(ByVal InStr() As Byte, ByVal OutStr() As Byte)
     Private Sub FrmYBBX_SD_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Try
             If strFrom = "即时报销" Then
-                txtLSH.Text = strLSH
+                txtLSH.Text = Database.strLSH
                 btnCX_Click(Nothing, Nothing)
             Else
                 txtLSH.Text = Format(Now, "yyyyMM")
@@ -369,8 +369,8 @@ Private Shared Function CardTrans(ByVal InStr() As Byte, ByVal OutStr() As Byte)
                     strTemp = Split(strOut.ToString, "^")
                     If iReturn = 0 Then
                         strSCCS = Split(strTemp(2), "|")
-                        db.RunDelOrInsSQL("INSERT INTO [yb_ly_cfsb] ([zyh],[cfid],[c1],[c2],[c3],[c4],[c5],[c6],[c7],[c8],[c9],[c10],[status]) VALUES ('" & SqlText(txtLSH.Text.Trim) & "','" & dgvInfo.Item("id", i).Value.ToString & "','" & strSCCS(0) & "','" & strSCCS(1) & "','" & strSCCS(2) & "','" & strSCCS(3) & "','" & strSCCS(4) & "','" & strSCCS(5) & "','" & strSCCS(6) & "','" & strSCCS(7) & "','" & strSCCS(8) & "','" & strSCCS(9) & "','0')")
-                        db.RunDelOrInsSQL("UPDATE 门诊收费记录表 SET age='" & strSCCS(1) & "',gh='" & strSCCS(2) & "',sex='" & strSCCS(2) & "' WHERE ID='" & dgvInfo.Item("id", i).Value.ToString & "'")
+                        db.RunDelOrInsSQL("INSERT INTO [yb_ly_cfsb] ([zyh],[cfid],[c1],[c2],[c3],[c4],[c5],[c6],[c7],[c8],[c9],[c10],[status]) VALUES ('" & SqlText(txtLSH.Text.Trim) & "','" & dgvInfo.Item("ID", i).Value.ToString & "','" & strSCCS(0) & "','" & strSCCS(1) & "','" & strSCCS(2) & "','" & strSCCS(3) & "','" & strSCCS(4) & "','" & strSCCS(5) & "','" & strSCCS(6) & "','" & strSCCS(7) & "','" & strSCCS(8) & "','" & strSCCS(9) & "','0')")
+                        db.RunDelOrInsSQL("UPDATE 门诊收费记录表 SET age='" & strSCCS(1) & "',gh='" & strSCCS(2) & "',sex='" & strSCCS(2) & "' WHERE ID='" & dgvInfo.Item("ID", i).Value.ToString & "'")
                     Else
                         strErr = strErr & dgvInfo.Item("编码", i).Value.ToString & " " & dgvInfo.Item("名称", i).Value.ToString & vbCrLf & strOut.ToString.Trim & vbCrLf
                     End If

@@ -128,17 +128,17 @@ Public Class FrmRYDJ
                 Exit Sub
             End If
             If Me.txtZYH.Text <> "" Then
-                Result = jk.IsPatient1(Me.txtSFZH.Text)
+                Result = jk.IsPatient1(Me.txtGRBM.Text)
                 ' Registration stops only when truemessage reads "true"; any other answer falls
                 ' through to RYHandle.
                 If Result.falsemessage.ToLower = "false" Then
-                    MsgBox("是正在住院的人员.")
-                ElseIf Result.truemessage.ToLower = "true" Then
                     MsgBox("不是正在住院的人员.")
+                ElseIf Result.truemessage.ToLower = "true" Then
+                    MsgBox("是正在住院的人员.")
                     Exit Sub
                 End If
                 'admit 新增入院登记
-                Dim jb(0) As NhService.jb
+                Dim jb() As NhService.jb = {New NhService.jb}
                 jb(0).jbbm = Me.txtJBBM.Text
                 ' Left(..., 1) sends just the leading code of each combo item, e.g. "2-住院" sends
                 ' "2" and "3-一般" sends "3".
@@ -167,9 +167,9 @@ Public Class FrmRYDJ
                 Exit Sub
             End If
             If Me.txtZYH.Text <> "" Then
-                Dim jb(0) As NhService.jb
+                Dim jb() As NhService.jb = {New NhService.jb}
                 jb(0).jbbm = Me.txtJBBM.Text
-                Result = jk.ModifyRY(Database.strYYBM, txtZYH.Text, Database.strUID, txtZYH.Text, Microsoft.VisualBasic.Left(cboJZLB.Text, 1), txtKS.Text, txtCWH.Text, txtYSXM.Text, Microsoft.VisualBasic.Left(cboRYZT.Text, 1), "", jb)
+                Result = jk.ModifyRY(Database.strYYBM, txtZYH.Text, Database.strUID, Microsoft.VisualBasic.Left(cboJZLB.Text, 1), txtZYH.Text, Microsoft.VisualBasic.Left(cboRYZT.Text, 1), txtKS.Text, txtCWH.Text, txtYSXM.Text, "", jb)
                 If Result.falsemessage = "" Then
                     MsgBox("入院信息修改成功。")
                 Else

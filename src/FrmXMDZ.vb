@@ -282,7 +282,7 @@ Public Class FrmXMDZ
                         dr("outprice") = inS.info(i).outprice.Trim
                         dr("producer") = inS.info(i).producer.Trim
                         dr("batchnum") = inS.info(i).batchnum.Trim
-                        dr("sellertel") = inS.info(i).medid.Trim
+                        dr("sellertel") = inS.info(i).sellertel.Trim
                         dr("remark") = inS.info(i).remark.Trim
                         dr("bl") = inS.info(i).bl.Trim
                         dtMed.Rows.Add(dr)

@@ -14,7 +14,10 @@ Public Module Ui
     Public Function Open(ParamArray args As String()) As Form
         Messages.Clear() : Dialogs.Clear() : Answers.Clear()
         Dim f As Form = Nothing
-        Answering(Sub() f = NhInterface.My.MyApplication.Start(args) : f.Show())
+        Answering(Sub()
+                      f = NhInterface.My.MyApplication.Start(args)
+                      f.Show()
+                  End Sub)
         Return f
     End Function
 
@@ -61,7 +64,9 @@ Public Module Ui
             If Not d.Modal OrElse Not d.Visible Then Continue For
             If d.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(d.GetType().GetField("msgbox_text", Flags).GetValue(d)))
-                d.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
+                Dim buttons = CType(d.GetType().GetField("msgbox_buttons", Flags).GetValue(d), MessageBoxButtons)
+                d.DialogResult = If(Answers.Count > 0, Answers.Dequeue(),
+                                    If(buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK))
             Else
                 Dialogs.Add(d)
                 d.Close()

@@ -38,7 +38,8 @@ End Class
 
 Public Class Engine
     Public Shared ReadOnly Gate As New Object
-    Shared colDecl As Dictionary(Of String, String)   ' column name -> declared type (text wins)
+    Shared colDecl As Dictionary(Of String, String)   ' column name -> declared type (text wins); also "table|column"
+    Shared tables As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
     Public Conn As SqliteConnection
     Public FmtOnly As Boolean
     Public BulkTable As String, BulkCols As New List(Of String)
@@ -48,6 +49,9 @@ Public Class Engine
     Sub New(file As String)
         Conn = New SqliteConnection("Data Source=" & file)
         Conn.Open()
+        Using cmd As New SqliteCommand("PRAGMA synchronous=OFF", Conn)   ' a stand-in: speed over durability
+            cmd.ExecuteNonQuery()
+        End Using
         Conn.CreateFunction(Of Object, Object, Object)("t_left", Function(s, n) If(IsNull(s) OrElse IsNull(n), DBNull.Value, CObj(Strings.Left(Str(s), CInt(n)))), True)
         Conn.CreateFunction(Of Object, Object, Object)("t_right", Function(s, n) If(IsNull(s) OrElse IsNull(n), DBNull.Value, CObj(Strings.Right(Str(s), CInt(n)))), True)
         Conn.CreateFunction(Of Object, Object)("t_len", Function(s) If(IsNull(s), DBNull.Value, CObj(CLng(Str(s).TrimEnd(" "c).Length))), True)
@@ -162,25 +166,26 @@ Public Class Engine
         Dim first = cur(0).T.ToUpperInvariant(), prev = cur(cur.Count - 1)
         Select Case t.T.ToUpperInvariant()
             Case "SELECT"
-                Return prev.W("UNION", "ALL", "EXCEPT", "INTERSECT", "AS") OrElse first = "INSERT" OrElse first = "CREATE"
+                Return prev.W("UNION", "ALL", "EXCEPT", "INTERSECT", "AS") OrElse first = "INSERT" OrElse first = "CREATE" OrElse first = "WITH"
             Case "SET"
                 Return first = "UPDATE" AndAlso Not cur.Skip(1).Any(Function(x) x.W("SET")) OrElse first = "ALTER"
             Case "DELETE", "UPDATE"
                 Return prev.W("ON")
-            Case "BEGIN", "COMMIT", "ROLLBACK"
-                Return False
         End Select
-        Return first = "BEGIN" AndAlso cur.Count = 1
+        Return False
     End Function
 
     ' ---------- schema knowledge ----------
     Function Decl(col As String) As String
         If colDecl Is Nothing Then
             colDecl = New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-            Using cmd As New SqliteCommand("SELECT p.name, p.type FROM sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type='table'", Conn)
+            tables.Clear()
+            Using cmd As New SqliteCommand("SELECT p.name, p.type, m.name FROM sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type='table'", Conn)
                 Using rd = cmd.ExecuteReader()
                     While rd.Read()
                         Dim nm = rd.GetString(0), ty = rd.GetString(1).ToUpperInvariant()
+                        colDecl(rd.GetString(2) & "|" & nm) = ty
+                        tables.Add(rd.GetString(2))
                         If Not colDecl.ContainsKey(nm) OrElse IsText(ty) Then colDecl(nm) = ty
                     End While
                 End Using
@@ -295,7 +300,7 @@ Public Class Engine
         If dirn > 0 Then
             While i + 2 < t.Count AndAlso t(i).IsName AndAlso t(i + 1).T = "." AndAlso t(i + 2).IsName : i += 2 : End While
         End If
-        Return t(i).IsName AndAlso IsText(Decl(t(i).T))
+        Return t(i).IsName AndAlso IsText(DeclAt(t, i, Scope(t)))
     End Function
 
     Shared Function NextAtDepth(t As List(Of Tok), from As Integer, what As String) As Integer
@@ -321,36 +326,68 @@ Public Class Engine
     Function Hints(st As List(Of Tok)) As List(Of String)
         Dim r As New List(Of String)
         If st.Count = 0 OrElse Not st(0).W("SELECT") Then Return r
-        Dim item As New List(Of Tok), depth = 0, i0 = 1
+        Dim sc = Scope(st), item As New List(Of Integer), depth = 0, i0 = 1
         If st.Count > i0 AndAlso st(i0).W("DISTINCT") Then i0 += 1
         If st.Count > i0 + 1 AndAlso st(i0).W("TOP") Then i0 += If(st(i0 + 1).T = "(", 4, 2)
         For i = i0 To st.Count
             Dim t = If(i < st.Count, st(i), Nothing)
             If t IsNot Nothing AndAlso t.K = "O"c AndAlso t.T = "(" Then depth += 1
             If t IsNot Nothing AndAlso t.K = "O"c AndAlso t.T = ")" Then depth -= 1
-            If t Is Nothing OrElse (depth = 0 AndAlso (t.T = "," AndAlso t.K = "O"c OrElse t.W("FROM"))) Then
-                Dim h As String = Nothing
-                For j = 0 To item.Count - 1
-                    If item(j).W("CONVERT") AndAlso j + 2 < item.Count Then
-                        Dim e = NextAtDepth(item, j + 2, ",")
-                        h = String.Concat(item.Skip(j + 2).Take(If(e < 0, 0, e - j - 2)).Select(Function(x) x.T))
-                        Exit For
-                    End If
-                    If item(j).W("AS") Then Exit For
-                    If item(j).IsName AndAlso Not (j + 1 < item.Count AndAlso (item(j + 1).T = "." OrElse item(j + 1).T = "(")) Then
-                        h = Decl(item(j).T)
-                        If h IsNot Nothing Then Exit For
-                    End If
-                Next
-                r.Add(h)
-                item.Clear()
-                If t Is Nothing OrElse t.W("FROM") Then Exit For
-            Else
-                item.Add(t)
+            If t IsNot Nothing AndAlso Not (depth = 0 AndAlso (t.T = "," AndAlso t.K = "O"c OrElse t.W("FROM"))) Then
+                item.Add(i)
+                Continue For
+            End If
+            If item.Count > 0 AndAlso st(item.Last()).T = "*" AndAlso (item.Count = 1 OrElse st(item(item.Count - 2)).T = ".") Then Return New List(Of String)
+            Dim h As String = Nothing, sc2 = 0, anyDec = -1
+            For Each j In item
+                If st(j).W("AS") Then Exit For
+                If j + 1 < st.Count AndAlso st(j + 1).T = "(" AndAlso st(j).W("COUNT", "LEN", "CHARINDEX", "DATEDIFF") Then h = Nothing : Exit For
+                If st(j).W("CONVERT") AndAlso j + 2 < st.Count Then
+                    Dim e = NextAtDepth(st, j + 2, ",")
+                    h = String.Concat(st.Skip(j + 2).Take(If(e < 0, 0, e - j - 2)).Select(Function(x) x.T))
+                    Exit For
+                End If
+                If st(j).IsName AndAlso Not (j + 1 < st.Count AndAlso (st(j + 1).T = "." OrElse st(j + 1).T = "(")) Then
+                    Dim d = DeclAt(st, j, sc)
+                    If h Is Nothing Then h = d
+                    If MapDecl(d, sc2) = ColType.Dec Then anyDec = Math.Max(anyDec, sc2)
+                End If
+            Next
+            Dim hty = MapDecl(h, sc2)
+            If anyDec >= 0 AndAlso (hty = ColType.Int OrElse hty = ColType.BigInt OrElse hty = ColType.Flt OrElse hty = ColType.Dec) Then h = "DECIMAL(38," & anyDec & ")"
+            r.Add(h)
+            item.Clear()
+            If t Is Nothing OrElse t.W("FROM") Then Exit For
+        Next
+        Return r
+    End Function
+
+    ' Table aliases of a statement (A -> 病房收费记录表), the tables themselves included, in order of appearance.
+    Function Scope(t As List(Of Tok)) As Dictionary(Of String, String)
+        Dim r As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Decl("")
+        For i = 0 To t.Count - 1
+            If t(i).IsName AndAlso tables.Contains(t(i).T) AndAlso Not (i + 1 < t.Count AndAlso (t(i + 1).T = "." OrElse t(i + 1).T = "(" AndAlso Not (i > 0 AndAlso t(i - 1).W("INTO")))) Then
+                r(t(i).T) = t(i).T
+                Dim j = i + 1
+                If j < t.Count AndAlso t(j).W("AS") Then j += 1
+                If j < t.Count AndAlso t(j).IsName AndAlso Not t(j).W("WHERE", "ON", "LEFT", "RIGHT", "INNER", "JOIN", "CROSS", "OUTER", "FULL", "GROUP", "ORDER", "SET", "VALUES", "UNION", "HAVING", "LIMIT", "SELECT", "WITH", "AND", "OR") Then r(t(j).T) = t(i).T
             End If
         Next
-        If r.Any(Function(x) x = "*") Then r.Clear()
         Return r
+    End Function
+
+    ' Declared type of the column named at t(i), through its qualifier or the statement's tables.
+    Function DeclAt(t As List(Of Tok), i As Integer, sc As Dictionary(Of String, String)) As String
+        Dim tb As String = Nothing
+        If i >= 2 AndAlso t(i - 1).T = "." AndAlso t(i - 2).IsName Then
+            If sc.TryGetValue(t(i - 2).T, tb) Then Return Decl(tb & "|" & t(i).T)
+        Else
+            For Each tb In sc.Values.Distinct()
+                If Decl(tb & "|" & t(i).T) IsNot Nothing Then Return Decl(tb & "|" & t(i).T)
+            Next
+        End If
+        Return Decl(t(i).T)
     End Function
 
     ' ---------- running ----------
@@ -380,9 +417,9 @@ Public Class Engine
                 Throw New TdsError(2812, "Could not find stored procedure '" & If(proc Is Nothing, "", proc.T) & "'.")
             Case "INSERT"
                 If w1 = "BULK" Then
-                    BulkTable = LastPart(st(2).T)
+                    Dim i = NextAtDepth(st, 2, "(") + 1
+                    BulkTable = LastPart(st(If(i > 0, i - 2, st.Count - 1)).T)
                     BulkCols.Clear()
-                    Dim i = NextAtDepth(st, 3, "(") + 1
                     If i > 0 Then BulkCols.Add(st(i).T)
                     While i > 0 AndAlso i < st.Count
                         i = NextAtDepth(st, i, ",")
@@ -411,12 +448,22 @@ Public Class Engine
                 Dim n = rd.FieldCount, decls(n - 1) As String
                 Dim rs As New ResultSet
                 For i = 0 To n - 1
-                    rs.Names.Add(rd.GetName(i))
+                    rs.Names.Add(If(rd.GetName(i).Contains(" "c), "", rd.GetName(i)))   ' unnamed expressions, as SQL Server has them
                     Try
                         decls(i) = rd.GetDataTypeName(i)
                     Catch
                     End Try
                 Next
+                ' SQLite's declared type comes without its "(18,4)": take it from the schema of the base column.
+                Dim baseDecl(n - 1) As String
+                Try
+                    Dim sch = rd.GetSchemaTable()
+                    For i = 0 To n - 1
+                        Dim bt = sch.Rows(i)("BaseTableName"), bc = sch.Rows(i)("BaseColumnName")
+                        If Not IsNull(bt) AndAlso Not IsNull(bc) Then baseDecl(i) = Decl(bt & "|" & bc)
+                    Next
+                Catch
+                End Try
                 While rd.Read()
                     Dim row(n - 1) As Object
                     rd.GetValues(row)
@@ -425,7 +472,7 @@ Public Class Engine
                 Dim hint = Hints(st)
                 For i = 0 To n - 1
                     Dim scale = 0
-                    Dim ct = If({"INTEGER", "REAL", "TEXT", "BLOB"}.Contains(decls(i)), Nothing, MapDecl(decls(i), scale))
+                    Dim ct = If(baseDecl(i) IsNot Nothing, MapDecl(baseDecl(i), scale), If({"INTEGER", "REAL", "TEXT", "BLOB"}.Contains(decls(i)), Nothing, MapDecl(decls(i), scale)))
                     If ct Is Nothing AndAlso i < hint.Count Then ct = Fits(MapDecl(hint(i), scale), rs, i)
                     If ct Is Nothing Then ct = Infer(rs, i, scale)
                     rs.Types.Add(ct.Value)

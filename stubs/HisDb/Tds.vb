@@ -101,10 +101,10 @@ Public Class TokenWriter
         EnvChange(4, packetSize.ToString(), "4096")
     End Sub
 
-    Sub Done(token As Byte, status As Integer, count As Long)
+    Sub Done(token As Byte, status As Integer, count As Long, Optional curCmd As Integer = &HC1)
         W.Write(token)
         W.Write(CUShort(status))
-        W.Write(CUShort(&HC1))
+        W.Write(CUShort(curCmd))
         W.Write(count)
     End Sub
 

@@ -1,0 +1,167 @@
+' Tests of the Linyi social insurance forms (FrmLY_*) through the program's start, against the Linyi centre
+' stand-in (persons of stubs/Centres/Linyi.sql), the bank card terminal stand-in and the patients of
+' stubs/HisDb/Sample_LY.sql.
+Public Class LinyiTests
+    Private Shared Function T(f As Form, name As String) As Control
+        Return Ui.Ctl(Of Control)(f, name)
+    End Function
+
+    Private Shared Sub Said(text As String)
+        Assert.True(Ui.Messages.Any(Function(m) m.Contains(text)), text & " not in: " & String.Join(" / ", Ui.Messages))
+    End Sub
+
+    Private Shared Function Row(sql As String) As DataRowView
+        Return Ui.Sql(sql)(0)
+    End Function
+
+    ''' <summary>Looks the diagnosis up and picks the first row with a double click.</summary>
+    Private Shared Sub PickDiagnosis(f As Form, box As String, text As String, code As String)
+        T(f, box).Text = text
+        Ui.Click(f, "btnJB")
+        Dim g = Ui.Ctl(Of DataGridView)(f, "dgvJB")
+        g.CurrentCell = g.Rows(0).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g, {New DataGridViewCellEventArgs(0, 0)})
+        Assert.Equal(code, strJBBM)
+    End Sub
+
+    <Fact>
+    Public Sub AdmissionIsRegisteredWithTheCardEditedAndCancelled()
+        Dim f = Ui.Open("FrmLY_ZYDJ", "26000401", "1")
+        Ui.Ctl(Of RadioButton)(f, "rdbYK").Checked = True
+        Ui.Click(f, "btnRead")
+        Assert.Equal("孙七", T(f, "txtYBXM").Text)
+        PickDiagnosis(f, "txtJBBM", "FY", "J18.900")
+        Ui.Click(f, "btnZYDJ")
+        Said("医保入院成功")
+        Assert.Equal("26000401", Row("SELECT jzbh FROM 住院病人信息表 WHERE 住院号='26000401'")(0))
+        f = Ui.Open("FrmLY_ZYDJ", "26000401", "1")
+        Ui.Ctl(Of RadioButton)(f, "rdbYK").Checked = True
+        Ui.Click(f, "btnRead")
+        Ui.Click(f, "btnEdit")
+        Said("住院登记修改成功")
+        Ui.Click(f, "btnDJCX")
+        Said("登记撤消成功")
+        Assert.Equal("", Row("SELECT jzbh FROM 住院病人信息表 WHERE 住院号='26000401'")(0))
+        Ui.Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub CentreRefusesUnknownPersonSecondAdmissionAndSettlementWithoutLines()
+        Dim f = Ui.Open("FrmLY_ZYDJ", "26000402", "1")
+        Ui.Ctl(Of RadioButton)(f, "rdbGRBH").Checked = True
+        T(f, "txtSFZH").Text = "371302999999"
+        Ui.Click(f, "btnRead")
+        Said("无此参保人员")
+        T(f, "txtSFZH").Text = "371302000402"
+        Ui.Click(f, "btnRead")
+        PickDiagnosis(f, "txtJBBM", "FY", "J18.900")
+        Ui.Click(f, "btnZYDJ")
+        Said("已有未结算的登记")
+        Ui.Close(f)
+        f = Ui.Open("FrmLY_CYJS", "26000402", "1")
+        Ui.Click(f, "btnYJS")
+        Said("没有上传的明细")
+        Ui.Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub ChargesAreUploadedWithdrawnAndReset()
+        Dim f = Ui.Open("FrmLY_CFSB")
+        T(f, "txtZYH").Text = "26000402"
+        Ui.Key(f, "txtZYH", ChrW(13))
+        Ui.Click(f, "btnSC")
+        Said("明细上报结束")
+        Assert.Equal(3, Ui.Sql("SELECT * FROM yb_ly_cfsb WHERE zyh='26000402'").Count)
+        Dim fee = Row("SELECT 统筹结帐,zlje,zfje FROM 病房收费记录表 WHERE ID=413")
+        Assert.Equal("2", fee(0))
+        Assert.Equal(60D, CDec(fee(2)))
+        Ui.Click(f, "btnDel")
+        Said("明细撤消成功")
+        Ui.Click(f, "btnAll")
+        Assert.Equal(0, Ui.Sql("SELECT * FROM yb_ly_cfsb WHERE zyh='26000402'").Count)
+        Assert.Equal(3, Ui.Sql("SELECT * FROM 病房收费记录表 WHERE 住院号='26000402' AND 统筹结帐='1'").Count)
+        Ui.Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub DischargeIsSettledDeductedFromTheBankCardAndCancelledWithRefund()
+        Dim f = Ui.Open("FrmLY_CYJS", "26000403", "1")
+        Ui.Click(f, "btnRead")
+        Ui.Ctl(Of CheckBox)(f, "chkZHZF").Checked = True
+        Ui.Click(f, "btnYJS")
+        Said("预结算成功")
+        Ui.Click(f, "btnJS")
+        Said("结算成功")
+        Assert.Contains(Ui.Dialogs, Function(d) TypeOf d Is FrmPrintJSD_LYZG)
+        Assert.Equal("196.00|50.00|116.00|30.00", String.Join("|", Row("SELECT c8,c9,c10,c14 FROM yb_ly_jsxx2016 WHERE lsh='26000403' AND zt='0'").Row.ItemArray))
+        Ui.Click(f, "tsmGZKK")
+        Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='26000403' AND zt='0'")(0)))
+        Ui.Click(f, "tsmGZKK")
+        Said("不能重复扣款")
+        Ui.Click(f, "btnJSCX")
+        Said("结算撤消成功")
+        Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='26000403' AND zt='撤消'")(0)))
+        Ui.Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub OutpatientVisitIsSettledDeductedAndCancelled()
+        Dim f = Ui.Open("FrmLY_MZBX", "2026121400000404")
+        Assert.Equal(2, Ui.Ctl(Of DataGridView)(f, "dgvInfo").RowCount)
+        T(f, "txtSFZH").Text = "371312199002020044"
+        Ui.Click(f, "btnRead")
+        Ui.Ctl(Of CheckBox)(f, "chkZHZF").Checked = True
+        Ui.Click(f, "btnJS")
+        Said("医保费用结算成功")
+        Assert.Equal("45.00|45.00|-1", String.Join("|", Row("SELECT c8,c9,c38 FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='0'").Row.ItemArray))
+        T(f, "txtLSH").Text = "2026121400000404"
+        Ui.Click(f, "btnGZKK")
+        Said("帐户支出扣款结果")
+        Assert.Equal("0", Row("SELECT c38 FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='0'")(0))
+        Ui.Key(f, "txtLSH", ChrW(13))
+        Ui.Click(f, "btnJSCX")
+        Said("结算撤消成功")
+        Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='撤消'")(0)))
+        Assert.Equal("", Row("SELECT ybjsh FROM 门诊收费记录表 WHERE ID=41")(0))
+        Ui.Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub SettlementsAreListedQueriedAtTheCentreDeletedAndPrinted()
+        Dim f = Ui.Open("FrmLY_JSCX")
+        Ui.Ctl(Of DateTimePicker)(f, "dtpBegin").Value = #12/1/2026#
+        Ui.Ctl(Of DateTimePicker)(f, "dtpEnd").Value = #12/1/2026 11:59:59 PM#
+        Ui.Click(f, "btnFind")
+        Dim g = Ui.Ctl(Of DataGridView)(f, "dgvInfo")
+        Assert.Equal(2, g.RowCount)
+        Assert.Equal(60D, CDec(g.Item("总医疗费用", 1).Value))
+        ' The centre's tabs, on what it stores (Linyi.sql): reconciliation, totals, lines, lock state,
+        ' approval report and read-back, notices, settlement, audit deductions, items refused.
+        Ui.Ctl(Of DateTimePicker)(f, "dtpBegin_hz").Value = #11/1/2026#
+        T(f, "txtYWZQH").Text = "202612"
+        T(f, "txtLSH_mx").Text = "26000105"
+        T(f, "txtGRBH_dy").Text = "371302000105"
+        PickDiagnosis(f, "txtJBMC", "GXY", "I10")
+        Ui.Ctl(Of ComboBox)(f, "cboSPLB").SelectedIndex = 0
+        T(f, "txtLSH_js").Text = "26000105"
+        T(f, "txtDJH_js").Text = "JS20261130001"
+        Ui.Ctl(Of DateTimePicker)(f, "dtpRQ_kk").Value = #12/1/2026#
+        For Each b In {"btnXXDZ dgvDZ", "btnHZCX_hz dgvHZ", "btnCX_tz dgvTZ", "btnCX_js dgvJS", "btnFind_kk dgvKK", "btnKKMX dgvJS", "btnFind_wtg dgvWTG",
+                       "btnYLFCX", "btnCX_mx", "btnCX_dy", "btnSPSB", "btnSP_dy"}
+            Ui.Click(f, b.Split(" "c)(0))
+            If b.Contains(" ") Then Assert.True(Ui.Ctl(Of DataGridView)(f, b.Split(" "c)(1)).RowCount >= 5, b)
+        Next
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("失败"))
+        Said("病种编码：I10")
+        g.CurrentCell = g.Rows(0).Cells(0)
+        Ui.Click(f, "tsmDel")
+        Assert.Equal("撤消", Row("SELECT zt FROM yb_ly_jsxx2016 WHERE ID=401")(0))
+        For Each b In {"btnPrint", "btnBFD", "btnPrintXQ"}
+            Ui.Click(f, b)
+        Next
+        Assert.Equal(3, Ui.Dialogs.Count)
+        Ui.Click(f, "btnQT")
+        Said("签退成功")
+        Ui.Close(f)
+    End Sub
+End Class
