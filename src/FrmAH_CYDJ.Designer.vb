@@ -119,7 +119,7 @@ Partial Class FrmAH_CYDJ
         '
         'dgvMember
         '
-        Me.dgvMember.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dgvMember.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.dgvMember.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvMember.Location = New System.Drawing.Point(83, 183)
         Me.dgvMember.Name = "dgvMember"
@@ -133,7 +133,7 @@ Partial Class FrmAH_CYDJ
         '
         'dgvJB
         '
-        Me.dgvJB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dgvJB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.dgvJB.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJB.Location = New System.Drawing.Point(486, 102)
         Me.dgvJB.Name = "dgvJB"
@@ -147,7 +147,7 @@ Partial Class FrmAH_CYDJ
         '
         'dgvZLFS
         '
-        Me.dgvZLFS.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dgvZLFS.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.dgvZLFS.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvZLFS.Location = New System.Drawing.Point(687, 102)
         Me.dgvZLFS.Name = "dgvZLFS"

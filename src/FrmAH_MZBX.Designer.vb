@@ -918,7 +918,7 @@ Partial Class FrmAH_MZBX
         '
         'dgvJB
         '
-        Me.dgvJB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dgvJB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.dgvJB.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJB.Location = New System.Drawing.Point(522, 73)
         Me.dgvJB.Name = "dgvJB"
@@ -1123,7 +1123,7 @@ Partial Class FrmAH_MZBX
         '
         'dgvMember
         '
-        Me.dgvMember.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dgvMember.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.dgvMember.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvMember.Location = New System.Drawing.Point(83, 73)
         Me.dgvMember.Name = "dgvMember"

@@ -110,7 +110,7 @@ Partial Class FrmCYJS
         '
         'dgvJB
         '
-        Me.dgvJB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
+        Me.dgvJB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.ColumnHeader
         Me.dgvJB.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJB.Location = New System.Drawing.Point(12, 259)
         Me.dgvJB.Name = "dgvJB"

@@ -143,7 +143,7 @@ Public Class FrmMXSC
                         QDInfoClass(i).DLB = dgvInfo.Item("大类别", i).Value.ToString()
                         ' hqdid carries the local charge ID, and rejected items come back under
                         ' that ID as HQDID.
-                        QDInfoClass(i).hqdid = dgvInfo.Item("id", i).Value
+                        QDInfoClass(i).hqdid = dgvInfo.Item("ID", i).Value
                         QDInfoClass(i).xmid = dgvInfo.Item("农合代码", i).Value
                         QDInfoClass(i).count = dgvInfo.Item("数量", i).Value
                         QDInfoClass(i).zfund = dgvInfo.Item("金额", i).Value
@@ -166,7 +166,7 @@ Public Class FrmMXSC
                             For i As Integer = 0 To dgvInfo.RowCount - 1
                                 ' Flag '2' takes the row out of GetMX, which lists only 统筹结帐='0'.
                                 ' This is why the reload below shows only what is still pending.
-                                db.RunDelOrInsSQL("UPDATE 病房收费记录表 SET 统筹结帐='2' WHERE ID='" & SqlText(dgvInfo.Item("id", i).Value.ToString()) & "'")
+                                db.RunDelOrInsSQL("UPDATE 病房收费记录表 SET 统筹结帐='2' WHERE ID='" & SqlText(dgvInfo.Item("ID", i).Value.ToString()) & "'")
                                 pgbJD.Value = i
                             Next
                             pgbJD.Value = 0
@@ -240,7 +240,7 @@ Public Class FrmMXSC
                     vicPerson.PERSONCODE = txtGRBM.Text
                     ' Only the remote record is deleted. The local 统筹结帐 flag is left as is and the
                     ' detail list is not reloaded.
-                    Result = jk.DeleteQD1(dgvInfo.Item("id", n).Value, vicPerson)
+                    Result = jk.DeleteQD1(dgvInfo.Item("ID", n).Value, vicPerson)
                     If Result.truemessage.ToLower() = "true" Then
                         MessageBox.Show("农合系统费用删除成功。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                     Else
@@ -328,7 +328,7 @@ Public Class FrmMXSC
             If MessageBox.Show("您确认要取消所选中的记录吗?", Database.strDialog, MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                 ' Only the selected row is marked '2' locally, with no call to the insurance
                 ' service.
-                db.RunDelOrInsSQL("UPDATE 病房收费记录表 SET 统筹结帐='2' WHERE id='" & SqlText(dgvInfo.Item("id", dgvInfo.CurrentCell.RowIndex).Value.ToString()) & "' ")
+                db.RunDelOrInsSQL("UPDATE 病房收费记录表 SET 统筹结帐='2' WHERE id='" & SqlText(dgvInfo.Item("ID", dgvInfo.CurrentCell.RowIndex).Value.ToString()) & "' ")
                 GetMX(txtZYH.Text, txtRYCS.Text)
                 MessageBox.Show("取消一条记录重置成功。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             End If

@@ -12,16 +12,23 @@ Public Class GansuTests
     ''' <summary>Clicks a button and returns the messages it showed, joined by "|".</summary>
     Private Shared Function Press(f As Form, button As String) As String
         Ui.Messages.Clear()
+        Console.WriteLine("DBG " & Now.ToString("HH:mm:ss") & " click " & button)
         Ui.Click(f, button)
+        Console.WriteLine("DBG " & Now.ToString("HH:mm:ss") & " -> " & String.Join("|", Ui.Messages))
         Return String.Join("|", Ui.Messages)
     End Function
 
-    ''' <summary>Picks a row of a list: the forms' KeyPress handlers take the row above the current cell.</summary>
+    ''' <summary>Picks a row of a list: the forms' KeyPress handlers take the row above the current cell, on any key
+    ''' (Escape here: Mono's grid takes Enter on its new row as adding a row).</summary>
     Private Shared Function Pick(f As Form, grid As String, row As Integer) As String
         Dim g = Ui.Ctl(Of DataGridView)(f, grid)
+        For Each r As DataGridViewRow In g.Rows
+            Console.WriteLine("DBG row " & r.Index & " " & String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) If(c.Value, "").ToString())) & " new=" & r.IsNewRow)
+        Next
         g.CurrentCell = g.Rows(row + 1).Cells(0)
         Ui.Messages.Clear()
-        Ui.Key(f, grid, ChrW(13))
+        Ui.Key(f, grid, ChrW(27))
+        Console.WriteLine("DBG pick " & grid & " rows=" & g.RowCount & " jbbm=" & NhInterface.Module1.strJBBM & " " & String.Join("|", Ui.Messages))
         Return String.Join("|", Ui.Messages)
     End Function
 

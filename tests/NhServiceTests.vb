@@ -21,10 +21,16 @@ Public Class NhServiceTests
         Return Ui.Ctl(Of Control)(f, name).Text
     End Function
 
-    Private Shared Sub Pick(f As Form, grid As String, row As Integer, Optional key As Boolean = False)
+    Private Shared Sub Pick(f As Form, grid As String, row As Integer)
         Dim g = Ui.Ctl(Of DataGridView)(f, grid)
         g.CurrentCell = g.Rows(row).Cells(0)
-        If key Then Ui.Key(f, grid, ChrW(13))
+    End Sub
+
+    ''' <summary>Double-clicks the first row of a lookup list (its form handles DoubleClick or CellDoubleClick).</summary>
+    Private Shared Sub DoubleClick(f As Form, grid As String, cell As Boolean)
+        Pick(f, grid, 0)
+        Dim m = GetType(DataGridView).GetMethod(If(cell, "OnCellDoubleClick", "OnDoubleClick"), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        m.Invoke(Ui.Ctl(Of DataGridView)(f, grid), {If(cell, New DataGridViewCellEventArgs(0, 0), EventArgs.Empty)})
     End Sub
 
     <Fact>
@@ -130,12 +136,11 @@ Public Class NhServiceTests
         Ui.Click(f, "tsbClear")
         Ui.Ctl(Of TextBox)(f, "txtLSH").Text = "IC000003"
         Ui.Key(f, "txtLSH", ChrW(13))
-        ' Enter in the list moves to the next row first; the handler takes the row above.
-        Pick(f, "dgvLSH", 1, True)
+        DoubleClick(f, "dgvLSH", False)
         Assert.Equal({"2026121400000003", "32.50"}, {Text(f, "txtLSH"), Text(f, "txtZJE")})
         Ui.Ctl(Of TextBox)(f, "txtJBBM").Text = "GXY"
         Ui.Key(f, "txtJBBM", ChrW(13))
-        Pick(f, "dgvJB", 1, True)
+        DoubleClick(f, "dgvJB", True)
         Assert.Equal("高血压", Text(f, "txtJBBM"))
         Ui.Click(f, "btnPrint")
         Assert.Empty(Ui.Messages)

@@ -10,6 +10,10 @@ Namespace My
         End Sub
 
         Friend Shared Function Start(ByVal args As IList(Of String)) As Form
+            ' Under Mono a centre's reply can wait forever for the forms' synchronization context, so
+            ' the calls made on the screen thread run without one.
+            Windows.Forms.WindowsFormsSynchronizationContext.AutoInstall = False
+            Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
             Database.sConn = My.Settings.sConn
             Database.strUser = My.Settings.strUser
             Database.strUserID = My.Settings.strUserID
