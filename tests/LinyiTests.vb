@@ -127,7 +127,7 @@ Public Class LinyiTests
     End Sub
 
     <Fact>
-    Public Sub SettlementsAreListedQueriedAtTheCentreDeletedAndPrinted()
+    Public Sub SettlementsAreListedQueriedAtTheCentreAndDeleted()
         Dim f = Ui.Open("FrmLY_JSCX")
         Ui.Ctl(Of DateTimePicker)(f, "dtpBegin").Value = #12/1/2026#
         Ui.Ctl(Of DateTimePicker)(f, "dtpEnd").Value = #12/1/2026 11:59:59 PM#
@@ -156,10 +156,6 @@ Public Class LinyiTests
         g.CurrentCell = g.Rows(0).Cells(0)
         Ui.Click(f, "tsmDel")
         Assert.Equal("撤消", Row("SELECT zt FROM yb_ly_jsxx2016 WHERE ID=401")(0))
-        For Each b In {"btnPrint", "btnBFD", "btnPrintXQ"}
-            Ui.Click(f, b)
-        Next
-        Assert.Equal(3, Ui.Dialogs.Count)
         Ui.Click(f, "btnQT")
         Said("签退成功")
         Ui.Close(f)

@@ -144,6 +144,7 @@ Public Class NhServiceTests
         Assert.Equal("高血压", Text(f, "txtJBBM"))
         Ui.Click(f, "btnPrint")
         Assert.Empty(Ui.Messages)
+        Assert.True(Ui.Printed())
         Ui.Close(f)
     End Sub
 

@@ -9,10 +9,12 @@ Public Module Ui
     Public Messages As New List(Of String)
     Public Answers As New Queue(Of DialogResult)
     Public Dialogs As New List(Of Form)
+    Private Pdfs As Integer
     Private Const Flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
 
     Public Function Open(ParamArray args As String()) As Form
         Messages.Clear() : Dialogs.Clear() : Answers.Clear()
+        Pdfs = PdfFiles().Length
         Dim f As Form = Nothing
         Answering(Sub()
                       f = NhInterface.My.MyApplication.Start(args)
@@ -39,6 +41,20 @@ Public Module Ui
     Public Sub Close(f As Form)
         Answering(Sub() f.Close())
     End Sub
+
+    ''' <summary>Waits for the print job that the form sent since it opened to end as a PDF (cups-pdf).</summary>
+    Public Function Printed() As Boolean
+        For i = 1 To 120
+            If PdfFiles().Length > Pdfs Then Return True
+            Threading.Thread.Sleep(250)
+        Next
+        Return False
+    End Function
+
+    Private Function PdfFiles() As String()
+        Dim dir = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Return If(IO.Directory.Exists(dir), IO.Directory.GetFiles(dir, "*.pdf"), {})
+    End Function
 
     Public Function Sql(text As String) As DataView
         Return New NhInterface.Database().RunSelectSQL(text)
