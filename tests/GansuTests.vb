@@ -12,23 +12,18 @@ Public Class GansuTests
     ''' <summary>Clicks a button and returns the messages it showed, joined by "|".</summary>
     Private Shared Function Press(f As Form, button As String) As String
         Ui.Messages.Clear()
-        Console.WriteLine("DBG " & Now.ToString("HH:mm:ss") & " click " & button)
         Ui.Click(f, button)
-        Console.WriteLine("DBG " & Now.ToString("HH:mm:ss") & " -> " & String.Join("|", Ui.Messages))
         Return String.Join("|", Ui.Messages)
     End Function
 
-    ''' <summary>Picks a row of a list: the forms' KeyPress handlers take the row above the current cell, on any key
-    ''' (Escape here: Mono's grid takes Enter on its new row as adding a row).</summary>
+    ''' <summary>Double-clicks a row of a list, answering the messages it shows as Ui does.</summary>
     Private Shared Function Pick(f As Form, grid As String, row As Integer) As String
+        Const Any = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic
         Dim g = Ui.Ctl(Of DataGridView)(f, grid)
-        For Each r As DataGridViewRow In g.Rows
-            Console.WriteLine("DBG row " & r.Index & " " & String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) If(c.Value, "").ToString())) & " new=" & r.IsNewRow)
-        Next
-        g.CurrentCell = g.Rows(row + 1).Cells(0)
+        g.CurrentCell = g.Rows(row).Cells(0)
         Ui.Messages.Clear()
-        Ui.Key(f, grid, ChrW(27))
-        Console.WriteLine("DBG pick " & grid & " rows=" & g.RowCount & " jbbm=" & NhInterface.Module1.strJBBM & " " & String.Join("|", Ui.Messages))
+        Dim dbl As Action = Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Any).Invoke(g, {New DataGridViewCellEventArgs(0, row)})
+        GetType(Ui).GetMethod("Answering", Any).Invoke(Nothing, {dbl})
         Return String.Join("|", Ui.Messages)
     End Function
 
@@ -138,7 +133,8 @@ Public Class GansuTests
         Type(f, "txtZFY", "1.00")                                         ' figures that differ from the trial are refused
         Assert.Contains("费用与试算不符", Press(f, "btnJS"))
         Type(f, "txtZFY", "102.50")
-        Assert.Equal("门诊补偿结算成功，点确定后打印补偿单。", Press(f, "btnJS"))    ' the slip prints without a message
+        Assert.Equal("门诊补偿结算成功，点确定后打印补偿单。", Press(f, "btnJS"))
+        Assert.True(Ui.Printed())
         Dim jsh = Col("SELECT ybjsh FROM 门诊收费记录表 WHERE 流水号='2026121400000106'")
         Assert.StartsWith("MZ", jsh)
         Type(f, "txtLSH", "2026121400000106")
@@ -184,7 +180,9 @@ Public Class GansuTests
         Dim info = Ui.Ctl(Of DataGridView)(f, "dgvInfo")
         Assert.Equal(1, info.RowCount)
         info.CurrentCell = info.Rows(0).Cells(0)
-        Assert.Equal("YP901", Ui.Ctl(Of DataGridView)(f, "dgvZX").Rows(0).Cells("唯一代码").Value)
+        Dim zx = Ui.Ctl(Of DataGridView)(f, "dgvZX")
+        Assert.Equal("YP901", zx.Rows(0).Cells("唯一代码").Value)
+        zx.CurrentCell = zx.Rows(0).Cells(0)
         Press(f, "btnGL")
         Assert.Equal("YP901", Col("SELECT 农合代码 FROM 药典编码表 WHERE 药品编码='0901'"))
         Press(f, "btnSBCX")

@@ -10,9 +10,7 @@ Module Gansu
         Dim op = Soap.BodyElement(body)
         Dim sep = Soap.Arg(op, "in2")
         Dim p = Soap.Arg(op, "in1").Split({If(sep = "", "&", sep)}, StringSplitOptions.None)
-        Console.WriteLine(Now.ToString("HH:mm:ss.fff") & " " & Soap.Arg(op, "in0") & " " & Soap.Arg(op, "in1"))
         Dim reply = Run(op.Name.LocalName & "." & Soap.Arg(op, "in0"), p)
-        Console.WriteLine(Now.ToString("HH:mm:ss.fff") & " = " & reply)
         Return Soap.Envelope(New XElement(Ns + (op.Name.LocalName & "Response"), New XElement(Ns + "out", reply)))
     End Function
 
