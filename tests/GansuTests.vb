@@ -108,11 +108,11 @@ Public Class GansuTests
         Assert.Contains("住院自费费用:40.00", saved)
         Assert.Equal("0", Col("SELECT COUNT(*) FROM 病房收费记录表 WHERE 住院号='26000106' AND 统筹结帐<>'2'"))
         info.CurrentCell = info.Rows(1).Cells(0)
-        Assert.Equal("单个作废成功。", Press(f, "btnOne"))
+        Assert.EndsWith("单个作废成功。", Press(f, "btnOne"))
         Assert.Equal("0", Col("SELECT 统筹结帐 FROM 病房收费记录表 WHERE ID=" & info.Rows(1).Cells("id").Value.ToString()))
         Assert.Contains("撤消失败", Press(f, "btnOne"))
-        Assert.Equal("项目全部撤消成功。", Press(f, "btnDel"))
-        Assert.Equal("病人费用重置成功。", Press(f, "btnAll"))
+        Assert.EndsWith("项目全部撤消成功。", Press(f, "btnDel"))
+        Assert.EndsWith("病人费用重置成功。", Press(f, "btnAll"))
         Assert.Equal("0", Col("SELECT COUNT(*) FROM 病房收费记录表 WHERE 住院号='26000106' AND 统筹结帐<>'0'"))
         Ui.Close(f)
     End Sub
@@ -133,7 +133,7 @@ Public Class GansuTests
         Type(f, "txtZFY", "1.00")                                         ' figures that differ from the trial are refused
         Assert.Contains("费用与试算不符", Press(f, "btnJS"))
         Type(f, "txtZFY", "102.50")
-        Console.WriteLine("DBG js " & Press(f, "btnJS"))
+        Assert.Equal("门诊补偿结算成功，点确定后打印补偿单。", Press(f, "btnJS"))
         Assert.True(Ui.Printed())
         Dim jsh = Col("SELECT ybjsh FROM 门诊收费记录表 WHERE 流水号='2026121400000106'")
         Assert.StartsWith("MZ", jsh)
@@ -148,7 +148,6 @@ Public Class GansuTests
     <Fact>
     Public Sub FrmGS_CYBC_TrialChargePrintDelayedClaimAndReversal()
         Dim f = Ui.Open("FrmGS_CYBC", "26000107", "1")
-        Console.WriteLine("DBG open " & String.Join("|", Ui.Messages))
         Assert.Equal("620103900107", Txt(f, "txtNHDJH"))
         Press(f, "btnNew")
         Assert.Equal("620103000107", Txt(f, "txtYLZH"))

@@ -448,7 +448,10 @@ Public Class Engine
                 Dim n = rd.FieldCount, decls(n - 1) As String
                 Dim rs As New ResultSet
                 For i = 0 To n - 1
-                    rs.Names.Add(If(rd.GetName(i).Contains(" "c), "", rd.GetName(i)))   ' unnamed expressions, as SQL Server has them
+                    ' SQL Server names a column as the select list writes it (A.id is "id" where the table has ID).
+                    Dim nm = rd.GetName(i), written = st.TakeWhile(Function(x) Not x.W("FROM")).FirstOrDefault(Function(x) x.IsName AndAlso String.Equals(x.T, nm, StringComparison.OrdinalIgnoreCase))
+                    If written IsNot Nothing Then nm = written.T
+                    rs.Names.Add(If(nm.Contains(" "c), "", nm))   ' unnamed expressions, as SQL Server has them
                     Try
                         decls(i) = rd.GetDataTypeName(i)
                     Catch
