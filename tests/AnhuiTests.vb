@@ -183,6 +183,7 @@ Public Class AnhuiTests
         Ui.Click(f, "btnZYBC")
         Assert.StartsWith("住院补偿兑付成功，点确定后打印结算单。" & vbCrLf & "补偿单号：BC", Ui.Messages(0))
         Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("查询失败"))
+        Assert.True(Ui.Printed())
         Ui.Click(f, "btnZYDF")
         Assert.Equal("住院兑付状态为：操作失败", Ui.Messages.Last())
         Ui.Close(f)

@@ -163,6 +163,7 @@ Public Class GansuTests
         Assert.Equal("住院补偿成功，点确定后打印单据。", Press(f, "btnJS"))
         Assert.Contains("收费失败", Press(f, "btnJS"))
         Assert.Equal("", Press(f, "btnPrint"))
+        Assert.True(Ui.Printed())
         Assert.Equal("滞后理赔(保险公司)成功。", Press(f, "btnZHLP"))
         Assert.Equal("滞后理赔", Col("SELECT lplx FROM NH_zhlp_gs WHERE zyh='26000107'"))
         Assert.Equal("住院冲正成功。", Press(f, "btnJSCX"))

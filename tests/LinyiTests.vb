@@ -92,7 +92,9 @@ Public Class LinyiTests
         Said("预结算成功")
         Ui.Click(f, "btnJS")
         Said("结算成功")
-        Assert.Contains(Ui.Dialogs, Function(d) TypeOf d Is FrmPrintJSD_LYZG)
+        Dim slip = Ui.Report(Ui.Dialogs.OfType(Of FrmPrintJSD_LYZG)().Single())
+        Assert.Contains("lsh: 26000403", slip.Item1)
+        Assert.True(slip.Item2 > 0)
         Assert.Equal("196.00|50.00|116.00|30.00", String.Join("|", Row("SELECT c8,c9,c10,c14 FROM yb_ly_jsxx2016 WHERE lsh='26000403' AND zt='0'").Row.ItemArray))
         Ui.Click(f, "tsmGZKK")
         Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='26000403' AND zt='0'")(0)))
@@ -113,6 +115,7 @@ Public Class LinyiTests
         Ui.Ctl(Of CheckBox)(f, "chkZHZF").Checked = True
         Ui.Click(f, "btnJS")
         Said("医保费用结算成功")
+        Assert.True(Ui.Printed())
         Assert.Equal("45.00|45.00|-1", String.Join("|", Row("SELECT c8,c9,c38 FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='0'").Row.ItemArray))
         T(f, "txtLSH").Text = "2026121400000404"
         Ui.Click(f, "btnGZKK")

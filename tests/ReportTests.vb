@@ -1,11 +1,5 @@
 ' Tests of the report screens and the printed slips, through the forms, the report files and the printer.
 Public Class ReportTests
-    ''' <summary>The parameters and the rows that a report screen's viewer shows.</summary>
-    Private Shared Function Shown(screen As Form) As Tuple(Of String, Integer)
-        Dim viewer = screen.Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer)().Single()
-        Return Tuple.Create(viewer.Controls.OfType(Of TextBox)().Single().Text, viewer.Controls.OfType(Of DataGridView)().Single().RowCount)
-    End Function
-
     <Fact>
     Public Sub SettlementReportScreensShowTheirParametersAndRows()
         Dim f = Ui.Open("FrmLY_JSCX")
@@ -17,7 +11,7 @@ Public Class ReportTests
         Next
         Assert.Equal({"FrmPrintJSHZD", "FrmPrintJSBFD", "FrmPrintLYXQHZ"}, Ui.Dialogs.Select(Function(d) d.Name))
         For Each d In Ui.Dialogs
-            Dim s = Shown(d)
+            Dim s = Ui.Report(d)
             Assert.Contains("示例县人民医院", s.Item1)
             ' The fund report sums the settlements into its parameters; the others list them as rows.
             Assert.True(If(TypeOf d Is FrmPrintJSBFD, Text.RegularExpressions.Regex.IsMatch(s.Item1, "(zy|mz)1: [1-9]"), s.Item2 > 0), s.Item1)

@@ -56,6 +56,12 @@ Public Module Ui
         Return If(IO.Directory.Exists(dir), IO.Directory.GetFiles(dir, "*.pdf"), {})
     End Function
 
+    ''' <summary>The parameters and the number of rows that a report screen's viewer shows.</summary>
+    Public Function Report(screen As Form) As Tuple(Of String, Integer)
+        Dim viewer = screen.Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer)().Single()
+        Return Tuple.Create(viewer.Controls.OfType(Of TextBox)().Single().Text, viewer.Controls.OfType(Of DataGridView)().Single().RowCount)
+    End Function
+
     Public Function Sql(text As String) As DataView
         Return New NhInterface.Database().RunSelectSQL(text)
     End Function
