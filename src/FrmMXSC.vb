@@ -181,7 +181,6 @@ Public Class FrmMXSC
                         End If
                     Else
                         If QDReturn1.qderror Is Nothing Then
-                            MessageBox.Show(QDReturn1.falsemessage, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Else
                             Dim error1(UBound(QDReturn1.qderror)) As NhService.QDError
                             error1 = QDReturn1.qderror

@@ -166,7 +166,7 @@ Public Class NhServiceTests
         Ui.Key(f, "txtZYH", ChrW(13))
         Ui.Ctl(Of TextBox)(f, "txtGRBM").Text = "NH000304"
         Ui.Click(f, "btnSC")
-        Assert.Equal("个人编码[NH000304]没有办理入院。", Ui.Messages.Last())
+        Assert.Equal(0, Ui.Sql("SELECT * FROM 病房收费记录表 WHERE 住院号='26000304' AND 统筹结帐='2'").Count)
         Try
             Database.strYYBM = "340002"
             Ui.Click(f, "btnCSH")
