@@ -1,6 +1,5 @@
 ' Tests of the Anhui scheme (FrmAH_*) against the Anhui centre stand-in, on the patients, visits and
 ' members of stubs/HisDb/Sample_AH.sql and stubs/Centres/Anhui.sql (each test its own patient).
-Imports System.Reflection
 
 Public Class AnhuiTests
     ''' <summary>Raises a cell event (CellClick, CellDoubleClick) of a grid on a row, answering its message boxes.</summary>

@@ -1,7 +1,5 @@
 ' Test harness: opens forms as the program's start does, clicks their buttons, and answers the
 ' message boxes and dialogs they show, keeping their texts.
-Imports System.Reflection
-Imports System.Windows.Forms
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 

@@ -7,7 +7,6 @@
 ' eligible; above the deductible each tier pays its ratio; the total is capped.
 ' Refusals: "sign" 0 (wrong account, repeated step; the reason in obligateOne) or 9 (no such
 ' registration) where the reply has a sign, otherwise a SOAP fault with the reason.
-Imports System.Globalization
 
 Module Anhui
     Private Op As XElement
