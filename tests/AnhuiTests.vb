@@ -2,21 +2,11 @@
 ' members of stubs/HisDb/Sample_AH.sql and stubs/Centres/Anhui.sql (each test its own patient).
 
 Public Class AnhuiTests
-    ''' <summary>Raises a cell event (CellClick, CellDoubleClick) of a grid on a row, answering its message boxes.</summary>
-    Private Shared Sub Cell(f As Form, grid As String, ev As String, row As Integer)
-        Dim g = Ui.Ctl(Of DataGridView)(f, grid)
-        Dim act As Action = Sub()
-                                g.CurrentCell = g.Rows(row).Cells(0)
-                                GetType(DataGridView).GetMethod("On" & ev, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g, {New DataGridViewCellEventArgs(0, row)})
-                            End Sub
-        GetType(Ui).GetMethod("Answering", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {act})
-    End Sub
-
     ''' <summary>Reads the members of a 医疗证号 from the centre (btnRead) and picks one.</summary>
     Private Shared Sub Member(f As Form, bookNo As String, Optional row As Integer = 0)
         Ui.Ctl(Of TextBox)(f, "txtYLZH").Text = bookNo
         Ui.Click(f, "btnRead")
-        Cell(f, "dgvMember", "CellDoubleClick", row)
+        Ui.Grid(f, "dgvMember", "CellDoubleClick", row)
     End Sub
 
     Private Shared Function Text(f As Form, name As String) As String
@@ -59,7 +49,7 @@ Public Class AnhuiTests
         Dim f = Ui.Open("FrmAH_FYMX")
         Ui.Ctl(Of TextBox)(f, "txtZYH").Text = "26000201"
         Ui.Key(f, "txtZYH", ChrW(13))
-        Cell(f, "dgvBR", "CellClick", 0)
+        Ui.Grid(f, "dgvBR", "CellClick", 0)
         Assert.Equal("AHZY0201", Text(f, "txtDJH"))
         Ui.Click(f, "btnSC")
         Assert.Equal("明细上报成功。", Text(f, "txtOut"))
@@ -73,7 +63,7 @@ Public Class AnhuiTests
         Dim f = Ui.Open("FrmAH_FYMX")
         Ui.Ctl(Of TextBox)(f, "txtZYH").Text = "26000202"
         Ui.Key(f, "txtZYH", ChrW(13))
-        Cell(f, "dgvBR", "CellClick", 0)
+        Ui.Grid(f, "dgvBR", "CellClick", 0)
         Ui.Click(f, "btnDel")
         Assert.Contains("住院所有明细撤消成功。", Ui.Messages)
         Ui.Click(f, "btnAll")
@@ -87,7 +77,7 @@ Public Class AnhuiTests
         Dim f = Ui.Open("FrmAH_FYMX")
         Ui.Ctl(Of TextBox)(f, "txtZYH").Text = "26000210"
         Ui.Key(f, "txtZYH", ChrW(13))
-        Cell(f, "dgvBR", "CellClick", 0)
+        Ui.Grid(f, "dgvBR", "CellClick", 0)
         Ui.Click(f, "btnSC")
         Assert.StartsWith("以下项目未上报成功：" & vbCrLf & "10001 阿莫西林胶囊", Text(f, "txtOut"))
         Assert.Equal("0", Scalar("SELECT COUNT(*) FROM 病房收费记录表 WHERE 住院号='26000210' AND 统筹结帐<>'0'"))
@@ -119,7 +109,7 @@ Public Class AnhuiTests
         Dim jb = Ui.Ctl(Of DataGridView)(f, "dgvJB")
         Assert.True(jb.Visible)
         Dim i = jb.Rows.Cast(Of DataGridViewRow).First(Function(r) "GXY高血压".Contains(r.Cells("名称").Value.ToString())).Index
-        Cell(f, "dgvJB", "CellDoubleClick", i)
+        Ui.Grid(f, "dgvJB", "CellDoubleClick", i)
         Assert.Equal("高血压", Text(f, "txtJBBM"))
         Assert.Equal("I10", strJBBM)
         Ui.Close(f)
@@ -130,7 +120,7 @@ Public Class AnhuiTests
         Dim f = Inpatient("26000203")
         Ui.Click(f, "btnRead")
         Assert.Equal(2, Ui.Ctl(Of DataGridView)(f, "dgvMember").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
-        Cell(f, "dgvMember", "CellDoubleClick", 0)
+        Ui.Grid(f, "dgvMember", "CellDoubleClick", 0)
         Assert.Equal("吴三", Text(f, "txtNHXM"))
         Assert.Equal("M020301", Text(f, "txtMemberNo"))
         Assert.Equal("F0203", Text(f, "txtFamilySysno"))
@@ -259,7 +249,7 @@ Public Class AnhuiTests
         Dim f = Visit("20")
         Ui.Ctl(Of TextBox)(f, "txtJBMC").Text = "FY"
         Ui.Key(f, "txtJBMC", ChrW(13))
-        Cell(f, "dgvJB", "CellDoubleClick", 0)
+        Ui.Grid(f, "dgvJB", "CellDoubleClick", 0)
         Assert.Equal("J18.900", strJBBM)
         Member(f, "34010100220")
         Assert.Equal({"孔十", "M022001", "F0220"}, {Text(f, "txtNHXM"), Text(f, "txtMemberNo"), Text(f, "txtFamilySysno")})

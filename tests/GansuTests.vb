@@ -18,12 +18,8 @@ Public Class GansuTests
 
     ''' <summary>Double-clicks a row of a list, answering the messages it shows as Ui does.</summary>
     Private Shared Function Pick(f As Form, grid As String, row As Integer) As String
-        Const Any = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic
-        Dim g = Ui.Ctl(Of DataGridView)(f, grid)
-        g.CurrentCell = g.Rows(row).Cells(0)
         Ui.Messages.Clear()
-        Dim dbl As Action = Sub() GetType(DataGridView).GetMethod("OnCellDoubleClick", Any).Invoke(g, {New DataGridViewCellEventArgs(0, row)})
-        GetType(Ui).GetMethod("Answering", Any).Invoke(Nothing, {dbl})
+        Ui.Grid(f, grid, "CellDoubleClick", row)
         Return String.Join("|", Ui.Messages)
     End Function
 

@@ -18,9 +18,7 @@ Public Class LinyiTests
     Private Shared Sub PickDiagnosis(f As Form, box As String, text As String, code As String)
         T(f, box).Text = text
         Ui.Click(f, "btnJB")
-        Dim g = Ui.Ctl(Of DataGridView)(f, "dgvJB")
-        g.CurrentCell = g.Rows(0).Cells(0)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(g, {New DataGridViewCellEventArgs(0, 0)})
+        Ui.Grid(f, "dgvJB", "CellDoubleClick", 0)
         Assert.Equal(code, strJBBM)
     End Sub
 

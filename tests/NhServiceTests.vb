@@ -28,9 +28,7 @@ Public Class NhServiceTests
 
     ''' <summary>Double-clicks the first row of a lookup list (its form handles DoubleClick or CellDoubleClick).</summary>
     Private Shared Sub DoubleClick(f As Form, grid As String, cell As Boolean)
-        Pick(f, grid, 0)
-        Dim m = GetType(DataGridView).GetMethod(If(cell, "OnCellDoubleClick", "OnDoubleClick"), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-        m.Invoke(Ui.Ctl(Of DataGridView)(f, grid), {If(cell, New DataGridViewCellEventArgs(0, 0), EventArgs.Empty)})
+        Ui.Grid(f, grid, If(cell, "CellDoubleClick", "DoubleClick"), 0)
     End Sub
 
     <Fact>

@@ -36,6 +36,16 @@ Public Module Ui
         Answering(Sub() GetType(Control).GetMethod("OnKeyPress", Flags).Invoke(c, {New KeyPressEventArgs(ch)}))
     End Sub
 
+    ''' <summary>Raises a grid's event ("CellDoubleClick", "CellClick", "DoubleClick") on a row.</summary>
+    Public Sub Grid(f As Form, name As String, ev As String, row As Integer)
+        Dim g = Ctl(Of DataGridView)(f, name)
+        Answering(Sub()
+                      g.CurrentCell = g.Rows(row).Cells(0)
+                      Dim e As EventArgs = If(ev.StartsWith("Cell"), New DataGridViewCellEventArgs(0, row), EventArgs.Empty)
+                      GetType(DataGridView).GetMethod("On" & ev, Flags).Invoke(g, {e})
+                  End Sub)
+    End Sub
+
     Public Sub Close(f As Form)
         Answering(Sub() f.Close())
     End Sub
