@@ -10,7 +10,6 @@
 
 Module Anhui
     Private Op As XElement
-    Private ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
     Private Const Dto = "http://com.gartalor.cmis.webservice.dto."
 
     Public Function Answer(request As HttpListenerRequest, body As String) As String

@@ -4,7 +4,6 @@
 ' status first (0 done, other refused with a message), lists inside split by "/" or "//".
 Module Gansu
     Private ReadOnly Ns As XNamespace = "http://Data_Update.sjpt"
-    Private ReadOnly Inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
 
     Public Function Answer(request As HttpListenerRequest, body As String) As String
         Dim op = Soap.BodyElement(body)

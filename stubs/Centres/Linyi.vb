@@ -4,18 +4,6 @@
 ' refusal, "-1^message^". Persons, catalogue, notices and audit deductions come from Linyi.sql; the card in
 ' the reader and the settlement rule from Centres.conf (LinyiCard, LinyiDeductible, LinyiRatio).
 Module Linyi
-    ReadOnly Inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
-
-    Private Class Refusal
-        Inherits Exception
-        Public Sub New(message As String)
-            MyBase.New(message)
-        End Sub
-    End Class
-
-    Private Sub Need(ok As Boolean, message As String)
-        If Not ok Then Throw New Refusal(message)
-    End Sub
 
     Private Function Amt(v As Object) As String
         Return Math.Round(CDbl(If(v, 0)), 2).ToString("0.00", Inv)

@@ -6,23 +6,11 @@
 ' hands out its catalogues. A refusal comes back as falsemessage with truemessage "false".
 Module NhCentre
     ReadOnly T As XNamespace = "http://tempuri.org/"
-    ReadOnly Inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
     ' Catalogue of each DLB (0 drugs, 1 items, 2 materials) as the charge lines name it.
     ReadOnly Cat As New Dictionary(Of String, String) From {{"0", "nhs_med WHERE medid"}, {"1", "nhs_item WHERE ID"}, {"2", "nhs_sw WHERE ID"}}
     ReadOnly BcpzFields As String() = ("falsemessage yljg jb zyh tele name sex age cid personcdoe sx cyzd ssmc rydate cydate zyts zzpzjg zzno " &
         "cwf hlf xyf zyf hyf zlf ssf jcf other hj fcwf fhlf fxyf fzyf fhyf fzlf fssf fjcf fother fhj zcbc jyzje jybc hsjg hsbc zffy " &
         "ljybc mzbce tbreason tbbc remark telephone").Split(" "c)
-
-    Private Class Refusal
-        Inherits Exception
-        Public Sub New(message As String)
-            MyBase.New(message)
-        End Sub
-    End Class
-
-    Private Sub Need(ok As Boolean, message As String)
-        If Not ok Then Throw New Refusal(message)
-    End Sub
 
     Private Function X(name As String, Optional value As Object = "") As XElement
         Return New XElement(T + name, If(value, ""))

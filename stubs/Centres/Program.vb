@@ -4,6 +4,19 @@
 
 Module Program
     Public Conf As New Dictionary(Of String, String)
+    Public ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
+
+    ''' <summary>A centre's refusal of a request; each centre answers it in its own reply form.</summary>
+    Public Class Refusal
+        Inherits Exception
+        Public Sub New(message As String)
+            MyBase.New(message)
+        End Sub
+    End Class
+
+    Public Sub Need(ok As Boolean, message As String)
+        If Not ok Then Throw New Refusal(message)
+    End Sub
 
     Sub Main(args As String())
         Dim dir = AppContext.BaseDirectory
