@@ -19,7 +19,7 @@ Module Anhui
         Select Case name
             Case "getPersonInfo"
                 Dim rows = Db.Rows("SELECT m.*, f.* FROM ah_member m JOIN ah_family f ON f.familyNo = m.familyNo WHERE f.bookNo = @p0 OR m.cardNo = @p0 ORDER BY m.memberNo", A("bookno"))
-                If rows.Count = 0 Then Throw New Exception("未找到该医疗证号的参合信息：" & A("bookno"))
+                Need(rows.Count > 0, "未找到该医疗证号的参合信息：" & A("bookno"))
                 content.Add(rows.Select(Function(r) Item("MemberList", F("memberNO", r!memberNo), F("name", r!name), F("countryTeamCode", r!teamCode),
                     F("familySysno", r!familyNo), F("sexId", r!sexId), F("idcardNo", r!idcardNo), F("age", Age(r!birthday)), F("birthday", r!birthday),
                     F("bookNo", r!bookNo), F("cardNo", r!cardNo), F("familyAddress", r!address), F("tel", r!tel), F("ideName", r!ideName))))
@@ -39,42 +39,40 @@ Module Anhui
             Case "redeemTypeDownLoad"
                 content.Add(Db.Rows("SELECT * FROM ah_redeem_type ORDER BY rowid").Select(Function(r) Item("redeemTypeDownLoadList", F("code", r!code), F("name", r!name))))
             Case "treatmentModeUpdate"
-                If LoginError() IsNot Nothing Then Throw New Exception(LoginError())
+                Need(LoggedIn(), BadLogin)
                 content.Add(Db.Rows("SELECT * FROM ah_treatment ORDER BY rowid").Select(Function(r) Item("treatmentModeList", F("code", r!code), F("name", r!name),
                     F("isDiseaseAppointed", r!isDiseaseAppointed), F("remark", r!remark))))
             Case "inpDetailInput", "cliDetailInput"
                 Dim inp = name = "inpDetailInput"
                 Dim r = Registration(A(If(inp, "inpatientSn", "no")))
                 Dim rx = A(If(inp, "inpatientRxno", "clinicRxNo"))
-                If Redeem(r!regNo) IsNot Nothing Then Throw New Exception("已结算，不能再上传明细：" & r!regNo)
-                If Db.Rows("SELECT 1 FROM ah_fee WHERE regNo = @p0 AND rxNo = @p1", r!regNo, rx).Count > 0 Then Throw New Exception("明细已上传：" & rx)
+                Need(Redeem(r!regNo) Is Nothing, "已结算，不能再上传明细：" & r!regNo)
+                Need(Db.Rows("SELECT 1 FROM ah_fee WHERE regNo = @p0 AND rxNo = @p1", r!regNo, rx).Count = 0, "明细已上传：" & rx)
                 Dim no = "MX" & Db.NextNo("ahdetail")
                 Db.Exec("INSERT INTO ah_fee VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)", no, r!regNo, rx, A(If(inp, "insureId", "code")), A("name"),
                         D(A("price")), D(A("quantity")), D(A("money")), A("useDate"))
                 content.Value = B64(no)
             Case "inpCancelFee", "cliCancelFee"
                 Dim r = Registration(A(If(name = "inpCancelFee", "no", "clinicNo")))
-                If Redeem(r!regNo) IsNot Nothing Then Throw New Exception("已结算，不能撤销明细：" & r!regNo)
-                If Db.Exec("DELETE FROM ah_fee WHERE regNo = @p0", r!regNo) = 0 Then Throw New Exception("没有已上传的明细：" & r!regNo)
+                Need(Redeem(r!regNo) Is Nothing, "已结算，不能撤销明细：" & r!regNo)
+                Need(Db.Exec("DELETE FROM ah_fee WHERE regNo = @p0", r!regNo) > 0, "没有已上传的明细：" & r!regNo)
             Case "clinicRegister", "clinicUpdate"
-                If LoginError() IsNot Nothing Then Throw New Exception(LoginError())
-                If Db.Rows("SELECT 1 FROM ah_member WHERE memberNo = @p0 AND familyNo = @p1", A("memberNo"), A("familyNo")).Count = 0 Then
-                    Throw New Exception("未找到参合成员：" & A("memberNo"))
-                End If
+                Need(LoggedIn(), BadLogin)
+                Need(Db.Rows("SELECT 1 FROM ah_member WHERE memberNo = @p0 AND familyNo = @p1", A("memberNo"), A("familyNo")).Count > 0, "未找到参合成员：" & A("memberNo"))
                 Dim no = A("clinicNo")
                 If name = "clinicRegister" Then
                     Dim old = Db.Scalar("SELECT clinicNo FROM ah_clinic WHERE hisClinicNo = @p0 AND hospCode = @p1", A("hisClinicNo"), A("hosNo"))
-                    If old IsNot Nothing Then Throw New Exception("该就诊已登记，门诊登记号：" & old)
+                    Need(old Is Nothing, "该就诊已登记，门诊登记号：" & old)
                     no = "MZ" & Db.NextNo("ahclinic")
                     Db.Exec("INSERT INTO ah_clinic (clinicNo, hisClinicNo, hospCode) VALUES (@p0, @p1, @p2)", no, A("hisClinicNo"), A("hosNo"))
                 ElseIf Redeem(Registration(no)!regNo) IsNot Nothing Then
-                    Throw New Exception("已结算，不能修改登记：" & no)
+                    Throw New Refusal("已结算，不能修改登记：" & no)
                 End If
                 Db.Exec("UPDATE ah_clinic SET memberNo = @p1, icdNo = @p2, officeNo = @p3, clinicDate = @p4, doctor = @p5 WHERE clinicNo = @p0",
                         no, A("memberNo"), A("firstIcdNo"), A("inOfficeNo"), A("clinicDate"), A("clinicDoctor"))
                 content.Add(F("clinicNo", no))
             Case "clinicRegisterSeek"
-                If LoginError() IsNot Nothing Then Throw New Exception(LoginError())
+                Need(LoggedIn(), BadLogin)
                 Dim r = Registration(A("clinicNo"))
                 content.Add(F("clinicNo", r!regNo), F("familySysNo", r!familyNo), F("memberSysNo", r!memberNo), F("memberName", r!name),
                             F("firstIcdNo", r!icdNo), F("clinicDate", r!clinicDate), F("obligateOne", r!poor))
@@ -83,7 +81,7 @@ Module Anhui
             Case "isCashRedeem", "cliAuditingSeek"
                 Dim s = Db.Rows("SELECT r.*, f.balance FROM ah_redeem r JOIN ah_clinic c ON c.clinicNo = r.regNo JOIN ah_member m ON m.memberNo = c.memberNo " &
                                 "JOIN ah_family f ON f.familyNo = m.familyNo WHERE r.redeemNo = @p0", A("settlementNo")).FirstOrDefault()
-                If s Is Nothing Then Throw New Exception("未找到门诊补偿单：" & A("settlementNo"))
+                Need(s IsNot Nothing, "未找到门诊补偿单：" & A("settlementNo"))
                 If name = "isCashRedeem" Then
                     content.Value = B64(If(s!state = 1 AndAlso s!balance >= s!redeemMoney, "0", "1"))
                 Else
@@ -96,11 +94,11 @@ Module Anhui
                     New XElement("enableMoney", M(c.Enable)), New XElement("redeemMoney", M(If(s Is Nothing, 0, s!redeemMoney))), F("phonecode", r!tel))
             Case "getHospitalInfo"
                 Dim rows = Db.Rows("SELECT * FROM ah_hospital WHERE hospName = @p0", A("name"))
-                If rows.Count = 0 Then Throw New Exception("未找到定点医疗机构：" & A("name"))
+                Need(rows.Count > 0, "未找到定点医疗机构：" & A("name"))
                 content.Add(rows.Select(Function(r) Item("HospitalList", F("hospCode", r!hospCode), F("hospLevel", r!hospLevel), F("hospName", r!hospName), F("centerNo", r!centerNo))))
             Case "cliSeek"
                 Dim b = Db.Scalar("SELECT balance FROM ah_family f JOIN ah_member m ON m.familyNo = f.familyNo WHERE m.memberNo = @p0", A("memberNo"))
-                If b Is Nothing Then Throw New Exception("未找到参合成员：" & A("memberNo"))
+                Need(b IsNot Nothing, "未找到参合成员：" & A("memberNo"))
                 content.Value = B64(M(b))
             Case "updateLeechdom"
                 content.Add(Db.Rows("SELECT * FROM ah_leechdom WHERE updateTime > @p0 ORDER BY insureId", A("lastTime")).Select(Function(r) Item("leechdomDetailList",
@@ -112,7 +110,7 @@ Module Anhui
                     F("sexLimited", "0"), F("createTime", r!updateTime), F("updateTime", r!updateTime), F("inputcodePy", r!inputcodePy), F("inputcodeWb", ""),
                     F("chronicFlag", r!chronicFlag), F("state", "1"), F("remark", ""), F("useFrequency", "0"))))
             Case "matchUpdate"
-                If Db.Scalar("SELECT insureId FROM ah_leechdom WHERE insureId = @p0", A("code")) Is Nothing Then Throw New Exception("中心目录中没有此项目：" & A("code"))
+                Need(Db.Scalar("SELECT insureId FROM ah_leechdom WHERE insureId = @p0", A("code")) IsNot Nothing, "中心目录中没有此项目：" & A("code"))
                 Db.Exec("INSERT OR REPLACE INTO ah_match VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", A("hospitalSysno"), A("hisCode"), A("code"),
                         A("hisName"), A("hisSpec"), A("hisUnit"), A("hisConf"), A("hisPrice"))
             Case Else
@@ -123,7 +121,7 @@ Module Anhui
 
     ''' <summary>Discharge, trial, settlement, payment and their cancellations of an inpatient registration.</summary>
     Private Function Inpatient(name As String) As Object()
-        If LoginError() IsNot Nothing Then Return Sign("0", LoginError())
+        If Not LoggedIn() Then Return Sign("0", BadLogin)
         Dim r = Db.Rows(Person("ah_inpatient i", "inpatientSn"), A("inpatientSn")).FirstOrDefault()
         If r Is Nothing Then Return Sign("9", "未找到住院登记")
         Dim s = Redeem(r!regNo)
@@ -170,7 +168,7 @@ Module Anhui
 
     ''' <summary>Cancelling, trial, settlement, payment and their cancellations of an outpatient visit.</summary>
     Private Function Clinic(name As String) As Object()
-        If LoginError() IsNot Nothing Then Return Sign("0", LoginError())
+        If Not LoggedIn() Then Return Sign("0", BadLogin)
         Dim r = Db.Rows(Person("ah_clinic i", "clinicNo"), A("clinicNo")).FirstOrDefault()
         If r Is Nothing Then Return Sign("9", "未找到门诊登记")
         Dim s = Redeem(r!regNo)
@@ -220,7 +218,7 @@ Module Anhui
 
     Private Function Registration(no As String) As Dictionary(Of String, Object)
         Dim r = If(Db.Rows(Person("ah_inpatient i", "inpatientSn"), no).FirstOrDefault(), Db.Rows(Person("ah_clinic i", "clinicNo"), no).FirstOrDefault())
-        If r Is Nothing Then Throw New Exception("未找到登记：" & no)
+        Need(r IsNot Nothing, "未找到登记：" & no)
         Return r
     End Function
 
@@ -252,9 +250,10 @@ Module Anhui
         Return (total, enable, deductible, Math.Min(sum, D(Conf("Anhui" & kind & "Cap"))), tiers)
     End Function
 
-    Private Function LoginError() As String
-        Dim ok = Db.Rows("SELECT 1 FROM ah_user WHERE userName = @p0 AND userPwd = @p1 AND hospCode = @p2", A("userName"), A("userPwd"), A("hospCode", "hosNo")).Count > 0
-        Return If(ok, Nothing, "用户名或密码错误")
+    Private Const BadLogin = "用户名或密码错误"
+
+    Private Function LoggedIn() As Boolean
+        Return Db.Rows("SELECT 1 FROM ah_user WHERE userName = @p0 AND userPwd = @p1 AND hospCode = @p2", A("userName"), A("userPwd"), A("hospCode", "hosNo")).Count > 0
     End Function
 
     ''' <summary>The decoded text of the first of these arguments that the request carries (names match in any case).</summary>

@@ -142,12 +142,7 @@ Public Class Engine
         For Each t In toks
             If t.K = "O"c AndAlso t.T = "(" Then depth += 1
             If t.K = "O"c AndAlso t.T = ")" Then depth -= 1
-            If depth = 0 AndAlso t.K = "O"c AndAlso t.T = ";" Then
-                If cur.Count > 0 Then all.Add(cur)
-                cur = New List(Of Tok)
-                Continue For
-            End If
-            If depth = 0 AndAlso t.W("GO") Then
+            If depth = 0 AndAlso (t.K = "O"c AndAlso t.T = ";" OrElse t.W("GO")) Then
                 If cur.Count > 0 Then all.Add(cur)
                 cur = New List(Of Tok)
                 Continue For
@@ -203,7 +198,7 @@ Public Class Engine
     Shared Function MapDecl(decl As String, ByRef scale As Integer) As ColType?
         If String.IsNullOrEmpty(decl) Then Return Nothing
         decl = decl.ToUpperInvariant()
-        If decl.Contains("CHAR") OrElse decl.Contains("TEXT") OrElse decl.Contains("CLOB") Then Return ColType.Str
+        If IsText(decl) Then Return ColType.Str
         If decl.Contains("BIGINT") Then Return ColType.BigInt
         If decl.Contains("INT") Then Return ColType.Int
         If decl.StartsWith("BIT") Then Return ColType.Bit
