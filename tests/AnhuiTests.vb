@@ -9,10 +9,6 @@ Public Class AnhuiTests
         Ui.Grid(f, "dgvMember", "CellDoubleClick", row)
     End Sub
 
-    Private Shared Function Text(f As Form, name As String) As String
-        Return Ui.Ctl(Of Control)(f, name).Text
-    End Function
-
     Private Shared Function Inpatient(zyh As String, Optional bookNo As String = Nothing) As Form
         Dim f = Ui.Open("FrmAH_CYDJ", zyh, "1")
         If bookNo IsNot Nothing Then Member(f, bookNo)
@@ -23,10 +19,6 @@ Public Class AnhuiTests
         Dim f = Ui.Open("FrmAH_MZBX", "20261214000002" & n)
         If bookNo IsNot Nothing Then Member(f, bookNo)
         Return f
-    End Function
-
-    Private Shared Function Scalar(sql As String) As String
-        Return Ui.Sql(sql)(0)(0).ToString()
     End Function
 
     ' ---- FrmAH_FYMX: inpatient charge upload ----

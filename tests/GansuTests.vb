@@ -5,10 +5,6 @@ Public Class GansuTests
         Ui.Ctl(Of Control)(f, name).Text = text
     End Sub
 
-    Private Shared Function Txt(f As Form, name As String) As String
-        Return Ui.Ctl(Of Control)(f, name).Text
-    End Function
-
     ''' <summary>Clicks a button and returns the messages it showed, joined by "|".</summary>
     Private Shared Function Press(f As Form, button As String) As String
         Ui.Messages.Clear()
@@ -23,26 +19,22 @@ Public Class GansuTests
         Return String.Join("|", Ui.Messages)
     End Function
 
-    Private Shared Function Col(sql As String) As String
-        Return Ui.Sql(sql)(0)(0).ToString()
-    End Function
-
     <Fact>
     Public Sub FrmTest_SignsInAndQueriesACard()
         Dim f = Ui.Open("FrmTest")
         Type(f, "txtUser", "hosp01") : Type(f, "txtPwd", "123456")
         Press(f, "btnTest")
-        Assert.StartsWith("0;U0001;hosp01;", Txt(f, "txtMsg"))
+        Assert.StartsWith("0;U0001;hosp01;", Text(f, "txtMsg"))
         Type(f, "txtPwd", "000000")
         Press(f, "btnTest")
-        Assert.Equal("1;用户名或密码错误", Txt(f, "txtMsg"))
+        Assert.Equal("1;用户名或密码错误", Text(f, "txtMsg"))
         Ui.Ctl(Of ComboBox)(f, "cboDQ").SelectedIndex = 2
         Type(f, "txtCard", "620103000102")
         Press(f, "btnCard")
-        Assert.Equal("0;01/女/李四;02/男/李小四", Txt(f, "txtMsg"))
+        Assert.Equal("0;01/女/李四;02/男/李小四", Text(f, "txtMsg"))
         Type(f, "txtCard", "620103999999")
         Press(f, "btnCard")
-        Assert.StartsWith("1;医疗证号不存在", Txt(f, "txtMsg"))
+        Assert.StartsWith("1;医疗证号不存在", Text(f, "txtMsg"))
         Assert.Equal("登录验证成功。", Press(f, "btnTest_class"))
         Assert.Equal("6201030001", GsExecute.strDEP_ID)
         Ui.Close(f)
@@ -51,26 +43,26 @@ Public Class GansuTests
     <Fact>
     Public Sub FrmGS_RYDJ_SavesEditsAndDeletesTheAdmissionNotice()
         Dim f = Ui.Open("FrmGS_RYDJ", "26000102", "1")
-        Assert.Equal("李四", Txt(f, "txtName"))
+        Assert.Equal("李四", Text(f, "txtName"))
         Ui.Ctl(Of ComboBox)(f, "cboYLZH").SelectedIndex = 1           ' old card number to the new one
         Type(f, "txtYLZH", "6201030102")
         Press(f, "btnFind")
-        Assert.Equal("620103000102", Txt(f, "txtYLZH"))
+        Assert.Equal("620103000102", Text(f, "txtYLZH"))
         Press(f, "btnFind")
         Assert.Equal(3, Ui.Ctl(Of DataGridView)(f, "dgvJTCY").RowCount)
         Assert.Equal("验证成功。", Pick(f, "dgvJTCY", 0))
-        Assert.Equal("李四", Txt(f, "txtNHXM"))
+        Assert.Equal("李四", Text(f, "txtNHXM"))
         Type(f, "txtJBBM", "JXLWY")
         Press(f, "btnJB")
         Assert.Equal("验证成功", Pick(f, "dgvJB", 0))
         Assert.Equal("住院号验证成功", Press(f, "btnZYH"))
         Assert.Equal("入院登记成功。", Press(f, "btnSave"))
-        Dim jzbh = Txt(f, "txtNHDJH")
+        Dim jzbh = Text(f, "txtNHDJH")
         Assert.StartsWith("620103", jzbh)
-        Assert.Equal(jzbh, Col("SELECT jzbh FROM 住院病人信息表 WHERE 住院号='26000102'"))
+        Assert.Equal(jzbh, Scalar("SELECT jzbh FROM 住院病人信息表 WHERE 住院号='26000102'"))
         Assert.Equal("入院登记修改成功。", Press(f, "btnEdit"))
         Assert.Equal("删除登记成功。", Press(f, "btnDel"))
-        Assert.Equal("", Col("SELECT jzbh FROM 住院病人信息表 WHERE 住院号='26000102'"))
+        Assert.Equal("", Scalar("SELECT jzbh FROM 住院病人信息表 WHERE 住院号='26000102'"))
         Ui.Close(f)
     End Sub
 
@@ -95,28 +87,28 @@ Public Class GansuTests
         Dim f = Ui.Open("FrmGS_RJZ")
         Type(f, "txtZYH", "26000106")
         Ui.Key(f, "txtZYH", ChrW(13))
-        Dim br = Ui.Ctl(Of DataGridView)(f, "dgvBR"), info = Ui.Ctl(Of DataGridView)(f, "dgvInfo")
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(br, {New DataGridViewCellEventArgs(0, 0)})
-        Assert.Equal("620103900106", Txt(f, "txtDJH"))
+        Dim info = Ui.Ctl(Of DataGridView)(f, "dgvInfo")
+        Ui.Grid(f, "dgvBR", "CellClick", 0)
+        Assert.Equal("620103900106", Text(f, "txtDJH"))
         Assert.Equal(103, info.RowCount)                                 ' two batches: rows 0-100 and 101-102
         Dim saved = Press(f, "btnSC")
         Assert.Contains("住院总费用:585.00", saved)
         Assert.Contains("住院自费费用:40.00", saved)
-        Assert.Equal("0", Col("SELECT COUNT(*) FROM 病房收费记录表 WHERE 住院号='26000106' AND 统筹结帐<>'2'"))
+        Assert.Equal("0", Scalar("SELECT COUNT(*) FROM 病房收费记录表 WHERE 住院号='26000106' AND 统筹结帐<>'2'"))
         info.CurrentCell = info.Rows(1).Cells(0)
         Assert.EndsWith("单个作废成功。", Press(f, "btnOne"))
-        Assert.Equal("0", Col("SELECT 统筹结帐 FROM 病房收费记录表 WHERE ID=" & info.Rows(1).Cells("id").Value.ToString()))
+        Assert.Equal("0", Scalar("SELECT 统筹结帐 FROM 病房收费记录表 WHERE ID=" & info.Rows(1).Cells("id").Value.ToString()))
         Assert.Contains("撤消失败", Press(f, "btnOne"))
         Assert.EndsWith("项目全部撤消成功。", Press(f, "btnDel"))
         Assert.EndsWith("病人费用重置成功。", Press(f, "btnAll"))
-        Assert.Equal("0", Col("SELECT COUNT(*) FROM 病房收费记录表 WHERE 住院号='26000106' AND 统筹结帐<>'0'"))
+        Assert.Equal("0", Scalar("SELECT COUNT(*) FROM 病房收费记录表 WHERE 住院号='26000106' AND 统筹结帐<>'0'"))
         Ui.Close(f)
     End Sub
 
     <Fact>
     Public Sub FrmGS_MZBC_TrialSettlementPrintAndReversal()
         Dim f = Ui.Open("FrmGS_MZBC", "2026121400000106")
-        Assert.Equal("102.50", Txt(f, "txtZJE"))
+        Assert.Equal("102.50", Text(f, "txtZJE"))
         Type(f, "txtYLZH", "620103000109")
         Press(f, "btnFind")
         Assert.Equal("", Pick(f, "dgvJTCY", 0))
@@ -125,13 +117,13 @@ Public Class GansuTests
         Ui.Key(f, "txtJBMC", ChrW(13))
         Assert.Equal("验证成功", Pick(f, "dgvJB", 0))
         Assert.StartsWith("门诊补偿试算成功", Press(f, "btnYJS"))
-        Assert.Equal("31.25", Txt(f, "txtSJBC"))
+        Assert.Equal("31.25", Text(f, "txtSJBC"))
         Type(f, "txtZFY", "1.00")                                         ' figures that differ from the trial are refused
         Assert.Contains("费用与试算不符", Press(f, "btnJS"))
         Type(f, "txtZFY", "102.50")
         Assert.Equal("门诊补偿结算成功，点确定后打印补偿单。", Press(f, "btnJS"))
         Assert.True(Ui.Printed())
-        Dim jsh = Col("SELECT ybjsh FROM 门诊收费记录表 WHERE 流水号='2026121400000106'")
+        Dim jsh = Scalar("SELECT ybjsh FROM 门诊收费记录表 WHERE 流水号='2026121400000106'")
         Assert.StartsWith("MZ", jsh)
         Type(f, "txtLSH", "2026121400000106")
         Assert.Equal("", Press(f, "btnPrint"))
@@ -144,9 +136,9 @@ Public Class GansuTests
     <Fact>
     Public Sub FrmGS_CYBC_TrialChargePrintDelayedClaimAndReversal()
         Dim f = Ui.Open("FrmGS_CYBC", "26000107", "1")
-        Assert.Equal("620103900107", Txt(f, "txtNHDJH"))
+        Assert.Equal("620103900107", Text(f, "txtNHDJH"))
         Press(f, "btnNew")
-        Assert.Equal("620103000107", Txt(f, "txtYLZH"))
+        Assert.Equal("620103000107", Text(f, "txtYLZH"))
         Press(f, "btnFind")
         Assert.Equal("", Pick(f, "dgvJTCY", 0))
         Pick(f, "dgvBCLB", 0)
@@ -154,16 +146,16 @@ Public Class GansuTests
         Ui.Key(f, "txtJBMC", ChrW(13))
         Assert.Equal("验证成功", Pick(f, "dgvJB", 0))
         Assert.StartsWith("住院补偿试算成功", Press(f, "btnYJS"))
-        Assert.Equal("1000.00", Txt(f, "txtZFY"))
-        Assert.Equal("210.00", Txt(f, "txtSJBC"))                       ' (600 - 300) x 0.7
+        Assert.Equal("1000.00", Text(f, "txtZFY"))
+        Assert.Equal("210.00", Text(f, "txtSJBC"))                       ' (600 - 300) x 0.7
         Assert.Equal("住院补偿成功，点确定后打印单据。", Press(f, "btnJS"))
         Assert.Contains("收费失败", Press(f, "btnJS"))
         Assert.Equal("", Press(f, "btnPrint"))
         Assert.True(Ui.Printed())
         Assert.Equal("滞后理赔(保险公司)成功。", Press(f, "btnZHLP"))
-        Assert.Equal("滞后理赔", Col("SELECT lplx FROM NH_zhlp_gs WHERE zyh='26000107'"))
+        Assert.Equal("滞后理赔", Scalar("SELECT lplx FROM NH_zhlp_gs WHERE zyh='26000107'"))
         Assert.Equal("住院冲正成功。", Press(f, "btnJSCX"))
-        Assert.Equal("", Col("SELECT jzbh FROM 住院病人信息表 WHERE 住院号='26000107'"))
+        Assert.Equal("", Scalar("SELECT jzbh FROM 住院病人信息表 WHERE 住院号='26000107'"))
         Ui.Close(f)
     End Sub
 
@@ -181,12 +173,12 @@ Public Class GansuTests
         Assert.Equal("YP901", zx.Rows(0).Cells("唯一代码").Value)
         zx.CurrentCell = zx.Rows(0).Cells(0)
         Press(f, "btnGL")
-        Assert.Equal("YP901", Col("SELECT 农合代码 FROM 药典编码表 WHERE 药品编码='0901'"))
+        Assert.Equal("YP901", Scalar("SELECT 农合代码 FROM 药典编码表 WHERE 药品编码='0901'"))
         Press(f, "btnSBCX")
         Assert.Equal("罗红霉素片", info.Rows(0).Cells("农合名称").Value)
         info.CurrentCell = info.Rows(0).Cells(0)
         Assert.Contains("关联撤消成功。", Press(f, "btnCX"))          ' Mono also reports the emptied list's SelectionChanged
-        Assert.Equal("", Col("SELECT 农合代码 FROM 药典编码表 WHERE 药品编码='0901'"))
+        Assert.Equal("", Scalar("SELECT 农合代码 FROM 药典编码表 WHERE 药品编码='0901'"))
         Ui.Close(f)
     End Sub
 End Class

@@ -17,10 +17,6 @@ Public Class NhServiceTests
         Ui.Close(f)
     End Sub
 
-    Private Shared Function Text(f As Form, name As String) As String
-        Return Ui.Ctl(Of Control)(f, name).Text
-    End Function
-
     Private Shared Sub Pick(f As Form, grid As String, row As Integer)
         Dim g = Ui.Ctl(Of DataGridView)(f, grid)
         g.CurrentCell = g.Rows(row).Cells(0)

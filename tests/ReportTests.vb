@@ -14,7 +14,7 @@ Public Class ReportTests
             Dim s = Ui.Report(d)
             Assert.Contains("示例县人民医院", s.Item1)
             ' The fund report sums the settlements into its parameters; the others list them as rows.
-            Assert.True(If(TypeOf d Is FrmPrintJSBFD, Text.RegularExpressions.Regex.IsMatch(s.Item1, "(zy|mz)1: [1-9]"), s.Item2 > 0), s.Item1)
+            Assert.True(If(TypeOf d Is FrmPrintJSBFD, System.Text.RegularExpressions.Regex.IsMatch(s.Item1, "(zy|mz)1: [1-9]"), s.Item2 > 0), s.Item1)
         Next
         Ui.Close(f)
     End Sub

@@ -74,6 +74,15 @@ Public Module Ui
         Return New NhInterface.Database().RunSelectSQL(text)
     End Function
 
+    ''' <summary>The first value of a query's first row, as text.</summary>
+    Public Function Scalar(text As String) As String
+        Return Sql(text)(0)(0).ToString()
+    End Function
+
+    Public Function Text(f As Form, name As String) As String
+        Return Ctl(Of Control)(f, name).Text
+    End Function
+
     ''' <summary>Runs the action while a timer answers every modal form that it opens.</summary>
     Private Sub Answering(action As Action)
         Dim t As New Timer With {.Interval = 50}
