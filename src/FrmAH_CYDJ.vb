@@ -394,9 +394,9 @@ Partial Public Class FrmAH_CYDJ
             End If
             Dim ResultMember() As Normerel.Member
             ResultMember = Nh.getPersonInfo(ToBase64String(txtYLZH.Text.Trim), ToBase64String(strUser))
-            ' The rows are cleared before refilling, so a lookup that returns no members leaves an
-            ' empty grid rather than the previous family.
-            dtMember.Clear()
+            ' A new empty copy of the table is filled and bound, so a lookup that returns no members
+            ' leaves an empty grid rather than the previous family.
+            dtMember = dtMember.Clone()
             Dim dr As DataRow
             Dim Member As Normerel.Member
 
@@ -818,7 +818,8 @@ Partial Public Class FrmAH_CYDJ
             Dim jz As redeemTypeDownLoadResult
             Dim jzs() As redeemTypeDownLoadResult
             ' The category list is requested for the current calendar year. An empty array gives
-            ' UBound -1, so the loop adds no rows.
+            ' UBound -1, so the loop adds no rows. A new empty copy of the table replaces the list.
+            dtBCLB = dtBCLB.Clone()
             jzs = Nh.redeemTypeDownLoad(ToBase64String(strYYBM), ToBase64String(strUSER_CODE), ToBase64String(Format(Now, "yyyy")), "", "", "", "", "")
             For i = 0 To UBound(jzs)
                 jz = jzs(i)
@@ -856,9 +857,9 @@ Partial Public Class FrmAH_CYDJ
 
     Private Sub btnZLFS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZLFS.Click
         Try
-            ' The table is cleared first so that repeated lookups replace the list instead of
-            ' appending to it.
-            dtZLFS.Clear()
+            ' A new empty copy of the table is filled and bound, so that repeated lookups replace the
+            ' list instead of appending to it.
+            dtZLFS = dtZLFS.Clone()
 
             Dim LB As treatmentModeResult
             Dim LBS As treatmentModeResult()

@@ -212,6 +212,7 @@ Public Class FrmAH_FYMX
         If dgvBR.RowCount > 0 Then
             Call GetMX(dgvBR.Item("住院号", dgvBR.CurrentCell.RowIndex).Value.ToString)
             Me.txtZYH.Text = dgvBR.Item("住院号", dgvBR.CurrentCell.RowIndex).Value.ToString
+            Me.txtDJH.Text = dgvBR.Item("登记号", dgvBR.CurrentCell.RowIndex).Value.ToString
         End If
     End Sub
 

@@ -95,7 +95,7 @@ Public Class FrmGS_RJZ
                         ' codes, quantities, prices, '1' flags and ids always refers to the same
                         ' detail row.
                         For n = intQS To intZX
-                            If n = Me.dgvInfo.RowCount - 1 Then
+                            If n = intZX Then
                                 strNHDM = strNHDM & Me.dgvInfo("农合代码", n).Value.ToString
                                 strNHSL = strNHSL & Me.dgvInfo("数量", n).Value.ToString
                                 strNHDJ = strNHDJ & Me.dgvInfo("单价", n).Value.ToString
@@ -230,6 +230,7 @@ Public Class FrmGS_RJZ
         If Me.dgvBR.RowCount > 0 Then
             Call GetMX(Me.dgvBR("住院号", dgvBR.CurrentCell.RowIndex).Value.ToString)
             Me.txtZYH.Text = Me.dgvBR("住院号", Me.dgvBR.CurrentCell.RowIndex).Value.ToString
+            Me.txtDJH.Text = Me.dgvBR("登记号", Me.dgvBR.CurrentCell.RowIndex).Value.ToString
         End If
 
     End Sub
@@ -302,7 +303,7 @@ Public Class FrmGS_RJZ
             If intZX > Me.dgvInfo.RowCount - 1 Then intZX = Me.dgvInfo.RowCount - 1  '防止最后一页数据不足100条的
             strSend = "" : strNHDM = "" : strNHDJ = "" : strNHSL = "" : strHPC = "" : strID = ""
             For n = intQS To intZX
-                If n = Me.dgvInfo.RowCount - 1 Then
+                If n = intZX Then
                     strNHDM = strNHDM & Me.dgvInfo("农合代码", n).Value.ToString
                     strNHSL = strNHSL & Me.dgvInfo("数量", n).Value.ToString
                     strNHDJ = strNHDJ & Me.dgvInfo("单价", n).Value.ToString

@@ -242,6 +242,7 @@ Partial Public Class FrmLY_CYJS
                     txtHZLB.Text = dv(0)("brlb").ToString
                     strGRBH = dv(0)("保险证号").ToString    ''得到个人编号
                     strJBBM = dv(0)("jbbm").ToString
+                    txtJBMC.Text = dv(0)("jbmc").ToString
                     txtSFZH.Text = dv(0)("sfzh").ToString
                     dvKS = New DataView
                     dvKS = db.RunSelectSQL("select 名称 from 科室医生表 where 类别=1 and 编码='" & SqlEsc(dv(0)("科室").ToString) & "'")
@@ -426,7 +427,7 @@ MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             iReturn = LySb.LySiDll.BUSINESS_HANDLE(strIn, strOut)
             If iReturn = 0 Then   ''成功
                 dvBankLSH = New DataView
-                dvBankLSH = db.RunSelectSQL("SELECT [CardTrans],[c9] FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlEsc(strLSH) & "' AND zt='0'")
+                dvBankLSH = db.RunSelectSQL("SELECT [CardTrans],[c9] FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlEsc(txtZYH.Text) & "' AND zt='0'")
                 Dim CTS As String = ""
                 If dvBankLSH.Count > 0 Then   ''是银医保交易
                     ' A non-empty CardTrans means the bank deduction was made, so it is refunded
@@ -449,7 +450,7 @@ MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 End If
                 ' The record is marked 撤消 whether or not a refund ran. CardTrans is overwritten
                 ' with the refund reply, or emptied.
-                db.RunDelOrInsSQL("UPDATE [yb_ly_jsxx2016] SET zt='撤消',CardTrans='" & SqlEsc(CTS) & "' WHERE lsh='" & SqlEsc(strLSH) & "' AND zt='0'")
+                db.RunDelOrInsSQL("UPDATE [yb_ly_jsxx2016] SET zt='撤消',CardTrans='" & SqlEsc(CTS) & "' WHERE lsh='" & SqlEsc(txtZYH.Text) & "' AND zt='0'")
                 MessageBox.Show("医保费用结算撤消成功。", Database.strDialog, MessageBoxButtons.OK, _
                                                      MessageBoxIcon.Information)
             Else : MsgBox(iReturn & "返回:" & strOut.ToString)
@@ -540,7 +541,7 @@ MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Dim strLSH As String = Me.txtZYH.Text, dataDic As Dictionary(Of String, String), dvBR As DataView
             If chkZSPT.Checked = True Then strLSH = "YD" & txtZYH.Text
             ' Only the active record (zt '0') is printed. A reversed settlement is not found.
-            dv = db.RunSelectSQL("SELECT * FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlEsc(strLSH) & "' AND zt='0' ")
+            dv = db.RunSelectSQL("SELECT * FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlEsc(txtZYH.Text) & "' AND zt='0' ")
             If dv.Count > 0 Then
                 dataDic = New Dictionary(Of String, String)
                 dataDic.Add("jbdw", Database.StrDW)

@@ -550,9 +550,8 @@ Partial Public Class FrmLY_JSCX
                     ' Field 0 is the result text and is shown as is; fields 1 to 8 must each parse
                     ' as a number or Double.Parse throws.
                     strSCCS = Split(strTemp(2), "|")
-                    ' dtTemp is one shared table bound to dgvDZ, dgvHZ, dgvJS and dgvTZ, so
-                    ' rebuilding it here also changes what any grid still bound to it shows.
-                    dtTemp.Columns.Clear()
+                    ' Each query builds dtTemp afresh, so a grid bound to an earlier table keeps it.
+                    dtTemp = New DataTable
                     dtTemp.Clear()
                     dtTemp.Columns.Add("项目")
                     dtTemp.Columns.Add("金额")
@@ -637,7 +636,7 @@ Partial Public Class FrmLY_JSCX
             ' fields 0 to 12 must all be present and numeric.
             strSCCS = Split(strTemp(2), "|")
 
-            dtTemp.Columns.Clear()
+            dtTemp = New DataTable
             dtTemp.Clear()
             dtTemp.Columns.Add("项目")
             dtTemp.Columns.Add("金额")
@@ -839,7 +838,7 @@ Partial Public Class FrmLY_JSCX
             ' Notices are separated by "$", and each notice splits into six "|" fields.
             strSCCS = Split(strTemp(2), "$")
 
-            dtTemp.Columns.Clear()
+            dtTemp = New DataTable
             dtTemp.Clear()
             dtTemp.Columns.Add("项目")
             dtTemp.Columns.Add("内容")
@@ -907,7 +906,7 @@ Partial Public Class FrmLY_JSCX
                     ' the reply needs at least 25 fields.
                     strSCCS = Split(strTemp(2), "|")
 
-                    dtTemp.Columns.Clear()
+                    dtTemp = New DataTable
                     dtTemp.Clear()
                     dtTemp.Columns.Add("项目")
                     dtTemp.Columns.Add("金额")
@@ -1115,9 +1114,8 @@ Partial Public Class FrmLY_JSCX
         strTemp = Split(strOut.ToString(), "^")
         If iReturn = 0 Then
             strSCCS = Split(strTemp(2), "|")
-            ' dtTemp is one table shared by the three lookups, and each lookup uses different
-            ' column names. Columns and rows are both cleared before it is rebuilt.
-            dtTemp.Columns.Clear()
+            ' Each of the three lookups builds dtTemp afresh with its own column names.
+            dtTemp = New DataTable
             dtTemp.Clear()
             dtTemp.Columns.Add("项目")
             dtTemp.Columns.Add("结果")
@@ -1169,7 +1167,7 @@ Partial Public Class FrmLY_JSCX
         strTemp = Split(strOut.ToString(), "^")
         If iReturn = 0 Then
             strSCCS = Split(strTemp(2), "|")
-            dtTemp.Columns.Clear()
+            dtTemp = New DataTable
             dtTemp.Clear()
             dtTemp.Columns.Add("项目")
             dtTemp.Columns.Add("结果")
@@ -1218,7 +1216,7 @@ Partial Public Class FrmLY_JSCX
             ' In this reply, records are separated by "$" and fields by "|". Each record becomes
             ' six rows, so three records give 18 rows.
             strSCCS = Split(strTemp(2), "$")
-            dtTemp.Columns.Clear()
+            dtTemp = New DataTable
             dtTemp.Clear()
             dtTemp.Columns.Add("项目")
             dtTemp.Columns.Add("内容")

@@ -336,7 +336,7 @@ Private Shared Function CardTrans(ByVal InStr() As Byte, ByVal OutStr() As Byte)
 
                 strTemp = Split(strOut.ToString, "^")
                 If iReturn = 0 Then
-                    db.RunDelOrInsSQL("UPDATE 门诊收费记录表 SET jzbh='" & strGRBH & "' WHERE 流水号='" & SqlText(txtLSH.Text) & "'")
+                    db.RunDelOrInsSQL("UPDATE 门诊收费记录表 SET jzbh='" & SqlText(strLSH) & "' WHERE 流水号='" & SqlText(txtLSH.Text) & "'")
                 Else
                     MsgBox(iReturn & "返回:" & strOut.ToString)
                 End If
@@ -654,7 +654,7 @@ Private Shared Function CardTrans(ByVal InStr() As Byte, ByVal OutStr() As Byte)
                 txtGWY.Text = strSCCS(11)
                 txtXJ.Text = strSCCS(13)
                 txtYLZL.Text = strSCCS(15)
-                MessageBox.Show("医保费用预结算成功:" & vbCr & vbCr & "医疗费合计:" & strSCCS(8).ToString & vbCr & "统筹支出:" & strSCCS(9).ToString & vbCr & "救助金支付:" & strSCCS(10).ToString & vbCr & "个人现金支付:" & strSCCS(13).ToString, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("医保费用预结算成功:" & vbCr & vbCr & "医疗费合计:" & strSCCS(7).ToString & vbCr & "统筹支出:" & strSCCS(9).ToString & vbCr & "救助金支付:" & strSCCS(10).ToString & vbCr & "个人现金支付:" & strSCCS(13).ToString, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MsgBox(iReturn & "返回:" & strOut.ToString)
             End If
@@ -920,7 +920,7 @@ Private Shared Function CardTrans(ByVal InStr() As Byte, ByVal OutStr() As Byte)
                             Try
                                 Dim strErr As String = ""
                                 strJSH = dv(0).Item("c7").ToString
-                                strErr = CardKK("01", strJYJE, "", strKLX, GetJYSYH, strYHKH, strJSH)
+                                strErr = CardKK("01", strJYJE * 100, "", strKLX, GetJYSYH, strYHKH, strJSH)
                                 MessageBox.Show("帐户支出扣款结果：" & vbCrLf & strErr)
                                 If Strings.Left(strErr, 6) = "000000" Then
                                     Dim dblZH As Decimal

@@ -208,7 +208,7 @@ Public Class FrmMZBX
                     Dim dtBase As New DataTable
 
 
-                    ' Builds the covered (dtYB) and uncovered (dtFYB) groups over every
+                    ' Builds the covered (dtYB) and uncovered (dtFYB) groups afresh over every
                     ' prescription loaded so far, one row per invoice category. Compute returns
                     ' DBNull when no line matches, so categories with no lines are left out. For
                     ' example, two covered lines of 12.50 and 7.50 in one category give a single
@@ -217,6 +217,7 @@ Public Class FrmMZBX
                     If dvBase.Count > 0 Then
 
                         dtBase = dtMX.Copy
+                        dtYB = dtYB.Clone() : dtFYB = dtFYB.Clone()
                         For i As Integer = 0 To dvBase.Count - 1
                             If dtBase.Compute("SUM(金额)", "费用类别='" & dvBase.Item(i)("发票名称").ToString & "' AND 农合项目='是'") IsNot DBNull.Value Then
                                 dr = dtYB.NewRow

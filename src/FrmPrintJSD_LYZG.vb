@@ -379,8 +379,8 @@ Public Class FrmPrintJSD_LYZG
         Me.ReportViewer1.LocalReport.Dispose()
     End Sub
 
-    '住院天数：出院日期减入院日期，当天出院算一天
-    Private Function getHOD(ByVal dtRYRQ As Date, ByVal dtCYRQ As Date) As Integer
-        Return Math.Max(1, CInt(DateDiff(DateInterval.Day, dtRYRQ.Date, dtCYRQ.Date)))
+    '住院天数：出院日期减入院日期，当天出院算一天；未出院的算到今天
+    Private Function getHOD(ByVal dtRYRQ As Date, ByVal dtCYRQ As Object) As Integer
+        Return Math.Max(1, CInt(DateDiff(DateInterval.Day, dtRYRQ.Date, CDate(If(IsDBNull(dtCYRQ), Now, dtCYRQ)).Date)))
     End Function
 End Class

@@ -39,9 +39,11 @@ Public Class AnhuiTests
     <Fact>
     Public Sub FymxUploadsLinesAndMarksThem()
         Dim f = Ui.Open("FrmAH_FYMX")
+        Dim br = Ui.Ctl(Of DataGridView)(f, "dgvBR")
+        Ui.Grid(f, "dgvBR", "CellClick", br.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("住院号").Value = "26000202").Index)
+        ' A second patient looked up by number takes his own registration.
         Ui.Ctl(Of TextBox)(f, "txtZYH").Text = "26000201"
         Ui.Key(f, "txtZYH", ChrW(13))
-        Ui.Grid(f, "dgvBR", "CellClick", 0)
         Assert.Equal("AHZY0201", Text(f, "txtDJH"))
         Ui.Click(f, "btnSC")
         Assert.Equal("明细上报成功。", Text(f, "txtOut"))
@@ -110,8 +112,12 @@ Public Class AnhuiTests
     <Fact>
     Public Sub CydjReadsTheFamilyAndPicksTheMember()
         Dim f = Inpatient("26000203")
-        Ui.Click(f, "btnRead")
-        Assert.Equal(2, Ui.Ctl(Of DataGridView)(f, "dgvMember").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        ' Each lookup in the same window lists every member of the family.
+        For Each family In {("340101000101", 2), ("34010100204", 1), ("34010100203", 2)}
+            Ui.Ctl(Of TextBox)(f, "txtYLZH").Text = family.Item1
+            Ui.Click(f, "btnRead")
+            Assert.Equal(family.Item2, Ui.Ctl(Of DataGridView)(f, "dgvMember").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Next
         Ui.Grid(f, "dgvMember", "CellDoubleClick", 0)
         Assert.Equal("吴三", Text(f, "txtNHXM"))
         Assert.Equal("M020301", Text(f, "txtMemberNo"))
@@ -123,10 +129,15 @@ Public Class AnhuiTests
     Public Sub CydjListsTreatmentModesAndSettlementTypes()
         Dim f = Inpatient("26000204")
         Dim bclx = Ui.Ctl(Of ComboBox)(f, "cboBCLX")
+        Ui.Click(f, "btnBCLB")                                           ' the form loaded them once already
         Assert.Equal(4, bclx.Items.Count)
         Assert.Equal("21", bclx.SelectedValue)
-        Ui.Click(f, "btnZLFS")
-        Assert.Equal("保守治疗", Ui.Ctl(Of DataGridView)(f, "dgvZLFS").Rows(0).Cells("名称").Value)
+        Dim modes = Ui.Ctl(Of DataGridView)(f, "dgvZLFS")
+        For i = 1 To 2
+            Ui.Click(f, "btnZLFS")
+            Assert.Equal(3, modes.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Next
+        Assert.Equal("保守治疗", modes.Rows(0).Cells("名称").Value)
         Ui.Close(f)
     End Sub
 
@@ -312,6 +323,9 @@ Public Class AnhuiTests
         Dim f = Visit("17")
         Ui.Click(f, "btnJSCX")
         Assert.Equal("门诊补偿核算撤销返回：操作成功。", Ui.Messages.Last())
+        Ui.Click(f, "btnQXDJ")
+        Ui.Click(f, "btnSHZT")                                           ' found without its registration
+        Assert.Equal("门诊审核状态为：已作废", Ui.Messages.Last())
         Ui.Close(f)
     End Sub
 
@@ -361,7 +375,6 @@ Public Class AnhuiTests
     <Fact>
     Public Sub MzbxAsksTheCentreForTheHospitalLevel()
         Dim f = Visit("20")
-        Database.strYYDJ = ""
         Ui.Click(f, "btnHospInfo")
         Assert.Equal("340001" & vbCrLf & "2示例县人民医院", Ui.Messages.Last())
         Assert.Equal("2", Database.strYYDJ)
@@ -379,14 +392,21 @@ Public Class AnhuiTests
     ' ---- FrmAH_YPPP: catalogue matching ----
 
     <Fact>
-    Public Sub YpppFindsAndLinksAnItem()
+    Public Sub YpppFindsAndLinksADrugAndATreatmentItem()
         Dim f = Ui.Open("FrmAH_YPPP")
-        Ui.Ctl(Of TextBox)(f, "txtPY").Text = "WSSCP"
-        Ui.Click(f, "btnFind")
-        Assert.Equal("10201", Ui.Ctl(Of DataGridView)(f, "dgvInfo").Rows(0).Cells("编码").Value)
-        Assert.Equal("YP005", Ui.Ctl(Of DataGridView)(f, "dgvZX").Rows(0).Cells("中心编码").Value)
-        Ui.Click(f, "btnGL")
+        ' A drug's code (药品类别 + 药品编码) is numeric, a treatment item's is not; each list is shown twice.
+        For Each item In {("rdbYP", "WSSCP", "10201", "YP005"), ("rdbXM", "6X201", "6X201", "ZL004")}
+            Ui.Ctl(Of RadioButton)(f, item.Item1).Checked = True
+            Ui.Ctl(Of TextBox)(f, "txtPY").Text = item.Item2
+            Ui.Click(f, "btnFind")
+            Ui.Click(f, "btnFind")
+            Assert.Equal(item.Item3, Ui.Ctl(Of DataGridView)(f, "dgvInfo").Rows(0).Cells("编码").Value)
+            Assert.Equal(item.Item4, Ui.Ctl(Of DataGridView)(f, "dgvZX").Rows(0).Cells("中心编码").Value)
+            Ui.Click(f, "btnGL")
+        Next
         Assert.Equal("YP005", Scalar("SELECT 农合代码 FROM 药典编码表 WHERE 药品类别='1' AND 药品编码='0201'"))
+        Assert.Equal("ZL004", Scalar("SELECT 农合代码 FROM 收费项目表 WHERE 编码='6X201'"))
+        Assert.Empty(Ui.Messages)
         Ui.Close(f)
     End Sub
 

@@ -85,19 +85,20 @@ Public Class GansuTests
     <Fact>
     Public Sub FrmGS_RJZ_UploadsInBatchesAndDeletesOneAndAll()
         Dim f = Ui.Open("FrmGS_RJZ")
-        Type(f, "txtZYH", "26000106")
+        Dim br = Ui.Ctl(Of DataGridView)(f, "dgvBR")
+        Ui.Grid(f, "dgvBR", "CellClick", br.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("住院号").Value = "26000107").Index)
+        Type(f, "txtZYH", "26000106")                                    ' a second patient by number takes his own notice
         Ui.Key(f, "txtZYH", ChrW(13))
         Dim info = Ui.Ctl(Of DataGridView)(f, "dgvInfo")
-        Ui.Grid(f, "dgvBR", "CellClick", 0)
         Assert.Equal("620103900106", Text(f, "txtDJH"))
-        Assert.Equal(103, info.RowCount)                                 ' two batches: rows 0-100 and 101-102
+        Assert.Equal(205, info.RowCount)                                 ' three batches: rows 0-100, 101-200 and 201-204
         Dim saved = Press(f, "btnSC")
-        Assert.Contains("住院总费用:585.00", saved)
+        Assert.Contains("住院总费用:1095.00", saved)
         Assert.Contains("住院自费费用:40.00", saved)
         Assert.Equal("0", Scalar("SELECT COUNT(*) FROM 病房收费记录表 WHERE 住院号='26000106' AND 统筹结帐<>'2'"))
         info.CurrentCell = info.Rows(1).Cells(0)
         Assert.EndsWith("单个作废成功。", Press(f, "btnOne"))
-        Assert.Equal("0", Scalar("SELECT 统筹结帐 FROM 病房收费记录表 WHERE ID=" & info.Rows(1).Cells("id").Value.ToString()))
+        Assert.Equal("0", Scalar("SELECT 统筹结帐 FROM 病房收费记录表 WHERE ID=102"))      ' row 1: the first item line
         Assert.Contains("撤消失败", Press(f, "btnOne"))
         Assert.EndsWith("项目全部撤消成功。", Press(f, "btnDel"))
         Assert.EndsWith("病人费用重置成功。", Press(f, "btnAll"))
@@ -162,23 +163,24 @@ Public Class GansuTests
     <Fact>
     Public Sub FrmGS_XMDZ_LinksAndUnlinks()
         Dim f = Ui.Open("FrmGS_XMDZ")
-        Ui.Ctl(Of RadioButton)(f, "rdbWGL").Checked = True
-        Ui.Ctl(Of RadioButton)(f, "rdbYP").Checked = True
-        Type(f, "txtPY", "LHMSP")
-        Press(f, "btnFind")
-        Dim info = Ui.Ctl(Of DataGridView)(f, "dgvInfo")
-        Assert.Equal(1, info.RowCount)
-        info.CurrentCell = info.Rows(0).Cells(0)
-        Dim zx = Ui.Ctl(Of DataGridView)(f, "dgvZX")
-        Assert.Equal("YP901", zx.Rows(0).Cells("唯一代码").Value)
-        zx.CurrentCell = zx.Rows(0).Cells(0)
-        Press(f, "btnGL")
-        Assert.Equal("YP901", Scalar("SELECT 农合代码 FROM 药典编码表 WHERE 药品编码='0901'"))
-        Press(f, "btnSBCX")
-        Assert.Equal("罗红霉素片", info.Rows(0).Cells("农合名称").Value)
-        info.CurrentCell = info.Rows(0).Cells(0)
-        Assert.Contains("关联撤消成功。", Press(f, "btnCX"))          ' Mono also reports the emptied list's SelectionChanged
-        Assert.Equal("", Scalar("SELECT 农合代码 FROM 药典编码表 WHERE 药品编码='0901'"))
+        Dim info = Ui.Ctl(Of DataGridView)(f, "dgvInfo"), zx = Ui.Ctl(Of DataGridView)(f, "dgvZX")
+        ' A drug's code is numeric, a treatment item's is not: each is linked, listed twice, and unlinked.
+        For Each item In {("rdbYP", "LHMSP", "YP901", "SELECT 农合代码 FROM 药典编码表 WHERE 药品编码='0901'", "罗红霉素片"),
+                          ("rdbXM", "TXHL", "ZL901", "SELECT 农合代码 FROM 收费项目表 WHERE 编码='GS9001'", "特需护理")}
+            Ui.Ctl(Of RadioButton)(f, "rdbWGL").Checked = True
+            Ui.Ctl(Of RadioButton)(f, item.Item1).Checked = True
+            Type(f, "txtPY", item.Item2)
+            Assert.Equal("", Press(f, "btnFind") & Press(f, "btnFind"))
+            Assert.Equal(1, info.RowCount)
+            Assert.Equal(item.Item3, zx.Rows(0).Cells("唯一代码").Value)
+            zx.CurrentCell = zx.Rows(0).Cells(0)
+            Assert.Equal("", Press(f, "btnGL"))
+            Assert.Equal(item.Item3, Scalar(item.Item4))
+            Assert.Equal("", Press(f, "btnSBCX") & Press(f, "btnSBCX"))
+            Assert.Equal(item.Item5, info.Rows(0).Cells("农合名称").Value)
+            Assert.Equal("关联撤消成功。", Press(f, "btnCX"))
+            Assert.Equal("", Scalar(item.Item4))
+        Next
         Ui.Close(f)
     End Sub
 End Class

@@ -105,6 +105,46 @@ Public Class LinyiTests
     End Sub
 
     <Fact>
+    Public Sub ProvincialPlatformStayIsSettledBeforeDischargeAndCancelledWithRefund()
+        Dim f = Ui.Open("FrmLY_CYJS", "26000406", "1")
+        Ui.Ctl(Of CheckBox)(f, "chkZSPT").Checked = True                  ' the centre knows the stay as YD26000406
+        Ui.Click(f, "btnRead")
+        Ui.Ctl(Of CheckBox)(f, "chkZHZF").Checked = True
+        Ui.Click(f, "btnJS")
+        Said("结算成功")
+        ' The ward has not discharged him: the employee slip counts the days to today.
+        Dim slip = Ui.Report(Ui.Dialogs.OfType(Of FrmPrintJSD_LYZG)().Single())
+        Assert.Contains("zyts: " & Math.Max(1, (Today - #12/10/2026#).Days), slip.Item1)
+        Assert.Equal("高血压", Row("SELECT jbmc FROM yb_ly_jsxx2016 WHERE lsh='26000406' AND zt='0'")(0))
+        Ui.Click(f, "btnPrint_JM")
+        Assert.True(Ui.Printed())
+        Ui.Click(f, "tsmGZKK")
+        Ui.Click(f, "btnJSCX")
+        Said("结算撤消成功")
+        Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='26000406' AND zt='撤消'")(0)))
+        Ui.Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub OutpatientVisitIsRegisteredUploadedTriedAndWithdrawn()
+        Dim f = Ui.Open("FrmLY_MZBX", "2026121400000407")
+        T(f, "txtSFZH").Text = "371302198505050077"
+        Ui.Click(f, "btnRead")
+        PickDiagnosis(f, "txtJBMC", "GXY", "I10")
+        Ui.Click(f, "btnDJ")
+        Assert.Equal("2026121400000407", Row("SELECT jzbh FROM 门诊收费记录表 WHERE ID=43")(0))
+        Ui.Click(f, "btnMX")
+        Assert.Equal("明细上报成功。", T(f, "txtOut").Text)
+        Ui.Click(f, "btnYJS")
+        Said("医疗费合计:45.00")
+        Ui.Click(f, "btnMXCX")
+        Said("明细撤消成功")
+        Ui.Click(f, "btnDJCX")
+        Said("登记撤消成功")
+        Ui.Close(f)
+    End Sub
+
+    <Fact>
     Public Sub OutpatientVisitIsSettledDeductedAndCancelled()
         Dim f = Ui.Open("FrmLY_MZBX", "2026121400000404")
         Assert.Equal(2, Ui.Ctl(Of DataGridView)(f, "dgvInfo").RowCount)
@@ -118,12 +158,36 @@ Public Class LinyiTests
         T(f, "txtLSH").Text = "2026121400000404"
         Ui.Click(f, "btnGZKK")
         Said("帐户支出扣款结果")
-        Assert.Equal("0", Row("SELECT c38 FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='0'")(0))
+        Dim paid = Row("SELECT c38,CardTrans FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='0'")
+        Assert.Equal("0", paid(0))
+        Assert.Equal("000000004500", Mid(paid(1), 53, 12))                 ' the terminal's echo of the amount in fen
         Ui.Key(f, "txtLSH", ChrW(13))
         Ui.Click(f, "btnJSCX")
         Said("结算撤消成功")
         Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='撤消'")(0)))
         Assert.Equal("", Row("SELECT ybjsh FROM 门诊收费记录表 WHERE ID=41")(0))
+        Ui.Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub SettlementsAreFilteredByRegionAndCategoryAndCopied()
+        Dim f = Ui.Open("FrmLY_JSCX")
+        Ui.Ctl(Of DateTimePicker)(f, "dtpBegin").Value = #11/15/2026#
+        Ui.Ctl(Of DateTimePicker)(f, "dtpEnd").Value = #11/15/2026 11:59:59 PM#
+        Dim g = Ui.Ctl(Of DataGridView)(f, "dgvInfo"), qh = Ui.Ctl(Of ComboBox)(f, "cboQH"), yllb = Ui.Ctl(Of ComboBox)(f, "cboYLLB")
+        ' Region alone, category alone, both: the matching settlements, then the totals row.
+        For Each c In {("371302", "全部", 2, 130D), ("全部", "21", 2, 300D), ("371302", "21", 1, 100D)}
+            qh.SelectedIndex = qh.FindString(c.Item1)
+            yllb.SelectedIndex = yllb.FindString(c.Item2)
+            Ui.Click(f, "btnFind")
+            Assert.Equal(c.Item3 + 1, g.RowCount)
+            Assert.Equal(c.Item4, CDec(g.Item("总医疗费用", c.Item3).Value))
+        Next
+        Ui.Click(f, "btnDC")
+        Dim copied = Clipboard.GetText().Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal(2, copied.Length)
+        Assert.Contains("26000412", copied(0))
+        Assert.Contains("合计：", copied(1))
         Ui.Close(f)
     End Sub
 
@@ -147,10 +211,14 @@ Public Class LinyiTests
         T(f, "txtLSH_js").Text = "26000105"
         T(f, "txtDJH_js").Text = "JS20261130001"
         Ui.Ctl(Of DateTimePicker)(f, "dtpRQ_kk").Value = #12/1/2026#
+        ' Each result grid is sorted, as a header click does, before the next query.
         For Each b In {"btnXXDZ dgvDZ", "btnHZCX_hz dgvHZ", "btnCX_tz dgvTZ", "btnCX_js dgvJS", "btnFind_kk dgvKK", "btnKKMX dgvJS", "btnFind_wtg dgvWTG",
                        "btnYLFCX", "btnCX_mx", "btnCX_dy", "btnSPSB", "btnSP_dy"}
             Ui.Click(f, b.Split(" "c)(0))
-            If b.Contains(" ") Then Assert.True(Ui.Ctl(Of DataGridView)(f, b.Split(" "c)(1)).RowCount >= 5, b)
+            If Not b.Contains(" ") Then Continue For
+            Dim result = Ui.Ctl(Of DataGridView)(f, b.Split(" "c)(1))
+            Assert.True(result.RowCount >= 5, b)
+            result.Sort(result.Columns(0), System.ComponentModel.ListSortDirection.Descending)
         Next
         Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("失败"))
         Said("病种编码：I10")

@@ -52,7 +52,7 @@ Public Class NhServiceTests
         Ui.Click(f, "btnCSH")
         Ui.Ctl(Of TextBox)(f, "txtZYH").Text = "26000302"
         Ui.Key(f, "txtZYH", ChrW(13))
-        Assert.Equal({"验证成功。", "农合系统初始化成功。", "下列项目未找到中心编码:" & vbCrLf & "4302心电图" & vbCrLf}, Ui.Messages)
+        Assert.Equal({"验证成功。", "农合系统初始化成功。", "下列项目未找到中心编码:" & vbCrLf & "4X302心电图" & vbCrLf}, Ui.Messages)
         Dim g = Ui.Ctl(Of DataGridView)(f, "dgvInfo")
         Assert.Equal(4, g.RowCount)
         Ui.Ctl(Of TextBox)(f, "txtGRBM").Text = "NH000302"
@@ -60,7 +60,7 @@ Public Class NhServiceTests
         Ui.Click(f, "btnSC")
         Assert.Equal("3004 中心编码[2999]不存在。", Ui.Messages.Last())
         ' The line the centre does not know is taken out locally; the rest uploads and is flagged.
-        Pick(f, "dgvInfo", g.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("收费项目").Value = "4302").Index)
+        Pick(f, "dgvInfo", g.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells("收费项目").Value = "4X302").Index)
         Ui.Click(f, "btnQX")
         Ui.Click(f, "btnSC")
         Assert.Equal("农合系统费用上传成功。", Ui.Messages.Last())
@@ -82,7 +82,7 @@ Public Class NhServiceTests
     End Sub
 
     <Fact>
-    Public Sub XmdzDownloadsTheCataloguesAndLinksADrug()
+    Public Sub XmdzDownloadsTheCataloguesAndLinksADrugAndAnItem()
         Dim f = Ui.Open("FrmXMDZ")
         Ui.Click(f, "btnMed")
         Ui.Click(f, "btnSW")
@@ -91,12 +91,20 @@ Public Class NhServiceTests
         Assert.Equal("010-80000002", Ui.Sql("SELECT sellertel FROM nh_med WHERE medid='1003'")(0)(0))
         Assert.Equal(1, Ui.Sql("SELECT NAME FROM nh_sw WHERE ID='3002'").Count)
         Assert.Equal(1, Ui.Sql("SELECT xmmc FROM nh_items WHERE ID='2003'").Count)
-        Ui.Ctl(Of TextBox)(f, "txtPY").Text = "XBDP"
-        Ui.Click(f, "btnFind")
-        Assert.Equal("硝苯地平缓释片", Text(f, "txtZXXM"))
-        Assert.Equal("1003", Ui.Ctl(Of DataGridView)(f, "dgvZX").Rows(0).Cells("中心编码").Value)
-        Ui.Click(f, "btnGL")
+        ' A drug's code is numeric, a treatment item's is not; each list is shown twice before the link.
+        Ui.Messages.Clear()
+        For Each item In {("rdbYP", "XBDP", "硝苯地平缓释片", "1003"), ("rdbXM", "XBCT", "胸部CT", "2003")}
+            Ui.Ctl(Of RadioButton)(f, item.Item1).Checked = True
+            Ui.Ctl(Of TextBox)(f, "txtPY").Text = item.Item2
+            Ui.Click(f, "btnFind")
+            Ui.Click(f, "btnFind")
+            Assert.Equal(item.Item3, Text(f, "txtZXXM"))
+            Assert.Equal(item.Item4, Ui.Ctl(Of DataGridView)(f, "dgvZX").Rows(0).Cells("中心编码").Value)
+            Ui.Click(f, "btnGL")
+        Next
         Assert.Equal("1003", Ui.Sql("SELECT 农合代码 FROM 药典编码表 WHERE 药品类别='1' AND 药品编码='0303'")(0)(0))
+        Assert.Equal("2003", Ui.Sql("SELECT 农合代码 FROM 收费项目表 WHERE 编码='4X303'")(0)(0))
+        Assert.Empty(Ui.Messages)
         Ui.Close(f)
     End Sub
 
@@ -132,6 +140,10 @@ Public Class NhServiceTests
         Ui.Key(f, "txtLSH", ChrW(13))
         DoubleClick(f, "dgvLSH", False)
         Assert.Equal({"2026121400000003", "32.50"}, {Text(f, "txtLSH"), Text(f, "txtZJE")})
+        ' The covered and uncovered lists group the loaded lines afresh, one row a category.
+        Dim groups = {"dgvYB", "dgvFYB"}.SelectMany(Function(g) Ui.Ctl(Of DataGridView)(f, g).Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
+                                                 Select(Function(r) r.Cells("项目").Value & " " & CDec(r.Cells("金额").Value).ToString("0.00")))
+        Assert.Equal({"西药费 12.50", "检查费 20.00"}, groups)
         Ui.Ctl(Of TextBox)(f, "txtJBBM").Text = "GXY"
         Ui.Key(f, "txtJBBM", ChrW(13))
         DoubleClick(f, "dgvJB", True)

@@ -6,9 +6,11 @@ Public Class ReportTests
         Ui.Ctl(Of DateTimePicker)(f, "dtpBegin").Value = #11/1/2026#
         Ui.Ctl(Of DateTimePicker)(f, "dtpEnd").Value = #12/31/2026#
         Ui.Click(f, "btnFind")
+        Ui.OnDialog = AddressOf Ui.PressPrint
         For Each b In {"btnPrint", "btnBFD", "btnPrintXQ"}
             Ui.Click(f, b)
         Next
+        Assert.True(Ui.Printed(3))                                       ' each screen printed from its viewer
         Assert.Equal({"FrmPrintJSHZD", "FrmPrintJSBFD", "FrmPrintLYXQHZ"}, Ui.Dialogs.Select(Function(d) d.Name))
         For Each d In Ui.Dialogs
             Dim s = Ui.Report(d)
@@ -20,16 +22,12 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub AMissingReportShowsItsErrorInTheFormsMessageBox()
-        Dim f = Ui.Open("FrmMZBX", "2026121400000003")
-        Dim report = IO.Path.Combine(Application.StartupPath, "Reports", "RptFXJSD.rdlc")
-        IO.File.Move(report, report & ".away")
-        Try
-            Ui.Click(f, "btnPrint")
-        Finally
-            IO.File.Move(report & ".away", report)
-        End Try
-        Assert.Contains("RptFXJSD.rdlc", Ui.Messages.Single())
+    Public Sub TheEmployeeSlipScreenPrints()
+        Dim f = Ui.Open("FrmLY_CYJS", "26000105", "1")
+        Ui.OnDialog = AddressOf Ui.PressPrint
+        Ui.Click(f, "btnPrint_zg")
+        Assert.IsType(Of FrmPrintJSD_LYZG)(Ui.Dialogs.Single())
+        Assert.True(Ui.Printed())
         Ui.Close(f)
     End Sub
 End Class

@@ -7,11 +7,13 @@ Public Module Ui
     Public Messages As New List(Of String)
     Public Answers As New Queue(Of DialogResult)
     Public Dialogs As New List(Of Form)
+    ''' <summary>What is done in each dialog the form opens before it is closed, such as pressing Print.</summary>
+    Public OnDialog As Action(Of Form)
     Private Pdfs As Integer
     Private Const Flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
 
     Public Function Open(ParamArray args As String()) As Form
-        Messages.Clear() : Dialogs.Clear() : Answers.Clear()
+        Messages.Clear() : Dialogs.Clear() : Answers.Clear() : OnDialog = Nothing
         Pdfs = PdfFiles().Length
         Dim f As Form = Nothing
         Answering(Sub()
@@ -50,10 +52,10 @@ Public Module Ui
         Answering(Sub() f.Close())
     End Sub
 
-    ''' <summary>Waits for the print job that the form sent since it opened to end as a PDF (cups-pdf).</summary>
-    Public Function Printed() As Boolean
+    ''' <summary>Waits for the print jobs that the form sent since it opened to end as PDFs (cups-pdf).</summary>
+    Public Function Printed(Optional jobs As Integer = 1) As Boolean
         For i = 1 To 120
-            If PdfFiles().Length > Pdfs Then Return True
+            If PdfFiles().Length >= Pdfs + jobs Then Return True
             Threading.Thread.Sleep(250)
         Next
         Return False
@@ -69,6 +71,11 @@ Public Module Ui
         Dim viewer = screen.Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer)().Single()
         Return Tuple.Create(viewer.Controls.OfType(Of TextBox)().Single().Text, viewer.Controls.OfType(Of DataGridView)().Single().RowCount)
     End Function
+
+    ''' <summary>Presses the Print button of a report screen's viewer.</summary>
+    Public Sub PressPrint(screen As Form)
+        screen.Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer)().Single().Controls.OfType(Of Button)().Single().PerformClick()
+    End Sub
 
     Public Function Sql(text As String) As DataView
         Return New NhInterface.Database().RunSelectSQL(text)
@@ -108,6 +115,11 @@ Public Module Ui
                                     If(buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK))
             Else
                 Dialogs.Add(d)
+                Try
+                    If OnDialog IsNot Nothing Then OnDialog(d)
+                Catch ex As Exception
+                    Messages.Add(ex.Message)
+                End Try
                 d.Close()
             End If
         Next

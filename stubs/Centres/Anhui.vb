@@ -79,8 +79,8 @@ Module Anhui
             Case "cancelClinicRegister", "clinicCalculate", "createClinicCalculate", "clinicPay", "cancelClinicPay", "cancelClinicRedeem"
                 content.Add(Clinic(name))
             Case "isCashRedeem", "cliAuditingSeek"
-                Dim s = Db.Rows("SELECT r.*, f.balance FROM ah_redeem r JOIN ah_clinic c ON c.clinicNo = r.regNo JOIN ah_member m ON m.memberNo = c.memberNo " &
-                                "JOIN ah_family f ON f.familyNo = m.familyNo WHERE r.redeemNo = @p0", A("settlementNo")).FirstOrDefault()
+                Dim s = Db.Rows("SELECT r.*, f.balance FROM ah_redeem r LEFT JOIN ah_clinic c ON c.clinicNo = r.regNo LEFT JOIN ah_member m ON m.memberNo = c.memberNo " &
+                                "LEFT JOIN ah_family f ON f.familyNo = m.familyNo WHERE r.redeemNo = @p0", A("settlementNo")).FirstOrDefault()
                 Need(s IsNot Nothing, "未找到门诊补偿单：" & A("settlementNo"))
                 If name = "isCashRedeem" Then
                     content.Value = B64(If(s!state = 1 AndAlso s!balance >= s!redeemMoney, "0", "1"))

@@ -258,13 +258,7 @@ Public Class Engine
                 Case "Q"c
                     s = """" & k.T.Replace("""", """""") & """"
                 Case "P"c
-                    Select Case k.T.ToUpperInvariant()
-                        Case "@@IDENTITY" : s = "last_insert_rowid()"
-                        Case "@@ROWCOUNT" : s = "changes()"
-                        Case "@@TRANCOUNT", "@@ERROR" : s = "0"
-                        Case "@@VERSION" : s = "'HisDb (SQLite " & Conn.ServerVersion & ")'"
-                        Case Else : s = k.T
-                    End Select
+                    s = If(k.T.ToUpperInvariant() = "@@TRANCOUNT", "0", k.T)
                 Case "I"c
                     s = k.T
                     If nxt = "(" Then
@@ -273,9 +267,7 @@ Public Class Engine
                             Case "RIGHT" : s = "t_right"
                             Case "LEN" : s = "t_len"
                             Case "GETDATE" : s = "t_getdate"
-                            Case "ISNULL" : s = "ifnull"
                             Case "SUBSTRING" : s = "substr"
-                            Case "SCOPE_IDENTITY" : s = "last_insert_rowid"
                         End Select
                     End If
                 Case Else

@@ -1,5 +1,6 @@
 ' Stand-in for the Microsoft.Reporting.WinForms.ReportViewer control of the report renderer: shows the local
-' report's parameters ("name: value" lines) above a grid of the rows of its first data set, filled on RefreshReport.
+' report's parameters ("name: value" lines) above a grid of the rows of its first data set, filled on RefreshReport,
+' under a toolbar Print button that prints the report's pages on the default printer.
 Namespace Microsoft.Reporting.WinForms
 
     Public Class ReportViewer
@@ -7,6 +8,7 @@ Namespace Microsoft.Reporting.WinForms
 
         Private ReadOnly m_text As New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Vertical, .Dock = DockStyle.Top, .Height = 160}
         Private ReadOnly m_grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
+        Private WithEvents m_print As New Button With {.Text = "Print", .Dock = DockStyle.Top}
         Public ReadOnly Property LocalReport As New LocalReport
         Public Property ShowBackButton As Boolean = True
         Public Property ShowDocumentMapButton As Boolean = True
@@ -17,6 +19,25 @@ Namespace Microsoft.Reporting.WinForms
         Public Sub New()
             Controls.Add(m_grid)
             Controls.Add(m_text)
+            Controls.Add(m_print)
+        End Sub
+
+        ' The pages are rendered as for printing ("Image", one EMF a page) and drawn on the default printer's pages.
+        Private Sub m_print_Click(sender As Object, e As EventArgs) Handles m_print.Click
+            Dim pages As New List(Of Stream), warnings As Warning() = Nothing, i = 0
+            LocalReport.Render("Image", Nothing, Function(name, extension, encoding, mimeType, willSeek)
+                                                     pages.Add(New MemoryStream())
+                                                     Return pages.Last()
+                                                 End Function, warnings)
+            Using doc As New Printing.PrintDocument()
+                AddHandler doc.PrintPage, Sub(s, ev)
+                                              pages(i).Position = 0
+                                              ev.Graphics.DrawImage(New Imaging.Metafile(pages(i)), ev.PageBounds)
+                                              i += 1
+                                              ev.HasMorePages = i < pages.Count
+                                          End Sub
+                doc.Print()
+            End Using
         End Sub
 
         ' Like the real viewer, a report that cannot be processed shows its error instead of throwing.
