@@ -92,7 +92,7 @@ Public Class FrmAH_YPPP
     Private Sub dgvInfo_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvInfo.SelectionChanged
         Try
 
-            If dgvInfo.CurrentCell IsNot Nothing Then
+            If dgvInfo.CurrentCell?.Value IsNot Nothing Then
                 ' Fills the center search box with the local 助记码 and filters the center catalogue
                 ' by that code, so likely matches appear as soon as a row is selected.
                 txtZXXM.Text = dgvInfo.Item("助记码", dgvInfo.CurrentCell.RowIndex).Value.ToString

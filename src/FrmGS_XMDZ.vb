@@ -109,7 +109,7 @@ Public Class FrmGS_XMDZ
 
     Private Sub dgvInfo_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvInfo.SelectionChanged
         Try
-            If dgvInfo.CurrentCell IsNot Nothing Then
+            If dgvInfo.CurrentCell?.Value IsNot Nothing Then
                 Dim Rowsnum As Integer
 
                 Rowsnum = dgvInfo.CurrentCell.RowIndex

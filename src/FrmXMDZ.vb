@@ -130,7 +130,7 @@ Public Class FrmXMDZ
 
     Private Sub dgvInfo_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgvInfo.SelectionChanged
         Try
-            If dgvInfo.CurrentCell Is Nothing Then Exit Sub
+            If dgvInfo.CurrentCell?.Value Is Nothing Then Exit Sub
             ' The hospital item's name becomes the centre search text, so the right-hand list
             ' shows centre entries whose name contains it.
             txtZXXM.Text = dgvInfo.Item("名称", dgvInfo.CurrentCell.RowIndex).Value.ToString

@@ -392,20 +392,23 @@ Public Class AnhuiTests
     ' ---- FrmAH_YPPP: catalogue matching ----
 
     <Fact>
-    Public Sub YpppFindsAndLinksADrugAndATreatmentItem()
+    Public Sub YpppFindsAndLinksADrugAndTwoTreatmentItems()
         Dim f = Ui.Open("FrmAH_YPPP")
-        ' A drug's code (药品类别 + 药品编码) is numeric, a treatment item's is not; each list is shown twice.
-        For Each item In {("rdbYP", "WSSCP", "10201", "YP005"), ("rdbXM", "6X201", "6X201", "ZL004")}
+        Dim info = Ui.Ctl(Of DataGridView)(f, "dgvInfo"), zx = Ui.Ctl(Of DataGridView)(f, "dgvZX")
+        ' A drug's code (药品类别 + 药品编码) is numeric, a treatment item's is not. Each list is shown twice;
+        ' each link takes the current row, the first of those left.
+        For Each item In {("rdbYP", "WSSCP", {"10201 YP005"}), ("rdbXM", "CG", {"6X201 ZL005", "6X202 ZL006"})}
             Ui.Ctl(Of RadioButton)(f, item.Item1).Checked = True
             Ui.Ctl(Of TextBox)(f, "txtPY").Text = item.Item2
             Ui.Click(f, "btnFind")
             Ui.Click(f, "btnFind")
-            Assert.Equal(item.Item3, Ui.Ctl(Of DataGridView)(f, "dgvInfo").Rows(0).Cells("编码").Value)
-            Assert.Equal(item.Item4, Ui.Ctl(Of DataGridView)(f, "dgvZX").Rows(0).Cells("中心编码").Value)
-            Ui.Click(f, "btnGL")
+            For Each link In item.Item3
+                Assert.Equal(link, info.CurrentRow.Cells("编码").Value & " " & zx.Rows(0).Cells("中心编码").Value)
+                Ui.Click(f, "btnGL")
+            Next
         Next
         Assert.Equal("YP005", Scalar("SELECT 农合代码 FROM 药典编码表 WHERE 药品类别='1' AND 药品编码='0201'"))
-        Assert.Equal("ZL004", Scalar("SELECT 农合代码 FROM 收费项目表 WHERE 编码='6X201'"))
+        Assert.Equal({"ZL005", "ZL006"}, Ui.Sql("SELECT 农合代码 FROM 收费项目表 WHERE 编码 IN ('6X201','6X202') ORDER BY 编码").Cast(Of DataRowView).Select(Function(r) r(0)))
         Assert.Empty(Ui.Messages)
         Ui.Close(f)
     End Sub
@@ -429,8 +432,8 @@ Public Class AnhuiTests
     Public Sub YpppDownloadsTheDrugAndDiseaseCatalogues()
         Dim f = Ui.Open("FrmAH_YPPP")
         Ui.Click(f, "btnDown")
-        Assert.Equal("药品及诊疗项目下载成功，合计行数：10", Ui.Messages.Last())
-        Assert.Equal("10", Scalar("SELECT COUNT(*) FROM nh_ah_ypzl"))
+        Assert.Equal("药品及诊疗项目下载成功，合计行数：12", Ui.Messages.Last())
+        Assert.Equal("12", Scalar("SELECT COUNT(*) FROM nh_ah_ypzl"))
         Ui.Ctl(Of ComboBox)(f, "cboXM").SelectedIndex = 1
         Ui.Click(f, "btnDown")
         Assert.Equal("疾病信息下载成功，合计行数：4", Ui.Messages.Last())

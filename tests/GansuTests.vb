@@ -164,22 +164,28 @@ Public Class GansuTests
     Public Sub FrmGS_XMDZ_LinksAndUnlinks()
         Dim f = Ui.Open("FrmGS_XMDZ")
         Dim info = Ui.Ctl(Of DataGridView)(f, "dgvInfo"), zx = Ui.Ctl(Of DataGridView)(f, "dgvZX")
-        ' A drug's code is numeric, a treatment item's is not: each is linked, listed twice, and unlinked.
-        For Each item In {("rdbYP", "LHMSP", "YP901", "SELECT 农合代码 FROM 药典编码表 WHERE 药品编码='0901'", "罗红霉素片"),
-                          ("rdbXM", "TXHL", "ZL901", "SELECT 农合代码 FROM 收费项目表 WHERE 编码='GS9001'", "特需护理")}
-            Ui.Ctl(Of RadioButton)(f, "rdbWGL").Checked = True
+        Ui.Ctl(Of RadioButton)(f, "rdbWGL").Checked = True
+        ' A drug's code is numeric, a treatment item's is not. Each list is shown twice; each link takes the
+        ' current row, the first of those left.
+        For Each item In {("rdbYP", "LHMSP", {"10901 YP901"}), ("rdbXM", "TX", {"GS9001 ZL901", "GS9002 ZL902"})}
             Ui.Ctl(Of RadioButton)(f, item.Item1).Checked = True
             Type(f, "txtPY", item.Item2)
             Assert.Equal("", Press(f, "btnFind") & Press(f, "btnFind"))
-            Assert.Equal(1, info.RowCount)
-            Assert.Equal(item.Item3, zx.Rows(0).Cells("唯一代码").Value)
-            zx.CurrentCell = zx.Rows(0).Cells(0)
-            Assert.Equal("", Press(f, "btnGL"))
-            Assert.Equal(item.Item3, Scalar(item.Item4))
+            For Each link In item.Item3
+                Assert.Equal(link, info.CurrentRow.Cells("编码").Value & " " & zx.Rows(0).Cells("唯一代码").Value)
+                zx.CurrentCell = zx.Rows(0).Cells(0)
+                Assert.Equal("", Press(f, "btnGL"))
+            Next
+        Next
+        Assert.Equal({"YP901", "ZL901", "ZL902"}, {"药典编码表 WHERE 药品编码='0901'", "收费项目表 WHERE 编码='GS9001'", "收费项目表 WHERE 编码='GS9002'"}.Select(Function(w) Scalar("SELECT 农合代码 FROM " & w)))
+        ' The linked lists with the centre's names, shown twice; one of each kind is unlinked.
+        For Each item In {("rdbYP", "LHMSP", "罗红霉素片", "药典编码表 WHERE 药品编码='0901'"), ("rdbXM", "TXHL", "特需护理", "收费项目表 WHERE 编码='GS9001'")}
+            Ui.Ctl(Of RadioButton)(f, item.Item1).Checked = True
+            Type(f, "txtPY", item.Item2)
             Assert.Equal("", Press(f, "btnSBCX") & Press(f, "btnSBCX"))
-            Assert.Equal(item.Item5, info.Rows(0).Cells("农合名称").Value)
+            Assert.Equal(item.Item3, info.Rows(0).Cells("农合名称").Value)
             Assert.Equal("关联撤消成功。", Press(f, "btnCX"))
-            Assert.Equal("", Scalar(item.Item4))
+            Assert.Equal("", Scalar("SELECT 农合代码 FROM " & item.Item4))
         Next
         Ui.Close(f)
     End Sub

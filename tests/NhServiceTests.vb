@@ -91,9 +91,9 @@ Public Class NhServiceTests
         Assert.Equal("010-80000002", Ui.Sql("SELECT sellertel FROM nh_med WHERE medid='1003'")(0)(0))
         Assert.Equal(1, Ui.Sql("SELECT NAME FROM nh_sw WHERE ID='3002'").Count)
         Assert.Equal(1, Ui.Sql("SELECT xmmc FROM nh_items WHERE ID='2003'").Count)
-        ' A drug's code is numeric, a treatment item's is not; each list is shown twice before the link.
+        ' A drug's code is numeric, a treatment item's is not; each list is shown twice, and the first row linked.
         Ui.Messages.Clear()
-        For Each item In {("rdbYP", "XBDP", "硝苯地平缓释片", "1003"), ("rdbXM", "XBCT", "胸部CT", "2003")}
+        For Each item In {("rdbYP", "XBDP", "硝苯地平缓释片", "1003"), ("rdbXM", "", "胸部CT", "2003")}
             Ui.Ctl(Of RadioButton)(f, item.Item1).Checked = True
             Ui.Ctl(Of TextBox)(f, "txtPY").Text = item.Item2
             Ui.Click(f, "btnFind")

@@ -4,7 +4,7 @@
 --   0202..0209 lines uploaded (统筹结帐 '2'); 0204.. discharged at the centre; 0210's registration is unknown to the centre.
 --   outpatient 流水号 20261214000002nn (nn 11..20; 医疗证号 340101002nn): 11, 12 not registered; 13.. registered (jzbh MZ02nn),
 --   14.. lines uploaded (sex), 15, 16, 17, 20 settled (ybjsh BM02nn), 16 and 20 paid, 18 lines only, 19 registered only.
---   drug 10201 and item 6X201 not linked (centre YP005, ZL004).
+--   drug 10201 and items 6X201, 6X202 not linked (centre YP005, ZL005, ZL006).
 INSERT INTO 住院病人信息表 (住院号,入院次数,姓名,性别,age,出生日期,sfzh,住址,tel,入院日期,出院日期,已出院,科室,病房,床位号,ycw,zzys,jbbm,jbmc,brlb,保险证号,ylzh,yblx,jzbh,bs) VALUES
 ('26000201',1,'孙一','男',56,'1970-01-01 00:00:00','340101197001010201','示例县','139000000201','2026-12-01 09:00:00',NULL,0,'01','B01','01','','001','J18.900','肺炎','农村合作医疗','','34010100201','34010100201','AHZY0201',''),
 ('26000202',1,'周二','女',56,'1970-01-01 00:00:00','340101197001010202','示例县','139000000202','2026-12-01 09:00:00',NULL,0,'01','B01','02','','001','J18.900','肺炎','农村合作医疗','','34010100202','34010100202','AHZY0202',''),
@@ -72,6 +72,9 @@ INSERT INTO 门诊收费记录表 (ID,流水号,日期,交款人,收费类别,�
 INSERT INTO 药典编码表 (药品类别,药品编码,药品名称,规格,产地,药房单位,药房售价,助记码,暂停使用,农合代码,医保代码) VALUES
 ('1','0201','维生素C片','100mg*100片','华中药业','瓶',5.0,'WSSCP','0','','');
 INSERT INTO 收费项目表 (编码,名称,gg,dw,价格,助记码,农合代码,医保代码) VALUES
-('6X201','肝功能复查','','次',60.0,'GGN','','');
+('6X201','尿常规','','次',10.0,'NCG','',''),
+('6X202','粪常规','','次',10.0,'FCG','','');
 INSERT INTO nh_ah_ypzl (insureId,classNo,grade,name,spec,conf,unit,price,everyMoney,ratio,adminLevel,isClinic,remark,inputPyCode,UPDATE_TIME,inputWbCode,approveMaxPrice,approveMinPrice) VALUES
-('YP005','01','甲','维生素C片','100mg*100片','片剂','瓶',5.0,0.0,0.8,'1','1','','WSSCP','2026-06-01 00:00:00','XTCT',8.0,3.0);
+('YP005','01','甲','维生素C片','100mg*100片','片剂','瓶',5.0,0.0,0.8,'1','1','','WSSCP','2026-06-01 00:00:00','XTCT',8.0,3.0),
+('ZL005','05','甲','尿常规','','','次',10.0,0.0,0.8,'1','1','','NCG','2026-06-01 00:00:00','NIP',15.0,5.0),
+('ZL006','05','甲','粪常规','','','次',10.0,0.0,0.8,'1','1','','FCG','2026-06-01 00:00:00','OIP',15.0,5.0);
