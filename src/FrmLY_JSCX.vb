@@ -552,7 +552,6 @@ Partial Public Class FrmLY_JSCX
                     strSCCS = Split(strTemp(2), "|")
                     ' Each query builds dtTemp afresh, so a grid bound to an earlier table keeps it.
                     dtTemp = New DataTable
-                    dtTemp.Clear()
                     dtTemp.Columns.Add("项目")
                     dtTemp.Columns.Add("金额")
 
@@ -637,7 +636,6 @@ Partial Public Class FrmLY_JSCX
             strSCCS = Split(strTemp(2), "|")
 
             dtTemp = New DataTable
-            dtTemp.Clear()
             dtTemp.Columns.Add("项目")
             dtTemp.Columns.Add("金额")
 
@@ -839,7 +837,6 @@ Partial Public Class FrmLY_JSCX
             strSCCS = Split(strTemp(2), "$")
 
             dtTemp = New DataTable
-            dtTemp.Clear()
             dtTemp.Columns.Add("项目")
             dtTemp.Columns.Add("内容")
             Dim strTemp2() As String
@@ -907,7 +904,6 @@ Partial Public Class FrmLY_JSCX
                     strSCCS = Split(strTemp(2), "|")
 
                     dtTemp = New DataTable
-                    dtTemp.Clear()
                     dtTemp.Columns.Add("项目")
                     dtTemp.Columns.Add("金额")
 
@@ -1116,7 +1112,6 @@ Partial Public Class FrmLY_JSCX
             strSCCS = Split(strTemp(2), "|")
             ' Each of the three lookups builds dtTemp afresh with its own column names.
             dtTemp = New DataTable
-            dtTemp.Clear()
             dtTemp.Columns.Add("项目")
             dtTemp.Columns.Add("结果")
             dr = dtTemp.NewRow()
@@ -1168,7 +1163,6 @@ Partial Public Class FrmLY_JSCX
         If iReturn = 0 Then
             strSCCS = Split(strTemp(2), "|")
             dtTemp = New DataTable
-            dtTemp.Clear()
             dtTemp.Columns.Add("项目")
             dtTemp.Columns.Add("结果")
             dr = dtTemp.NewRow()
@@ -1217,7 +1211,6 @@ Partial Public Class FrmLY_JSCX
             ' six rows, so three records give 18 rows.
             strSCCS = Split(strTemp(2), "$")
             dtTemp = New DataTable
-            dtTemp.Clear()
             dtTemp.Columns.Add("项目")
             dtTemp.Columns.Add("内容")
             Dim strMX() As String
