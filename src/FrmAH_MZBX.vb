@@ -690,8 +690,9 @@ Partial Public Class FrmAH_MZBX
 
             objMembers = Nh.getPersonInfo(ToBase64String(txtYLZH.Text.Trim), ToBase64String(Database.strUser))
 
-            ' Cleared first so repeated lookups replace the grid rather than adding to it.
-            dtMember.Clear()
+            ' A new empty copy is filled and bound, so repeated lookups replace the grid rather than
+            ' adding to it.
+            dtMember = dtMember.Clone()
             ' An empty array gives UBound -1 and no rows. A Nothing reply makes UBound throw,
             ' which the outer Catch reports.
             For i As Integer = 0 To UBound(objMembers)

@@ -173,7 +173,7 @@ Public Class FrmGS_CYBC
                     strResult = GsExecute.Execute_sql("Get_Member", Microsoft.VisualBasic.Left(cboDQ.Text, 6) + "&" + txtYLZH.Text)
                     If Microsoft.VisualBasic.Left(strResult, 1) = "0" Then
                         strSCCS = strResult.Split(";")
-                        dtJTCY.Clear()
+                        dtJTCY = dtJTCY.Clone()
                         For i As Integer = 1 To UBound(strSCCS)
                             strRow = strSCCS(i).Split("/")
                             If Not String.IsNullOrEmpty(strRow(UBound(strRow)).Trim) Then

@@ -618,7 +618,7 @@ Public Class FrmGS_MZBC
                         strResult = GsExecute.Execute_sql("Get_Member", Strings.Left(cboDQ.Text, 6) & "&" & txtYLZH.Text)
                         If Strings.Left(strResult, 1) = "0" Then
                             strSCCS = strResult.Split(";")
-                            dtJTCY.Clear()
+                            dtJTCY = dtJTCY.Clone()
                             ' Each part after the status has the form "sequence/…/name": the first
                             ' piece is the sequence and the last is the name. Parts with an empty
                             ' last piece are skipped.

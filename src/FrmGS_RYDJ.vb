@@ -336,7 +336,7 @@ Public Class FrmGS_RYDJ
                         ' the second entry has an empty name and is skipped.
                         strSCCS = strResult.Split(";")
                         Dim i As Integer
-                        dtJTCY.Clear()
+                        dtJTCY = dtJTCY.Clone()
                         For i = 1 To UBound(strSCCS)
                             strRow = strSCCS(i).Split("/")
                             If Not String.IsNullOrEmpty(strRow(UBound(strRow)).Trim) Then

@@ -113,11 +113,7 @@ Public Class AnhuiTests
     Public Sub CydjReadsTheFamilyAndPicksTheMember()
         Dim f = Inpatient("26000203")
         ' Each lookup in the same window lists every member of the family.
-        For Each family In {("340101000101", 2), ("34010100204", 1), ("34010100203", 2)}
-            Ui.Ctl(Of TextBox)(f, "txtYLZH").Text = family.Item1
-            Ui.Click(f, "btnRead")
-            Assert.Equal(family.Item2, Ui.Ctl(Of DataGridView)(f, "dgvMember").Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
-        Next
+        Ui.Families(f, "btnRead", "dgvMember", ("340101000101", 2), ("34010100204", 1), ("34010100203", 2))
         Ui.Grid(f, "dgvMember", "CellDoubleClick", 0)
         Assert.Equal("吴三", Text(f, "txtNHXM"))
         Assert.Equal("M020301", Text(f, "txtMemberNo"))
@@ -248,14 +244,15 @@ Public Class AnhuiTests
     End Sub
 
     <Fact>
-    Public Sub MzbxFindsADiagnosisAndAMember()
+    Public Sub MzbxFindsADiagnosisAndTheMembersOfEachFamily()
         Dim f = Visit("20")
         Ui.Ctl(Of TextBox)(f, "txtJBMC").Text = "FY"
         Ui.Key(f, "txtJBMC", ChrW(13))
         Ui.Grid(f, "dgvJB", "CellDoubleClick", 0)
         Assert.Equal("J18.900", strJBBM)
-        Member(f, "34010100220")
-        Assert.Equal({"孔十", "M022001", "F0220"}, {Text(f, "txtNHXM"), Text(f, "txtMemberNo"), Text(f, "txtFamilySysno")})
+        Ui.Families(f, "btnRead", "dgvMember", ("340101000101", 2), ("34010100204", 1), ("34010100203", 2))
+        Ui.Grid(f, "dgvMember", "CellDoubleClick", 1)
+        Assert.Equal({"吴小三", "M020302", "F0203"}, {Text(f, "txtNHXM"), Text(f, "txtMemberNo"), Text(f, "txtFamilySysno")})
         Ui.Close(f)
     End Sub
 

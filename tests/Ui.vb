@@ -48,6 +48,15 @@ Public Module Ui
                   End Sub)
     End Sub
 
+    ''' <summary>Looks up each 医疗证号 in turn with the button and checks the number of members the grid lists.</summary>
+    Public Sub Families(f As Form, button As String, grid As String, ParamArray families As (String, Integer)())
+        For Each family In families
+            Ctl(Of TextBox)(f, "txtYLZH").Text = family.Item1
+            Click(f, button)
+            Assert.Equal(family.Item2, Ctl(Of DataGridView)(f, grid).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        Next
+    End Sub
+
     Public Sub Close(f As Form)
         Answering(Sub() f.Close())
     End Sub
