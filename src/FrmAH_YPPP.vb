@@ -121,6 +121,8 @@ Public Class FrmAH_YPPP
                 ' keep the same row order. Removing the row drops the newly linked item from the
                 ' list without querying again.
                 dv.Table.Rows.RemoveAt(dgvInfo.CurrentCell.RowIndex)
+                ' The search box and the centre list then follow the row now highlighted.
+                dgvInfo_SelectionChanged(dgvInfo, EventArgs.Empty)
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -89,6 +89,8 @@ Public Class FrmGS_XMDZ
                 ' The undone row no longer has a 农合代码, so it is dropped from the linked list
                 ' without a new query.
                 dv.Table.Rows.RemoveAt(Rowsnum)
+                ' The search box and the centre list then follow the row now highlighted.
+                dgvInfo_SelectionChanged(dgvInfo, EventArgs.Empty)
                 MessageBox.Show("关联撤消成功。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
 
@@ -147,6 +149,8 @@ Public Class FrmGS_XMDZ
                 ' The row is removed locally, so the list keeps only rows that still match the
                 ' unlinked filter without running a new query.
                 dv.Table.Rows.RemoveAt(Rowsnum)
+                ' The search box and the centre list then follow the row now highlighted.
+                dgvInfo_SelectionChanged(dgvInfo, EventArgs.Empty)
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

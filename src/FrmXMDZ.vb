@@ -166,6 +166,8 @@ Public Class FrmXMDZ
                 ' re-query. The grid row index is used as an index into dv.Table, so the grid must
                 ' show that table's rows in their own order.
                 dv.Table.Rows.RemoveAt(dgvInfo.CurrentCell.RowIndex)
+                ' The search box and the centre list then follow the row now highlighted.
+                dgvInfo_SelectionChanged(dgvInfo, EventArgs.Empty)
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

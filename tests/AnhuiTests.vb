@@ -389,12 +389,12 @@ Public Class AnhuiTests
     ' ---- FrmAH_YPPP: catalogue matching ----
 
     <Fact>
-    Public Sub YpppFindsAndLinksADrugAndTwoTreatmentItems()
+    Public Sub YpppFindsAndLinksADrugAndThreeTreatmentItems()
         Dim f = Ui.Open("FrmAH_YPPP")
         Dim info = Ui.Ctl(Of DataGridView)(f, "dgvInfo"), zx = Ui.Ctl(Of DataGridView)(f, "dgvZX")
         ' A drug's code (药品类别 + 药品编码) is numeric, a treatment item's is not. Each list is shown twice;
-        ' each link takes the current row, the first of those left.
-        For Each item In {("rdbYP", "WSSCP", {"10201 YP005"}), ("rdbXM", "CG", {"6X201 ZL005", "6X202 ZL006"})}
+        ' each link takes the highlighted row, the first of those left, and the first centre match offered for it.
+        For Each item In {("rdbYP", "WSSCP", {"10201 YP005"}), ("rdbXM", "CG", {"6X201 ZL005", "6X202 ZL006", "6X203 ZL007"})}
             Ui.Ctl(Of RadioButton)(f, item.Item1).Checked = True
             Ui.Ctl(Of TextBox)(f, "txtPY").Text = item.Item2
             Ui.Click(f, "btnFind")
@@ -405,7 +405,7 @@ Public Class AnhuiTests
             Next
         Next
         Assert.Equal("YP005", Scalar("SELECT 农合代码 FROM 药典编码表 WHERE 药品类别='1' AND 药品编码='0201'"))
-        Assert.Equal({"ZL005", "ZL006"}, Ui.Sql("SELECT 农合代码 FROM 收费项目表 WHERE 编码 IN ('6X201','6X202') ORDER BY 编码").Cast(Of DataRowView).Select(Function(r) r(0)))
+        Assert.Equal({"ZL005", "ZL006", "ZL007"}, Ui.Sql("SELECT 农合代码 FROM 收费项目表 WHERE 编码 IN ('6X201','6X202','6X203') ORDER BY 编码").Cast(Of DataRowView).Select(Function(r) r(0)))
         Assert.Empty(Ui.Messages)
         Ui.Close(f)
     End Sub
@@ -429,8 +429,8 @@ Public Class AnhuiTests
     Public Sub YpppDownloadsTheDrugAndDiseaseCatalogues()
         Dim f = Ui.Open("FrmAH_YPPP")
         Ui.Click(f, "btnDown")
-        Assert.Equal("药品及诊疗项目下载成功，合计行数：12", Ui.Messages.Last())
-        Assert.Equal("12", Scalar("SELECT COUNT(*) FROM nh_ah_ypzl"))
+        Assert.Equal("药品及诊疗项目下载成功，合计行数：13", Ui.Messages.Last())
+        Assert.Equal("13", Scalar("SELECT COUNT(*) FROM nh_ah_ypzl"))
         Ui.Ctl(Of ComboBox)(f, "cboXM").SelectedIndex = 1
         Ui.Click(f, "btnDown")
         Assert.Equal("疾病信息下载成功，合计行数：4", Ui.Messages.Last())

@@ -164,8 +164,8 @@ Public Class GansuTests
         Dim info = Ui.Ctl(Of DataGridView)(f, "dgvInfo"), zx = Ui.Ctl(Of DataGridView)(f, "dgvZX")
         Ui.Ctl(Of RadioButton)(f, "rdbWGL").Checked = True
         ' A drug's code is numeric, a treatment item's is not. Each list is shown twice; each link takes the
-        ' current row, the first of those left.
-        For Each item In {("rdbYP", "LHMSP", {"10901 YP901"}), ("rdbXM", "TX", {"GS9001 ZL901", "GS9002 ZL902"})}
+        ' highlighted row, the first of those left, and the first centre match offered for it.
+        For Each item In {("rdbYP", "LHMSP", {"10901 YP901"}), ("rdbXM", "TX", {"GS9001 ZL901", "GS9002 ZL902", "GS9003 ZL903"})}
             Ui.Ctl(Of RadioButton)(f, item.Item1).Checked = True
             Type(f, "txtPY", item.Item2)
             Assert.Equal("", Press(f, "btnFind") & Press(f, "btnFind"))
@@ -175,16 +175,21 @@ Public Class GansuTests
                 Assert.Equal("", Press(f, "btnGL"))
             Next
         Next
-        Assert.Equal({"YP901", "ZL901", "ZL902"}, {"药典编码表 WHERE 药品编码='0901'", "收费项目表 WHERE 编码='GS9001'", "收费项目表 WHERE 编码='GS9002'"}.Select(Function(w) Scalar("SELECT 农合代码 FROM " & w)))
-        ' The linked lists with the centre's names, shown twice; one of each kind is unlinked.
-        For Each item In {("rdbYP", "LHMSP", "罗红霉素片", "药典编码表 WHERE 药品编码='0901'"), ("rdbXM", "TXHL", "特需护理", "收费项目表 WHERE 编码='GS9001'")}
+        Dim codes = {"药典编码表 WHERE 药品编码='0901'", "收费项目表 WHERE 编码='GS9001'", "收费项目表 WHERE 编码='GS9002'", "收费项目表 WHERE 编码='GS9003'"}
+        Assert.Equal({"YP901", "ZL901", "ZL902", "ZL903"}, codes.Select(Function(w) Scalar("SELECT 农合代码 FROM " & w)))
+        ' The linked lists with the centre's names, shown twice; a drug and two items are unlinked, each the
+        ' row highlighted, and the search box follows the highlighted row.
+        For Each item In {("rdbYP", "LHMSP", {"10901 罗红霉素片"}), ("rdbXM", "TX", {"GS9001 特需护理", "GS9002 特需陪护"})}
             Ui.Ctl(Of RadioButton)(f, item.Item1).Checked = True
             Type(f, "txtPY", item.Item2)
             Assert.Equal("", Press(f, "btnSBCX") & Press(f, "btnSBCX"))
-            Assert.Equal(item.Item3, info.Rows(0).Cells("农合名称").Value)
-            Assert.Equal("关联撤消成功。", Press(f, "btnCX"))
-            Assert.Equal("", Scalar("SELECT 农合代码 FROM " & item.Item4))
+            For Each row In item.Item3
+                Assert.Equal(row, info.CurrentRow.Cells("编码").Value & " " & info.CurrentRow.Cells("农合名称").Value)
+                Assert.Equal(info.CurrentRow.Cells("助记码").Value, Text(f, "txtZXXM"))
+                Assert.Equal("关联撤消成功。", Press(f, "btnCX"))
+            Next
         Next
+        Assert.Equal({"", "", "", "ZL903"}, codes.Select(Function(w) Scalar("SELECT 农合代码 FROM " & w)))
         Ui.Close(f)
     End Sub
 End Class

@@ -82,7 +82,7 @@ Public Class NhServiceTests
     End Sub
 
     <Fact>
-    Public Sub XmdzDownloadsTheCataloguesAndLinksADrugAndAnItem()
+    Public Sub XmdzDownloadsTheCataloguesAndLinksADrugAndThreeItems()
         Dim f = Ui.Open("FrmXMDZ")
         Ui.Click(f, "btnMed")
         Ui.Click(f, "btnSW")
@@ -91,19 +91,22 @@ Public Class NhServiceTests
         Assert.Equal("010-80000002", Ui.Sql("SELECT sellertel FROM nh_med WHERE medid='1003'")(0)(0))
         Assert.Equal(1, Ui.Sql("SELECT NAME FROM nh_sw WHERE ID='3002'").Count)
         Assert.Equal(1, Ui.Sql("SELECT xmmc FROM nh_items WHERE ID='2003'").Count)
-        ' A drug's code is numeric, a treatment item's is not; each list is shown twice, and the first row linked.
+        ' A drug's code is numeric, a treatment item's is not; each list is shown twice. Each link takes the
+        ' highlighted row, whose name the search box holds, and the first centre match offered for it.
         Ui.Messages.Clear()
-        For Each item In {("rdbYP", "XBDP", "硝苯地平缓释片", "1003"), ("rdbXM", "", "胸部CT", "2003")}
+        Dim info = Ui.Ctl(Of DataGridView)(f, "dgvInfo"), zx = Ui.Ctl(Of DataGridView)(f, "dgvZX")
+        For Each item In {("rdbYP", "XBDP", {"10303 硝苯地平缓释片 1003"}), ("rdbXM", "BCT", {"4X303 胸部CT 2003", "4X304 腹部CT 2004", "4X305 头部CT 2005"})}
             Ui.Ctl(Of RadioButton)(f, item.Item1).Checked = True
             Ui.Ctl(Of TextBox)(f, "txtPY").Text = item.Item2
             Ui.Click(f, "btnFind")
             Ui.Click(f, "btnFind")
-            Assert.Equal(item.Item3, Text(f, "txtZXXM"))
-            Assert.Equal(item.Item4, Ui.Ctl(Of DataGridView)(f, "dgvZX").Rows(0).Cells("中心编码").Value)
-            Ui.Click(f, "btnGL")
+            For Each link In item.Item3
+                Assert.Equal(link, $"{info.CurrentRow.Cells("编码").Value} {Text(f, "txtZXXM")} {zx.Rows(0).Cells("中心编码").Value}")
+                Ui.Click(f, "btnGL")
+            Next
         Next
         Assert.Equal("1003", Ui.Sql("SELECT 农合代码 FROM 药典编码表 WHERE 药品类别='1' AND 药品编码='0303'")(0)(0))
-        Assert.Equal("2003", Ui.Sql("SELECT 农合代码 FROM 收费项目表 WHERE 编码='4X303'")(0)(0))
+        Assert.Equal({"2003", "2004", "2005"}, Ui.Sql("SELECT 农合代码 FROM 收费项目表 WHERE 编码 IN ('4X303','4X304','4X305') ORDER BY 编码").Cast(Of DataRowView).Select(Function(r) r(0)))
         Assert.Empty(Ui.Messages)
         Ui.Close(f)
     End Sub

@@ -2,17 +2,19 @@
 -- knows the same people (stubs/Centres/Gansu.sql). Key ids:
 --   inpatient 26000106 / 1 孙七 (医疗证号 620103000106, notice 620103900106, 205 charges waiting upload)
 --   inpatient 26000107 / 1 周八 (620103000107, notice 620103900107, charges uploaded), 26000108 / 1 吴九 (620103000108, notice 620103900108)
---   outpatient 2026121400000106 郑十 (620103000109); items GS9001, GS9002 and drug 10901 not linked (centre codes ZL901, ZL902, YP901 to link);
+--   outpatient 2026121400000106 郑十 (620103000109); items GS9001, GS9002, GS9003 and drug 10901 not linked (centre codes ZL901, ZL902, ZL903, YP901 to link);
 --   diagnosis Z99.999 in the hospital's list only
 INSERT INTO 药典编码表 (药品类别,药品编码,药品名称,规格,产地,药房单位,药房售价,助记码,暂停使用,农合代码,医保代码) VALUES
 ('1','0901','罗红霉素片','0.15g*12片','哈药','盒',9.0,'LHMSP','0','','');
 INSERT INTO 收费项目表 (编码,名称,gg,dw,价格,助记码,农合代码,医保代码) VALUES
 ('GS9001','特需护理','','日',40.0,'TXHL','',''),
-('GS9002','特需陪护','','日',50.0,'TXPH','','');
+('GS9002','特需陪护','','日',50.0,'TXPH','',''),
+('GS9003','特需陪检','','次',30.0,'TXPJ','','');
 INSERT INTO NH_gs_ypzl (唯一代码,药品名称,规格,单位,拼音码,药品分类,单价,报销比例,保内保外,甲乙类,基药非基药) VALUES
 ('YP901','罗红霉素片','0.15g*12片','盒','LHMSP','西药',9.0,0.8,'保内','甲','基药'),
 ('ZL901','特需护理','','日','TXHL','诊疗',40.0,0.8,'保内','甲','基药'),
-('ZL902','特需陪护','','日','TXPH','诊疗',50.0,0.8,'保内','甲','基药');
+('ZL902','特需陪护','','日','TXPH','诊疗',50.0,0.8,'保内','甲','基药'),
+('ZL903','特需陪检','','次','TXPJ','诊疗',30.0,0.8,'保内','甲','基药');
 INSERT INTO NH_gs_jbb (诊断代码,诊断名称,输入码) VALUES
 ('Z99.999','旧编码病种','JBMZ');
 INSERT INTO 住院病人信息表 (住院号,入院次数,姓名,性别,age,出生日期,sfzh,住址,tel,入院日期,出院日期,已出院,科室,病房,床位号,ycw,zzys,jbbm,jbmc,brlb,保险证号,ylzh,yblx,jzbh,bs) VALUES
