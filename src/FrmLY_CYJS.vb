@@ -427,7 +427,7 @@ MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             iReturn = LySb.LySiDll.BUSINESS_HANDLE(strIn, strOut)
             If iReturn = 0 Then   ''成功
                 dvBankLSH = New DataView
-                dvBankLSH = db.RunSelectSQL("SELECT [CardTrans],[c9] FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlEsc(txtZYH.Text) & "' AND zt='0'")
+                dvBankLSH = db.RunSelectSQL("SELECT [CardTrans],[c9],[c34] FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlEsc(txtZYH.Text) & "' AND zt='0'")
                 Dim CTS As String = ""
                 If dvBankLSH.Count > 0 Then   ''是银医保交易
                     ' A non-empty CardTrans means the bank deduction was made, so it is refunded
@@ -439,8 +439,9 @@ MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                                 ' Mid is 1-based. This takes up to 52 characters from position 47
                                 ' of the stored deduction reply.
                                 Dim strPOS As String = Mid(dvBankLSH(0)("CardTrans").ToString, 47, 52)
-                                ' strKLX, strYHKH and strJSH come from fields set earlier in this
-                                ' form session, not from the stored record.
+                                ' strKLX and strYHKH come from fields set earlier in this form
+                                ' session; the settlement number is the stored one the deduction used.
+                                strJSH = dvBankLSH(0)("c34").ToString
                                 CTS = CardKK("02", strJYJE, strPOS, strKLX, CStr(GetJYSYH()), strYHKH, strJSH)  ''撤消之前扣款
                             Catch ex As Exception
                                 MsgBox(ex.Message)

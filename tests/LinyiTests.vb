@@ -98,8 +98,10 @@ Public Class LinyiTests
         Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='26000403' AND zt='0'")(0)))
         Ui.Click(f, "tsmGZKK")
         Said("不能重复扣款")
+        Ui.Close(f)
+        f = Ui.Open("FrmLY_CYJS", "26000403", "1")                         ' the refund after the program was opened again
         Ui.Click(f, "btnJSCX")
-        Said("结算撤消成功")
+        Assert.Equal({"医保费用结算撤消成功。"}, Ui.Messages)
         Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='26000403' AND zt='撤消'")(0)))
         Ui.Close(f)
     End Sub
@@ -161,11 +163,34 @@ Public Class LinyiTests
         Dim paid = Row("SELECT c38,CardTrans FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='0'")
         Assert.Equal("0", paid(0))
         Assert.Equal("000000004500", Mid(paid(1), 53, 12))                 ' the terminal's echo of the amount in fen
+        Ui.Close(f)
+        f = Ui.Open("FrmLY_MZBX", "2026121400000404")                    ' the refund after the program was opened again
+        Ui.Messages.Clear()
+        Ui.Click(f, "btnJSCX")
+        Assert.Equal({"医保费用结算撤消成功。"}, Ui.Messages)
+        Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='撤消'")(0)))
+        Assert.Equal("", Row("SELECT ybjsh FROM 门诊收费记录表 WHERE ID=41")(0))
+        Ui.Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub ProvincialPlatformVisitIsSettledPrintedDeductedAndCancelled()
+        Dim f = Ui.Open("FrmLY_MZBX", "2026121400000408")
+        Ui.Ctl(Of CheckBox)(f, "chkZSPT").Checked = True                  ' the centre knows the visit as YD2026121400000408
+        T(f, "txtSFZH").Text = "371302198808080088"
+        Ui.Click(f, "btnRead")
+        Ui.Ctl(Of CheckBox)(f, "chkZHZF").Checked = True
+        Ui.Click(f, "btnJS")
+        Said("医保费用结算成功")
+        Assert.True(Ui.Printed())
+        T(f, "txtLSH").Text = "2026121400000408"
+        Ui.Click(f, "btnGZKK")
+        Assert.Equal("0", Row("SELECT c38 FROM yb_ly_jsxx2016 WHERE lsh='2026121400000408' AND zt='0'")(0))
         Ui.Key(f, "txtLSH", ChrW(13))
         Ui.Click(f, "btnJSCX")
         Said("结算撤消成功")
-        Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='撤消'")(0)))
-        Assert.Equal("", Row("SELECT ybjsh FROM 门诊收费记录表 WHERE ID=41")(0))
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.Contains("结算信息"))
+        Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='2026121400000408' AND zt='撤消'")(0)))
         Ui.Close(f)
     End Sub
 
