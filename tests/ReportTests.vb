@@ -11,6 +11,10 @@ Public Class ReportTests
             Ui.Click(f, b)
         Next
         Assert.True(Ui.Printed(3))                                       ' each screen printed from its viewer
+        ' On landscape paper of the reports' size; the summaries' columns past the page's width on further pages.
+        Dim pages = Ui.PrintedPages()
+        Assert.All(pages.SelectMany(Function(p) p), Sub(p) Assert.Equal("841 x 595", p))
+        Assert.Equal({True, False, True}, pages.Select(Function(p) p.Length > 1))
         Assert.Equal({"FrmPrintJSHZD", "FrmPrintJSBFD", "FrmPrintLYXQHZ"}, Ui.Dialogs.Select(Function(d) d.Name))
         For Each d In Ui.Dialogs
             Dim s = Ui.Report(d)
@@ -28,6 +32,7 @@ Public Class ReportTests
         Ui.Click(f, "btnPrint_zg")
         Assert.IsType(Of FrmPrintJSD_LYZG)(Ui.Dialogs.Single())
         Assert.True(Ui.Printed())
+        Assert.Equal({"595 x 841"}, Ui.PrintedPages().Single())
         Ui.Close(f)
     End Sub
 End Class

@@ -70,6 +70,13 @@ Public Module Ui
         Return False
     End Function
 
+    ''' <summary>The page sizes ("841 x 595", in points) of each PDF printed since the form opened, in the order printed.</summary>
+    Public Function PrintedPages() As List(Of String())
+        Return PdfFiles().OrderBy(Function(p) IO.File.GetLastWriteTime(p)).Skip(Pdfs).Select(
+            Function(p) System.Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText(p, System.Text.Encoding.GetEncoding("ISO-8859-1")), "/MediaBox\s*\[0 0 (\d+) (\d+)\]").
+                Cast(Of System.Text.RegularExpressions.Match).Select(Function(m) m.Groups(1).Value & " x " & m.Groups(2).Value).ToArray()).ToList()
+    End Function
+
     Private Function PdfFiles() As String()
         Dim dir = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Return If(IO.Directory.Exists(dir), IO.Directory.GetFiles(dir, "*.pdf"), {})

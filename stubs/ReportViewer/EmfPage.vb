@@ -39,14 +39,15 @@ Namespace Microsoft.Reporting.WinForms
             Return CInt(Measurer.MeasureString(text, MeasureFont, PointF.Empty, StringFormat.GenericTypographic).Width)
         End Function
 
-        ' The title, the parameters in as many columns as fit, then each data set as aligned columns.
+        ' The title, the parameters in as many columns as fit, then each data set as aligned columns, each as wide
+        ' as its widest value; the columns that do not fit the page's width follow on further pages.
         Friend Shared Function Layout(c As ReportContent, w As Integer, h As Integer, ml As Integer, mt As Integer, mr As Integer, mb As Integer) As List(Of EmfPage)
             Dim pages As New List(Of EmfPage) From {New EmfPage(w, h)}
             Dim top = mt + Gap, y = top
             Dim put = Sub(cells As IList(Of String), xs As IList(Of Integer))
                           If y + LineH > h - mb AndAlso pages.Last().m_texts.Count > 0 Then pages.Add(New EmfPage(w, h)) : y = top
                           For i = 0 To cells.Count - 1
-                              If cells(i) <> "" AndAlso xs(i) < w Then pages.Last().m_texts.Add(Tuple.Create(cells(i), CSng(xs(i)), CSng(y)))
+                              If cells(i) <> "" Then pages.Last().m_texts.Add(Tuple.Create(cells(i), CSng(xs(i)), CSng(y)))
                           Next
                           y += LineH
                       End Sub
@@ -61,15 +62,20 @@ Namespace Microsoft.Reporting.WinForms
                 Next
             End If
             For Each t In c.Tables
-                put({"[" & t.Item1 & "]"}, {left})
-                Dim xs As New List(Of Integer) From {left}
-                For i = 0 To t.Item2(0).Length - 2
-                    Dim k = i
-                    xs.Add(xs(i) + t.Item2.Max(Function(row) Width(row(k))) + Gap)
-                Next
-                For Each row In t.Item2
-                    put(row, xs)
-                Next
+                Dim widths = Enumerable.Range(0, t.Item2(0).Length).Select(Function(k) t.Item2.Max(Function(row) Width(row(k))) + Gap).ToList()
+                Dim first = 0
+                Do
+                    Dim xs As New List(Of Integer) From {left}
+                    While first + xs.Count < widths.Count AndAlso xs.Last() + widths(first + xs.Count - 1) + widths(first + xs.Count) - Gap <= left + avail
+                        xs.Add(xs.Last() + widths(first + xs.Count - 1))
+                    End While
+                    If first > 0 Then pages.Add(New EmfPage(w, h)) : y = top
+                    put({"[" & t.Item1 & "]"}, {left})
+                    For Each row In t.Item2
+                        put(row.Skip(first).Take(xs.Count).ToList(), xs)
+                    Next
+                    first += xs.Count
+                Loop While first < widths.Count
             Next
             Return pages
         End Function

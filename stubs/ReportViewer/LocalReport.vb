@@ -171,7 +171,7 @@ Namespace Microsoft.Reporting.WinForms
         Public Sub Render(format As String, deviceInfo As String, createStream As CreateStreamCallback, ByRef warnings As Warning())
             If format <> "Image" Then Throw New NotSupportedException("Rendering format '" & format & "' is not supported.")
             Dim info = If(String.IsNullOrEmpty(deviceInfo), <DeviceInfo/>, XElement.Parse(deviceInfo))
-            Dim size = Function(n As String, def As String) EmfPage.Tenths(If(Child(info, n), If(Elements(n).Select(Function(x) x.Value).FirstOrDefault(), def)))
+            Dim size = Function(n As String, def As String) If(Child(info, n) Is Nothing, PageSize(n, def), EmfPage.Tenths(Child(info, n)))
             Dim pages = EmfPage.Layout(Content(), size("PageWidth", "8.5in"), size("PageHeight", "11in"),
                                        size("MarginLeft", "0"), size("MarginTop", "0"), size("MarginRight", "0"), size("MarginBottom", "0"))
             For i = 0 To pages.Count - 1
@@ -181,6 +181,11 @@ Namespace Microsoft.Reporting.WinForms
             Next
             warnings = New Warning() {}
         End Sub
+
+        ' A page dimension (PageWidth, PageHeight, a margin) of the report itself, in tenths of a millimetre.
+        Friend Function PageSize(name As String, def As String) As Integer
+            Return EmfPage.Tenths(If(Elements(name).Select(Function(x) x.Value).FirstOrDefault(), def))
+        End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
             m_def = Nothing

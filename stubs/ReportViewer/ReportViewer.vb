@@ -22,7 +22,8 @@ Namespace Microsoft.Reporting.WinForms
             Controls.Add(m_print)
         End Sub
 
-        ' The pages are rendered as for printing ("Image", one EMF a page) and drawn on the default printer's pages.
+        ' The pages are rendered as for printing ("Image", one EMF a page) and drawn on the default printer, on paper
+        ' of the report's page size (in hundredths of an inch).
         Private Sub m_print_Click(sender As Object, e As EventArgs) Handles m_print.Click
             Dim pages As New List(Of Stream), warnings As Warning() = Nothing, i = 0
             LocalReport.Render("Image", Nothing, Function(name, extension, encoding, mimeType, willSeek)
@@ -30,6 +31,8 @@ Namespace Microsoft.Reporting.WinForms
                                                      Return pages.Last()
                                                  End Function, warnings)
             Using doc As New Printing.PrintDocument()
+                doc.DefaultPageSettings.PaperSize = New Printing.PaperSize("Report", CInt(LocalReport.PageSize("PageWidth", "8.5in") / 2.54), CInt(LocalReport.PageSize("PageHeight", "11in") / 2.54))
+                doc.DefaultPageSettings.Margins = New Printing.Margins(0, 0, 0, 0)
                 AddHandler doc.PrintPage, Sub(s, ev)
                                               pages(i).Position = 0
                                               ev.Graphics.DrawImage(New Imaging.Metafile(pages(i)), ev.PageBounds)
