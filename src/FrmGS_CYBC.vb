@@ -428,7 +428,7 @@ Public Class FrmGS_CYBC
         strResult = GsExecute.Execute_sql("Get_S301_06_Zy", Microsoft.VisualBasic.Left(cboDQ.Text, 6))
         If Microsoft.VisualBasic.Left(strResult, 1) = "0" Then
             strSCCS = strResult.Split(";")
-            dtBCLB.Clear()
+            dtBCLB = dtBCLB.Clone()
             For i As Integer = 1 To UBound(strSCCS)
                 strRow = strSCCS(i).Split("/")
                 If Not String.IsNullOrEmpty(strRow(UBound(strRow)).Trim) Then
@@ -568,7 +568,7 @@ Public Class FrmGS_CYBC
         txtNHXM.Text = strXM
         dgvJTCY.Visible = False
 
-        dtZYXX.Clear()
+        dtZYXX = dtZYXX.Clone()
         strIn = Microsoft.VisualBasic.Left(cboDQ.Text, 6) & "&" & txtYLZH.Text.Trim & "&" & strGRXH & "&" & GsExecute.strDEP_ID
         txtOut.Text = strIn
         strResult = GsExecute.Execute_sql("Get_Member_Zy_Information", strIn)
@@ -595,7 +595,7 @@ Public Class FrmGS_CYBC
             strResult = GsExecute.Execute_sql("Get_S301_06_Zy", Microsoft.VisualBasic.Left(cboDQ.Text, 6))
             If Microsoft.VisualBasic.Left(strResult, 1) = "0" Then
                 strSCCS = strResult.Split(";")
-                dtBCLB.Clear()
+                dtBCLB = dtBCLB.Clone()
                 For i = 1 To UBound(strSCCS)
                     strRow = strSCCS(i).Split("/")
                     If Not String.IsNullOrEmpty(strRow(UBound(strRow)).Trim) Then

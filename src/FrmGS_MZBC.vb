@@ -701,7 +701,7 @@ Public Class FrmGS_MZBC
         strIn = Strings.Left(cboDQ.Text, 6) & "&" & txtYLZH.Text.Trim & "&" & strGRXH
         strResult = GsExecute.Execute_sql("Get_Member_Information", strIn)
         '清空
-        dtGRXX.Clear()
+        dtGRXX = dtGRXX.Clone()
         If Strings.Left(strResult, 1) = "0" Then
             strSCCS = strResult.Split(";")
 
@@ -721,7 +721,7 @@ Public Class FrmGS_MZBC
             strResult = GsExecute.Execute_sql("Get_S301_06", Strings.Left(cboDQ.Text, 6))
             If Strings.Left(strResult, 1) = "0" Then
                 strSCCS = strResult.Split(";")
-                dtBCLB.Clear()
+                dtBCLB = dtBCLB.Clone()
                 For i = 1 To UBound(strSCCS)
                     strRow = strSCCS(i).Split("/")
                     If Not String.IsNullOrEmpty(strRow(UBound(strRow)).Trim) Then

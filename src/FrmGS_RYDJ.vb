@@ -408,7 +408,7 @@ Public Class FrmGS_RYDJ
             If Strings.Left(strResult, 1) = "0" Then
                 MessageBox.Show("验证成功。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 strResult = GsExecute.Execute_sql("Get_Member_Information_Rydj", Strings.Left(cboDQ.Text, 6) & "&" & txtYLZH.Text.Trim & "&" & strGRXH)
-                dtGRXX.Clear()
+                dtGRXX = dtGRXX.Clone()
                 If Strings.Left(strResult, 1) = "0" Then
                     strSCCS = strResult.Split(";")
                     Dim i As Integer
@@ -466,7 +466,7 @@ Public Class FrmGS_RYDJ
         If Strings.Left(strResult, 1) = "0" Then
             MessageBox.Show("验证成功。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             strResult = GsExecute.Execute_sql("Get_Member_Information_Rydj", Strings.Left(cboDQ.Text, 6) & "&" & txtYLZH.Text.Trim & "&" & strGRXH)
-            dtGRXX.Clear()
+            dtGRXX = dtGRXX.Clone()
             If Strings.Left(strResult, 1) = "0" Then
                 strSCCS = strResult.Split(";")
                 Dim j As Integer

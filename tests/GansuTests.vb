@@ -19,6 +19,11 @@ Public Class GansuTests
         Return String.Join("|", Ui.Messages)
     End Function
 
+    ''' <summary>A column of a list's rows, joined by "|".</summary>
+    Private Shared Function Listed(f As Form, grid As String, column As String) As String
+        Return String.Join("|", Ui.Ctl(Of DataGridView)(f, grid).Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(column).Value))
+    End Function
+
     <Fact>
     Public Sub FrmTest_SignsInAndQueriesACard()
         Dim f = Ui.Open("FrmTest")
@@ -50,6 +55,12 @@ Public Class GansuTests
         Assert.Equal("620103000102", Text(f, "txtYLZH"))
         Ui.Families(f, "btnFind", "dgvJTCY", ("620103000102", 2), ("620103000106", 1), ("620103000107", 2), ("620103000102", 2))
         Assert.Equal("验证成功。", Pick(f, "dgvJTCY", 0))
+        Assert.EndsWith("|个人性质", Listed(f, "dgvGRXX", "项目"))
+        Ui.Families(f, "btnFind", "dgvJTCY", ("620103000102", 2))         ' a second pick and the check show every item again
+        Assert.Equal("验证成功。", Pick(f, "dgvJTCY", 0))
+        Assert.EndsWith("|个人性质", Listed(f, "dgvGRXX", "项目"))
+        Assert.Equal("验证成功。", Press(f, "btnCheck"))
+        Assert.EndsWith("|个人性质", Listed(f, "dgvGRXX", "项目"))
         Assert.Equal("李四", Text(f, "txtNHXM"))
         Type(f, "txtJBBM", "JXLWY")
         Press(f, "btnJB")
@@ -110,8 +121,14 @@ Public Class GansuTests
         Dim f = Ui.Open("FrmGS_MZBC", "2026121400000106")
         Assert.Equal("102.50", Text(f, "txtZJE"))
         Ui.Families(f, "btnFind", "dgvJTCY", ("620103000102", 2), ("620103000106", 1), ("620103000107", 2), ("620103000109", 1))
-        Assert.Equal("", Pick(f, "dgvJTCY", 0))
-        Pick(f, "dgvBCLB", 0)
+        For Each category In {0, 1}                                       ' a second lookup and pick list every item and category again
+            If category = 1 Then Ui.Families(f, "btnFind", "dgvJTCY", ("620103000109", 1))
+            Assert.Equal("", Pick(f, "dgvJTCY", 0))
+            Assert.EndsWith("|出生日期", Listed(f, "dgvGRXX", "项目"))
+            Assert.Equal("普通门诊|门诊慢性病", Listed(f, "dgvBCLB", "名称"))
+            Pick(f, "dgvBCLB", category)
+        Next
+        Assert.Equal("12", Ui.Ctl(Of String)(f, "strBCBM"))
         Type(f, "txtJBMC", "GXY")
         Ui.Key(f, "txtJBMC", ChrW(13))
         Assert.Equal("验证成功", Pick(f, "dgvJB", 0))
@@ -139,7 +156,16 @@ Public Class GansuTests
         Press(f, "btnNew")
         Assert.Equal("620103000107", Text(f, "txtYLZH"))
         Ui.Families(f, "btnFind", "dgvJTCY", ("620103000102", 2), ("620103000106", 1), ("620103000107", 2))
-        Assert.Equal("", Pick(f, "dgvJTCY", 0))
+        For i = 1 To 2                                                    ' a second lookup and pick, then the button, list every item and category
+            If i = 2 Then Ui.Families(f, "btnFind", "dgvJTCY", ("620103000107", 2))
+            Assert.Equal("", Pick(f, "dgvJTCY", 0))
+            Assert.EndsWith("|个人性质", Listed(f, "dgvZYXX", "项目"))
+            Assert.Equal("普通住院|住院分娩", Listed(f, "dgvBCLB", "名称"))
+        Next
+        For i = 1 To 2
+            Press(f, "btnBCLB")
+            Assert.Equal("普通住院|住院分娩", Listed(f, "dgvBCLB", "名称"))
+        Next
         Pick(f, "dgvBCLB", 0)
         Type(f, "txtJBMC", "JXLWY")
         Ui.Key(f, "txtJBMC", ChrW(13))
