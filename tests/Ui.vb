@@ -64,7 +64,9 @@ Public Module Ui
     ''' <summary>Waits for the print jobs that the form sent since it opened to end as PDFs (cups-pdf).</summary>
     Public Function Printed(Optional jobs As Integer = 1) As Boolean
         For i = 1 To 120
-            If PdfFiles().Length >= Pdfs + jobs Then Return True
+            ' cups-pdf writes each file as it goes: a job has ended when its file closes with %%EOF.
+            Dim files = PdfFiles()
+            If files.Length >= Pdfs + jobs AndAlso files.All(Function(p) IO.File.ReadAllText(p, System.Text.Encoding.GetEncoding("ISO-8859-1")).TrimEnd().EndsWith("%%EOF")) Then Return True
             Threading.Thread.Sleep(250)
         Next
         Return False
