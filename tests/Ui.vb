@@ -65,8 +65,8 @@ Public Module Ui
     Public Function Printed(Optional jobs As Integer = 1) As Boolean
         For i = 1 To 120
             ' cups-pdf writes each file as it goes: a job has ended when its file closes with %%EOF.
-            Dim files = PdfFiles()
-            If files.Length >= Pdfs + jobs AndAlso files.All(Function(p) IO.File.ReadAllText(p, System.Text.Encoding.GetEncoding("ISO-8859-1")).TrimEnd().EndsWith("%%EOF")) Then Return True
+            Dim texts = NewPdfs()
+            If texts.Count >= jobs AndAlso texts.All(Function(t) t.TrimEnd().EndsWith("%%EOF")) Then Return True
             Threading.Thread.Sleep(250)
         Next
         Return False
@@ -74,9 +74,15 @@ Public Module Ui
 
     ''' <summary>The page sizes ("841 x 595", in points) of each PDF printed since the form opened, in the order printed.</summary>
     Public Function PrintedPages() As List(Of String())
-        Return PdfFiles().OrderBy(Function(p) IO.File.GetLastWriteTime(p)).Skip(Pdfs).Select(
-            Function(p) System.Text.RegularExpressions.Regex.Matches(IO.File.ReadAllText(p, System.Text.Encoding.GetEncoding("ISO-8859-1")), "/MediaBox\s*\[0 0 (\d+) (\d+)\]").
+        Return NewPdfs().Select(
+            Function(t) System.Text.RegularExpressions.Regex.Matches(t, "/MediaBox\s*\[0 0 (\d+) (\d+)\]").
                 Cast(Of System.Text.RegularExpressions.Match).Select(Function(m) m.Groups(1).Value & " x " & m.Groups(2).Value).ToArray()).ToList()
+    End Function
+
+    ''' <summary>The texts of the PDFs printed since the form opened, in the order printed.</summary>
+    Private Function NewPdfs() As List(Of String)
+        Return PdfFiles().OrderBy(Function(p) IO.File.GetLastWriteTime(p)).Skip(Pdfs).Select(
+            Function(p) IO.File.ReadAllText(p, System.Text.Encoding.GetEncoding("ISO-8859-1"))).ToList()
     End Function
 
     Private Function PdfFiles() As String()
