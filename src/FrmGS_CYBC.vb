@@ -610,6 +610,7 @@ Public Class FrmGS_CYBC
                 dgvBCLB.Focus()
             End If
         Else
+            dgvZYXX.DataSource = dtZYXX
             MessageBox.Show("失败 未找到该信息：" & vbCrLf & strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Stop, MessageBoxDefaultButton.Button1)
         End If
         txtJBMC.Focus()

@@ -737,6 +737,7 @@ Public Class FrmGS_MZBC
 
             End If
         Else
+            dgvGRXX.DataSource = dtGRXX
             MessageBox.Show("失败找不到该人员信息：" & vbCrLf & strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         End If
         dgvJTCY.Visible = False

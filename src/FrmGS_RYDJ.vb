@@ -426,6 +426,7 @@ Public Class FrmGS_RYDJ
                     dgvGRXX.DataSource = dtGRXX
                     txtJBBM.Focus()
                 Else
+                    dgvGRXX.DataSource = dtGRXX
                     MessageBox.Show("失败未找到该信息：" & vbNewLine & strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 End If
                 Exit Sub
@@ -480,6 +481,7 @@ Public Class FrmGS_RYDJ
                 dgvGRXX.DataSource = dtGRXX
                 txtJBBM.Focus()
             Else
+                dgvGRXX.DataSource = dtGRXX
                 MessageBox.Show("失败未找到该信息：" & vbNewLine & strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             End If
         Else

@@ -161,6 +161,7 @@ Public Class GansuTests
             Assert.Equal("", Pick(f, "dgvJTCY", 0))
             Assert.EndsWith("|个人性质", Listed(f, "dgvZYXX", "项目"))
             Assert.Equal("普通住院|住院分娩", Listed(f, "dgvBCLB", "名称"))
+            If i = 1 Then Assert.Contains("没有入院登记", Pick(f, "dgvJTCY", 1)) : Assert.Equal("", Listed(f, "dgvZYXX", "项目"))  ' a member without a stay empties the list
         Next
         For i = 1 To 2
             Press(f, "btnBCLB")
