@@ -52,10 +52,13 @@ Public Class Database
 
     Private SqlConn As System.Data.SqlClient.SqlConnection
     Public Sub Open()
-        ' The connection is created and opened only once per instance, and later calls reuse it.
+        ' The connection is created only once per instance and is reopened if it was closed, and
+        ' later calls reuse it.
         ' sConn must be set before the first call.
         If SqlConn Is Nothing Then
             SqlConn = New System.Data.SqlClient.SqlConnection(sConn)
+            SqlConn.Open()
+        ElseIf SqlConn.State = System.Data.ConnectionState.Closed Then
             SqlConn.Open()
         End If
     End Sub
@@ -137,6 +140,7 @@ Public Class Database
         reg.SetValue("Print_Background", "yes")
         '设置自动缩放页面以适应打印范围
         reg.SetValue("Shrink_To_Fit", "yes")
+        reg.Close()
         Dim mybrowser As WebBrowser = New System.Windows.Forms.WebBrowser
         ' The file goes in TEMP when that variable is set, otherwise in the startup folder.
         If Environ("TEMP") <> "" Then strFileTemp = Environ("TEMP") + "\print.htm"
@@ -169,7 +173,7 @@ Public Class Database
                 strHTML = strHTML & "<tr>" & Chr(13) & Chr(10)
                 For k = 0 To DGV.Rows.Item(j).Cells.Count - 1
                     If DGV.Columns.Item(k).Visible Then
-                        strHTML = strHTML & "<td align=right height=24>" & DGV.Rows.Item(j).Cells.Item(k).Value.ToString.Replace(Chr(13), "<br>") & "</td>" & Chr(13) & Chr(10)
+                        strHTML = strHTML & "<td align=right height=24>" & Convert.ToString(DGV.Rows.Item(j).Cells.Item(k).Value).Replace(Chr(13), "<br>") & "</td>" & Chr(13) & Chr(10)
                     End If
                 Next k
                 strHTML = strHTML & "</tr>" & Chr(13) & Chr(10)
