@@ -117,10 +117,10 @@ Public Class FrmAH_YPPP
                     db.RunDelOrInsSQL("UPDATE 收费项目表 SET 农合代码='" & SqlText(dgvZX.Item("中心编码", dgvZX.CurrentCell.RowIndex).Value.ToString) & "',send=null WHERE 编码='" & SqlText(dgvInfo.Item("编码", dgvInfo.CurrentCell.RowIndex).Value.ToString) & "'")
                 End If
                 txtZXXM.Text = ""
-                ' The grid row index is used directly as the index into dv.Table, so both must
-                ' keep the same row order. Removing the row drops the newly linked item from the
+                ' The data row bound to the current grid row is removed from dv.Table, so the grid's
+                ' sort order does not matter. Removing the row drops the newly linked item from the
                 ' list without querying again.
-                dv.Table.Rows.RemoveAt(dgvInfo.CurrentCell.RowIndex)
+                dv.Table.Rows.Remove(CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView).Row)
                 ' The search box and the centre list then follow the row now highlighted.
                 dgvInfo_SelectionChanged(dgvInfo, EventArgs.Empty)
             End If
