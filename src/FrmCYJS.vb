@@ -259,7 +259,7 @@ Public Class FrmCYJS
 
     Private Sub dgvJB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJB.KeyPress
         Try
-            If dgvJB.RowCount > 1 Then
+            If e.KeyChar = Chr(13) And dgvJB.RowCount > 1 Then
                 Dim i As Integer = dgvJB.CurrentCell.RowIndex - 1
                 GetJB(i)
             End If
