@@ -274,6 +274,8 @@ Public Class FrmGS_MZBC
         txtJE.Text = 0
         txtZJE.Text = 0
         txtGRXH.Text = ""
+        txtZFY.Text = "0" : txtZFFY.Text = "0" : txtHLFY.Text = "0" : txtZHBC.Text = "0" : txtJJBC.Text = "0"
+        txtSJBC.Text = "0" : txtJTZH.Text = "0" : txtXYBC.Text = "0" : txtCaoYBC.Text = "0" : txtCYBC.Text = "0"
         txtLSH.Focus()
         txtLSH.SelectionStart = 6
     End Sub
@@ -300,11 +302,13 @@ Public Class FrmGS_MZBC
                 strResult = UpData("2")
                 If Strings.Left(strResult, 1).ToString = "0" Then
                     strSCCS = strResult.Split(";")
-                    ' The settlement number is written to every charge row of the serial in txtLSH
-                    ' only. Printing reads it back from ybjsh, so this update must come before the
+                    ' The settlement number is written to every charge row of each serial loaded in
+                    ' dtMX. Printing reads it back from ybjsh, so this update must come before the
                     ' print call.
-                    db.RunDelOrInsSQL("UPDATE [门诊收费记录表] SET [ybjsh]='" & strSCCS(1).ToString.Replace("'", "''") _
-                                      & "' WHERE [流水号]='" & txtLSH.Text.Replace("'", "''") & "'")
+                    For Each rLSH As DataRow In dtMX.DefaultView.ToTable(True, "流水号").Rows
+                        db.RunDelOrInsSQL("UPDATE [门诊收费记录表] SET [ybjsh]='" & strSCCS(1).ToString.Replace("'", "''") _
+                                          & "' WHERE [流水号]='" & rLSH("流水号").ToString.Replace("'", "''") & "'")
+                    Next
                     MessageBox.Show("门诊补偿结算成功，点确定后打印补偿单。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     ' Printing needs txtLSH and dtMX, so Clear must run after it.
                     Call btnPrint_Click(Nothing, Nothing)
@@ -695,6 +699,7 @@ Public Class FrmGS_MZBC
 
                     MessageBox.Show(strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             End Select
+            dtGRXX.Clear()
             Exit Sub
         End If
 
