@@ -126,10 +126,10 @@ Public Class FrmGS_RJZ
                     ' exist for the message below.
                     If Microsoft.VisualBasic.Left(strResult, 1).ToString = "0" Then
                         Module1.strSCCS = strResult.Split(";")
-                        ' Every charge row of the patient in txtZYH is marked '2', not only the
+                        ' Every charge row of the patient whose rows were sent is marked '2', not only the
                         ' rows just sent. GetMX lists only '0' rows, so these rows disappear from
                         ' the detail grid.
-                        db.RunDelOrInsSQL("UPDATE 病房收费记录表 SET 统筹结帐='2' WHERE 住院号='" & Me.txtZYH.Text.Replace("'", "''") & "'")
+                        db.RunDelOrInsSQL("UPDATE 病房收费记录表 SET 统筹结帐='2' WHERE 住院号='" & Me.dgvInfo("住院号", 0).Value.ToString.Replace("'", "''") & "'")
                         MessageBox.Show("日记账保存成功。" & vbCr & vbCr & "住院处方流水号:" & Module1.strSCCS(1).ToString & vbCr & "住院总费用:" & Module1.strSCCS(2).ToString & vbCr & "住院可补偿金额:" & Module1.strSCCS(3).ToString & vbCr & "住院自费费用:" & Module1.strSCCS(4).ToString, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Call GetBR()
                     Else
@@ -211,19 +211,23 @@ Public Class FrmGS_RJZ
     End Sub
 
     Private Sub txtZYH_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZYH.KeyPress
-        If e.KeyChar = Chr(13) And Me.txtZYH.Text <> "" Then
-            ' When the length is not 8, the number is padded behind the year's last two digits, so
-            ' 123 becomes YY000123. Double.Parse throws on non-numeric input.
-            If Me.txtZYH.Text.Trim.Length <> 8 Then Me.txtZYH.Text = Format(Double.Parse(Me.txtZYH.Text), Microsoft.VisualBasic.Right(Now.Year, 2) & "000000")
-            ' This query has no GROUP BY, so the aggregates return one row even when nothing
-            ' matches. The lookup also ignores the discharge and scheme filters used by GetBR.
-            dv = db.RunSelectSQL(strCol & " AND A.住院号='" & Me.txtZYH.Text.Replace("'", "''") & "' ")
-            Me.dgvBR.DataSource = dv
-            ' Clears the previous patient's details before btnMX_Click reloads them.
-            dt.Clear()
-            Me.txtSum.Text = ""
-            Call btnMX_Click(Nothing, Nothing)
-        End If
+        Try
+            If e.KeyChar = Chr(13) And Me.txtZYH.Text <> "" Then
+                ' When the length is not 8, the number is padded behind the year's last two digits, so
+                ' 123 becomes YY000123. Double.Parse throws on non-numeric input.
+                If Me.txtZYH.Text.Trim.Length <> 8 Then Me.txtZYH.Text = Format(Double.Parse(Me.txtZYH.Text), Microsoft.VisualBasic.Right(Now.Year, 2) & "000000")
+                ' This query has no GROUP BY, so the aggregates return one row even when nothing
+                ' matches. The lookup also ignores the discharge and scheme filters used by GetBR.
+                dv = db.RunSelectSQL(strCol & " AND A.住院号='" & Me.txtZYH.Text.Replace("'", "''") & "' ")
+                Me.dgvBR.DataSource = dv
+                ' Clears the previous patient's details before btnMX_Click reloads them.
+                dt.Clear()
+                Me.txtSum.Text = ""
+                Call btnMX_Click(Nothing, Nothing)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub btnMX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMX.Click
