@@ -123,15 +123,14 @@ Public Class FrmGS_RYDJ
                 ' A patient row is identified by admission number together with admission count.
                 dv = db.RunSelectSQL("SELECT * FROM 住院病人信息表 WHERE 住院号='" & SqlText(Me.txtZYH.Text.Trim) & "' AND 入院次数='" & SqlText(Me.txtRYCS.Text) & "'")
                 If dv.Count > 0 Then
-                    ' A null date makes CDate throw, and the fields after it stay unfilled.
-                    dtpRYRQ.Value = CDate(dv.Item(0).Item("入院日期"))
+                    dtpRYRQ.Value = If(IsDBNull(dv.Item(0).Item("入院日期")), Now, CDate(dv.Item(0).Item("入院日期")))
                     txtName.Text = dv.Item(0).Item("姓名").ToString
-                    txtSex.Text = dv.Item(0).Item("性别")
+                    txtSex.Text = dv.Item(0).Item("性别").ToString
                     txtAge.Text = dv.Item(0).Item("age").ToString
                     txtJBBM.Text = dv.Item(0).Item("jbbm").ToString
                     txtRYZD.Text = dv.Item(0).Item("jbmc").ToString
                     txtTel.Text = dv.Item(0).Item("tel").ToString
-                    dtpCSRQ.Value = CDate(dv.Item(0).Item("出生日期"))
+                    dtpCSRQ.Value = If(IsDBNull(dv.Item(0).Item("出生日期")), Now, CDate(dv.Item(0).Item("出生日期")))
 
                     txtNHDJH.Text = dv.Item(0).Item("jzbh").ToString
 
@@ -156,9 +155,23 @@ Public Class FrmGS_RYDJ
                     dvKs = db.RunSelectSQL("select 名称 from 科室医生表 where 类别=2 and 编码='" & dv.Item(0).Item("zzys").ToString & "'")
                     If dvKs.Count > 0 Then
                         txtYSXM.Text = dvKs.Item(0).Item("名称").ToString
+                    Else
+                        txtYSXM.Text = ""
                     End If
 
                     txtYLZH.Focus()
+                Else
+                    txtName.Text = ""
+                    txtSex.Text = ""
+                    txtAge.Text = ""
+                    txtJBBM.Text = ""
+                    txtRYZD.Text = ""
+                    txtTel.Text = ""
+                    txtNHDJH.Text = ""
+                    txtKS.Text = ""
+                    txtYSXM.Text = ""
+                    strJBBM = ""
+                    MessageBox.Show("未找到该住院号的病人信息。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
                 End If
             End If
         Catch ex As Exception
@@ -249,8 +262,8 @@ Public Class FrmGS_RYDJ
     ''' <remarks></remarks>
     Private Sub dgvJB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJB.KeyPress
         Try
-            If dgvJB.RowCount > 1 Then
-                ' Any key triggers this, not only Enter. The minus one assumes the key has already
+            If e.KeyChar = Chr(13) And dgvJB.RowCount > 1 Then
+                ' Only Enter triggers this. The minus one assumes the key has already
                 ' moved the current cell down a row. On the first row the index becomes -1, the
                 ' lookup throws, and the Catch reports it.
                 Dim i As Integer = dgvJB.CurrentCell.RowIndex - 1
@@ -441,7 +454,7 @@ Public Class FrmGS_RYDJ
                     Case Else
                         MessageBox.Show(strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                 End Select
-
+                dtGRXX.Clear()
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -495,7 +508,7 @@ Public Class FrmGS_RYDJ
                 Case Else
                     MessageBox.Show(strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             End Select
-
+            dtGRXX.Clear()
         End If
         ' The member list is hidden whatever the check returned.
         dgvJTCY.Visible = False
@@ -527,8 +540,8 @@ Public Class FrmGS_RYDJ
     ''' <remarks></remarks>
     Private Sub dgvJTCY_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJTCY.KeyPress
         Try
-            If dgvJTCY.RowCount > 1 Then
-                ' Same rule as dgvJB_KeyPress: any key triggers it, and the row is assumed to have
+            If e.KeyChar = Chr(13) And dgvJTCY.RowCount > 1 Then
+                ' Same rule as dgvJB_KeyPress: only Enter triggers it, and the row is assumed to have
                 ' moved down already.
                 Dim i As Integer = dgvJTCY.CurrentCell.RowIndex - 1
                 Call GetGRXX(i)
@@ -719,27 +732,31 @@ Public Class FrmGS_RYDJ
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
-        Dim read As HtmlElement
-        Dim doc As Object = WebBrowser1.Document
-        ' Clicks the reader button in the hosted page and then reads its cardNum input right away.
-        ' This relies on the page's click handler filling the input before Click returns.
-        read = doc.GetElementById("btnRead")
-        read.DomElement.Click()
-        Me.txtJM.Text = doc.GetElementById("cardNum").GetAttribute("value")
-        If Me.txtJM.Text <> "" Then
-            ' The card string is verified the same way as query type 2 and yields the new card
-            ' number.
-            strResult = GsExecute.Execute_sql("Check_Ylzh_Bulsh", Strings.Left(cboDQ.Text, 6) & "&" & txtJM.Text)
-            If Strings.Left(strResult, 1) = "0" Then
-                strSCCS = strResult.Split(";")
-                cboYLZH.SelectedIndex = 0
-                txtYLZH.Text = strSCCS(1)
-                MessageBox.Show("获取新医疗证号成功，请再次点击查询获取家庭成员信息。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Try
+            Dim read As HtmlElement
+            Dim doc As Object = WebBrowser1.Document
+            ' Clicks the reader button in the hosted page and then reads its cardNum input right away.
+            ' This relies on the page's click handler filling the input before Click returns.
+            read = doc.GetElementById("btnRead")
+            read.DomElement.Click()
+            Me.txtJM.Text = doc.GetElementById("cardNum").GetAttribute("value")
+            If Me.txtJM.Text <> "" Then
+                ' The card string is verified the same way as query type 2 and yields the new card
+                ' number.
+                strResult = GsExecute.Execute_sql("Check_Ylzh_Bulsh", Strings.Left(cboDQ.Text, 6) & "&" & txtJM.Text)
+                If Strings.Left(strResult, 1) = "0" Then
+                    strSCCS = strResult.Split(";")
+                    cboYLZH.SelectedIndex = 0
+                    txtYLZH.Text = strSCCS(1)
+                    MessageBox.Show("获取新医疗证号成功，请再次点击查询获取家庭成员信息。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Else
+                    MessageBox.Show(strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End If
             Else
-                MessageBox.Show(strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("未获取到读卡的加密串。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             End If
-        Else
-            MessageBox.Show("未获取到读卡的加密串。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-        End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 End Class
