@@ -88,7 +88,7 @@ Public Class FrmGS_XMDZ
 
                 ' The undone row no longer has a 农合代码, so it is dropped from the linked list
                 ' without a new query.
-                dv.Table.Rows.RemoveAt(Rowsnum)
+                dv.Table.Rows.Remove(CType(dgvInfo.Rows(Rowsnum).DataBoundItem, DataRowView).Row)
                 ' The search box and the centre list then follow the row now highlighted.
                 dgvInfo_SelectionChanged(dgvInfo, EventArgs.Empty)
                 MessageBox.Show("关联撤消成功。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -148,7 +148,7 @@ Public Class FrmGS_XMDZ
 
                 ' The row is removed locally, so the list keeps only rows that still match the
                 ' unlinked filter without running a new query.
-                dv.Table.Rows.RemoveAt(Rowsnum)
+                dv.Table.Rows.Remove(CType(dgvInfo.Rows(Rowsnum).DataBoundItem, DataRowView).Row)
                 ' The search box and the centre list then follow the row now highlighted.
                 dgvInfo_SelectionChanged(dgvInfo, EventArgs.Empty)
             End If
