@@ -119,8 +119,11 @@ Public Class FrmLY_CFSB
         Dim b, strCK As String
         txtOut.Clear()
         strRC = ""
+        GetMX(strZYH)
+        txtZYH.Text = strZYH
+        If dgvInfo.RowCount = 0 Then Exit Sub
         ' The progress value runs 0..RowCount-1. With no rows this maximum would be -1 and throws;
-        ' btnSC checks for rows before calling.
+        ' the check above returns first when the reloaded list is empty.
         pgbJD.Maximum = dgvInfo.RowCount - 1
         sr = "以下项目未上报成功：" & vbCrLf
         b = txtZYH.Text
