@@ -54,14 +54,14 @@ Public Class FrmLY_ZYDJ
                 ' must be set before the lookup.
                 dv = db.RunSelectSQL("SELECT * FROM 住院病人信息表 WHERE 住院号='" & SqlText(txtZYH.Text.Trim) & "' AND 入院次数='" & SqlText(txtRYCS.Text) & "'")
                 If dv.Count > 0 Then
-                    dtpRYRQ.Value = dv(0)("入院日期")
+                    dtpRYRQ.Value = If(IsDBNull(dv(0)("入院日期")), Now, CDate(dv(0)("入院日期")))
                     txtName.Text = dv(0)("姓名").ToString
-                    txtSex.Text = dv(0)("性别")
+                    txtSex.Text = dv(0)("性别").ToString
                     txtAge.Text = dv(0)("age").ToString
                     txtJBBM.Text = dv(0)("jbbm").ToString
                     txtJBMC.Text = dv(0)("jbmc").ToString
-                    txtCWH.Text = dv(0)("床位号")
-                    dtpCSRQ.Value = dv(0)("出生日期")
+                    txtCWH.Text = dv(0)("床位号").ToString
+                    dtpCSRQ.Value = If(IsDBNull(dv(0)("出生日期")), Now, CDate(dv(0)("出生日期")))
                     Dim dv2 As New DataView
                     ' 类别=1 rows hold departments and 类别=2 rows hold doctors. If no department name
                     ' is found, the raw department code is shown instead.
@@ -75,8 +75,23 @@ Public Class FrmLY_ZYDJ
                     dv2 = db.RunSelectSQL("select 名称 from 科室医生表 where 类别=2 and 编码='" + SqlText(dv(0)("zzys").ToString) + "'")
                     If dv2.Count > 0 Then
                         txtYSXM.Text = dv2(0)("名称").ToString
+                    Else
+                        txtYSXM.Text = ""
                     End If
                     txtSFZH.Text = dv(0)("sfzh").ToString
+                Else
+                    dtpRYRQ.Value = Now
+                    txtName.Text = ""
+                    txtSex.Text = ""
+                    txtAge.Text = ""
+                    txtJBBM.Text = ""
+                    txtJBMC.Text = ""
+                    txtCWH.Text = ""
+                    dtpCSRQ.Value = Now
+                    txtKS.Text = ""
+                    txtYSDM.Text = ""
+                    txtYSXM.Text = ""
+                    txtSFZH.Text = ""
                 End If
             End If
         Catch ex As Exception
@@ -220,7 +235,7 @@ Public Class FrmLY_ZYDJ
 
     Private Sub dgvJB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJB.KeyPress
         Try
-            If dgvJB.RowCount > 1 Then
+            If e.KeyChar = ChrW(13) AndAlso dgvJB.RowCount > 1 Then
                 ' Enter moves the current cell down a row before KeyPress fires, so the row above
                 ' is the one chosen.
                 Dim i As Integer = dgvJB.CurrentCell.RowIndex - 1
