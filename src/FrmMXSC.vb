@@ -268,22 +268,26 @@ Public Class FrmMXSC
     End Sub
 
     Private Sub txtZYH_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZYH.KeyPress
-        If e.KeyChar = Chr(13) And txtZYH.Text <> "" Then
-            If Not txtZYH.Text.Trim().Length = 8 Then
-                ' Any input that is not 8 characters is padded with the two-digit year plus zeros.
-                ' If the year ends in 25, input 123 becomes 25000123. Non-numeric input makes
-                ' Double.Parse throw.
-                txtZYH.Text = Format(Double.Parse(txtZYH.Text), Microsoft.VisualBasic.Right(Now.Year, 2) & "000000")
+        Try
+            If e.KeyChar = Chr(13) And txtZYH.Text <> "" Then
+                If Not txtZYH.Text.Trim().Length = 8 Then
+                    ' Any input that is not 8 characters is padded with the two-digit year plus zeros.
+                    ' If the year ends in 25, input 123 becomes 25000123. Non-numeric input makes
+                    ' Double.Parse throw.
+                    txtZYH.Text = Format(Double.Parse(txtZYH.Text), Microsoft.VisualBasic.Right(Now.Year, 2) & "000000")
+                End If
+                ' This search skips the discharge and category filters, so any admitted patient can be
+                ' found.
+                dv = db.RunSelectSQL(strCol_br & " AND A.住院号='" & SqlText(txtZYH.Text) & "' " & " GROUP BY A.住院号 ")
+                dgvBR.DataSource = dv
+                dt.Clear()
+                txtSum.Text = ""
+                ' If nothing matched, dgvBR is empty and the details stay cleared.
+                btnMX_Click(Nothing, Nothing)
             End If
-            ' This search skips the discharge and category filters, so any admitted patient can be
-            ' found.
-            dv = db.RunSelectSQL(strCol_br & " AND A.住院号='" & SqlText(txtZYH.Text) & "' " & " GROUP BY A.住院号 ")
-            dgvBR.DataSource = dv
-            dt.Clear()
-            txtSum.Text = ""
-            ' If nothing matched, dgvBR is empty and the details stay cleared.
-            btnMX_Click(Nothing, Nothing)
-        End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub btnMX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMX.Click
