@@ -313,7 +313,7 @@ Public Class FrmMZBX
             ' At least one row is always kept. Use Clear to empty the list.
             If dgvMX.RowCount > 1 Then
                 Dim Index As Integer = dgvMX.CurrentCell.RowIndex
-                dtMX.Rows.RemoveAt(Index)
+                dtMX.Rows.Remove(CType(dgvMX.Rows(Index).DataBoundItem, DataRowView).Row)
                 GetHJ()
             End If
         Catch ex As Exception
@@ -549,8 +549,9 @@ Public Class FrmMZBX
     Private Sub PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs)
         ' Prints one stored page per call and asks for more pages until every stream has been
         ' drawn.
-        Dim pageImage As New Metafile(m_streams(m_currentPageIndex))
-        ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        Using pageImage As New Metafile(m_streams(m_currentPageIndex))
+            ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        End Using
         m_currentPageIndex += 1
         ev.HasMorePages = (m_currentPageIndex < m_streams.Count)
     End Sub
@@ -695,6 +696,9 @@ Public Class FrmMZBX
                 ' The page index must return to 0 here, or the next print would start past the
                 ' last page.
                 m_currentPageIndex = 0
+                For Each stream As Stream In m_streams
+                    stream.Close()
+                Next
 
                 localReport.Dispose()
             End If
