@@ -140,14 +140,14 @@ Public Class FrmPrintJSBFD
                 Dim p87 As New ReportParameter("tb4", "0")
                 Me.ReportViewer1.LocalReport.SetParameters(p87)
             End If
-            If dtSKTJ.Compute("SUM(总医疗费用)", "医疗类别='大病保险'") IsNot DBNull.Value Then
-                Dim p86 As New ReportParameter("db1", dtSKTJ.Compute("COUNT(姓名)", "医疗类别='大病保险'").ToString)
+            If dtSKTJ.Compute("SUM(总医疗费用)", "大病补偿额>0") IsNot DBNull.Value Then
+                Dim p86 As New ReportParameter("db1", dtSKTJ.Compute("COUNT(姓名)", "大病补偿额>0").ToString)
                 Me.ReportViewer1.LocalReport.SetParameters(p86)
-                Dim p87 As New ReportParameter("db2", dtSKTJ.Compute("SUM(总医疗费用)", "医疗类别='大病保险'").ToString)
+                Dim p87 As New ReportParameter("db2", dtSKTJ.Compute("SUM(总医疗费用)", "大病补偿额>0").ToString)
                 Me.ReportViewer1.LocalReport.SetParameters(p87)
-                Dim p88 As New ReportParameter("db3", dtSKTJ.Compute("SUM(政策范围内费用)", "医疗类别='大病保险'").ToString)
+                Dim p88 As New ReportParameter("db3", dtSKTJ.Compute("SUM(政策范围内费用)", "大病补偿额>0").ToString)
                 Me.ReportViewer1.LocalReport.SetParameters(p88)
-                Dim p89 As New ReportParameter("db4", dtSKTJ.Compute("SUM(实际报销额)", "医疗类别='大病保险'").ToString)
+                Dim p89 As New ReportParameter("db4", dtSKTJ.Compute("SUM(实际报销额)", "大病补偿额>0").ToString)
                 Me.ReportViewer1.LocalReport.SetParameters(p89)
             Else
                 Dim p86 As New ReportParameter("db1", "0")
