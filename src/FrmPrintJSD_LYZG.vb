@@ -88,8 +88,8 @@ Public Class FrmPrintJSD_LYZG
             Dim douHJ As Double = 0
             Dim strFlag As String = ""
             ' Each distinct item name yields one summary row. A new row starts whenever the name
-            ' differs from the previous row's, so this relies on equal names sitting next to each
-            ' other in the ORDER BY 收费项目 order.
+            ' differs from the previous row's and has no summary row yet, so names need not sit
+            ' next to each other in the ORDER BY 收费项目 order.
             If dtTemp.Rows.Count > 0 Then
                 strFlag = dtTemp.Rows(0)("项目")
                 Dim dr As DataRow = dtJSD.NewRow()
@@ -105,9 +105,9 @@ Public Class FrmPrintJSD_LYZG
                 dtJSD.Rows.Add(dr)
             End If
             ' Row 0 was summarised above and matches strFlag, so this loop only emits rows when
-            ' the name changes.
+            ' the name changes to one not yet summarised.
             For Inr As Integer = 0 To dtTemp.Rows.Count - 1
-                If dtTemp.Rows(Inr)("项目") <> strFlag Then
+                If dtTemp.Rows(Inr)("项目") <> strFlag AndAlso dtJSD.Select("项目='" & dtTemp.Rows(Inr)("项目").ToString().Trim & "'").Length = 0 Then
                     Dim dr As DataRow = dtJSD.NewRow()
                     Dim strXM As String = dtTemp.Rows(Inr)("项目")
                     douHJ = dtTemp.Compute("sum(费用总额)", "项目='" & strXM.Trim & "'")
