@@ -27,7 +27,8 @@ Public Class GsExecute
     Public Shared Sub Login()
         Try
             ''登录方式'''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-            strResult = GsXnh.Update_Data_String("PROC_CHECK_USER", Database.strUSER_CODE & "&" & Database.strUSER_PASS, "&")
+            Dim strSep As String = PickSeparator(Database.strUSER_CODE, Database.strUSER_PASS)
+            strResult = GsXnh.Update_Data_String("PROC_CHECK_USER", Database.strUSER_CODE & strSep & Database.strUSER_PASS, strSep)
             ''invoke web service
             If Microsoft.VisualBasic.Left(strResult, 1) = "0" Then
                 blnLogin = True
@@ -72,6 +73,18 @@ Public Class GsExecute
 
         Return GsXnh.Update_Data_String(strSql, strParames, "&")
 
+    End Function
+
+    ''选择不出现在参数值中的分隔符
+    Public Shared Function PickSeparator(ByVal ParamArray values() As String) As String
+        For Each sep As String In New String() {"&", "~", "#", "!", "@", ",", ":", "`"}
+            Dim used As Boolean = False
+            For Each v As String In values
+                If v IsNot Nothing AndAlso v.Contains(sep) Then used = True
+            Next
+            If Not used Then Return sep
+        Next
+        Return "&"
     End Function
 
 End Class
