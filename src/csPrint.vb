@@ -88,6 +88,11 @@ Public Class csPrint
         Dim deviceInfo As String = "<DeviceInfo>  <OutputFormat>EMF</OutputFormat>  <PageWidth>" + dbWidth.ToString + "cm</PageWidth>  <PageHeight>" + dbHeight.ToString + "cm</PageHeight>  <MarginTop>" + dbTop.ToString + "cm</MarginTop>  <MarginLeft>" + dbLeft.ToString + "cm</MarginLeft>  <MarginRight>0cm</MarginRight>  <MarginBottom>" + dbBottom.ToString + "cm</MarginBottom></DeviceInfo>"
         Dim warnings As Warning() = Nothing
         ' A new list is made on each export, so pages from an earlier report are dropped.
+        If m_streams IsNot Nothing Then
+            For Each oldStream As Stream In m_streams
+                oldStream.Dispose()
+            Next
+        End If
         m_streams = New List(Of Stream)()
         report.Render("Image", deviceInfo, AddressOf CreateStream, warnings)
         ' The streams are rewound so that the Metafile reads each page from its start.
@@ -99,8 +104,9 @@ Public Class csPrint
     Public Shared Sub PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs)
         ' Each call draws the next page stretched to the full page bounds. It asks for another
         ' page until every stream has been used.
-        Dim pageImage As New Metafile(m_streams(m_currentPageIndex))
-        ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        Using pageImage As New Metafile(m_streams(m_currentPageIndex))
+            ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        End Using
         m_currentPageIndex += 1
         ev.HasMorePages = (m_currentPageIndex < m_streams.Count)
     End Sub
@@ -133,6 +139,9 @@ Public Class csPrint
         End If
         AddHandler printDoc.PrintPage, AddressOf PrintPage
         printDoc.Print()
+        For Each pageStream As Stream In m_streams
+            pageStream.Dispose()
+        Next
     End Sub
 
 
