@@ -194,18 +194,22 @@ Public Class FrmAH_FYMX
     End Sub
 
     Private Sub txtZYH_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZYH.KeyPress
-        If e.KeyChar = Chr(13) And Me.txtZYH.Text <> "" Then
-            ' Pads a short number to two year digits plus six digits. For example, "123" in 2024
-            ' becomes "24000123". Non-numeric text makes Double.Parse throw.
-            If Me.txtZYH.Text.Trim.Length <> 8 Then Me.txtZYH.Text = Format(Double.Parse(Me.txtZYH.Text), Microsoft.VisualBasic.Right(Now.Year, 2) & "000000")
-            ' No GROUP BY here, so the aggregate always returns exactly one row; when nothing
-            ' matches, its columns are NULL.
-            dv = db.RunSelectSQL(strCol & " AND A.住院号='" & Replace(Me.txtZYH.Text, "'", "''") & "' ")
-            Me.dgvBR.DataSource = dv
-            Me.dt.Clear()
-            Me.txtSum.Text = ""
-            Call btnMX_Click(Nothing, Nothing)
-        End If
+        Try
+            If e.KeyChar = Chr(13) And Me.txtZYH.Text <> "" Then
+                ' Pads a short number to two year digits plus six digits. For example, "123" in 2024
+                ' becomes "24000123". Non-numeric text makes Double.Parse throw.
+                If Me.txtZYH.Text.Trim.Length <> 8 Then Me.txtZYH.Text = Format(Double.Parse(Me.txtZYH.Text), Microsoft.VisualBasic.Right(Now.Year, 2) & "000000")
+                ' No GROUP BY here, so the aggregate always returns exactly one row; when nothing
+                ' matches, its columns are NULL.
+                dv = db.RunSelectSQL(strCol & " AND A.住院号='" & Replace(Me.txtZYH.Text, "'", "''") & "' ")
+                Me.dgvBR.DataSource = dv
+                Me.dt.Clear()
+                Me.txtSum.Text = ""
+                Call btnMX_Click(Nothing, Nothing)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub btnMX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMX.Click

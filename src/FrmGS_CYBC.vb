@@ -640,28 +640,32 @@ Public Class FrmGS_CYBC
     End Sub
 
     Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
-        Dim wbe As HtmlElement
-        Dim doc As Object = WebBrowser1.Document
-        ' WebBrowser1 must have loaded its page, and the page must contain elements with ids
-        ' btnRead and cardNum. Otherwise these calls fail, and this handler has no Try.
-        wbe = doc.GetElementById("btnRead")
-        wbe.DomElement.Click()
-        ' The card string is read right after the click, so the page's handler has to set cardNum
-        ' synchronously.
-        txtJM.Text = doc.GetElementById("cardNum").GetAttribute("value")
-        If txtJM.Text <> "" Then
-            strResult = GsExecute.Execute_sql("Check_Ylzh_Bulsh", Microsoft.VisualBasic.Left(cboDQ.Text, 6) + "&" + txtJM.Text)
-            If Microsoft.VisualBasic.Left(strResult, 1) = "0" Then
-                strSCCS = strResult.Split(";")
-                cboYLZH.SelectedIndex = 0
-                txtYLZH.Text = strSCCS(1)
-                MessageBox.Show("获取新医疗证号成功，请再次点击查询获取家庭成员信息。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Try
+            Dim wbe As HtmlElement
+            Dim doc As Object = WebBrowser1.Document
+            ' WebBrowser1 must have loaded its page, and the page must contain elements with ids
+            ' btnRead and cardNum. Otherwise these calls fail, and the Catch shows the error.
+            wbe = doc.GetElementById("btnRead")
+            wbe.DomElement.Click()
+            ' The card string is read right after the click, so the page's handler has to set cardNum
+            ' synchronously.
+            txtJM.Text = doc.GetElementById("cardNum").GetAttribute("value")
+            If txtJM.Text <> "" Then
+                strResult = GsExecute.Execute_sql("Check_Ylzh_Bulsh", Microsoft.VisualBasic.Left(cboDQ.Text, 6) + "&" + txtJM.Text)
+                If Microsoft.VisualBasic.Left(strResult, 1) = "0" Then
+                    strSCCS = strResult.Split(";")
+                    cboYLZH.SelectedIndex = 0
+                    txtYLZH.Text = strSCCS(1)
+                    MessageBox.Show("获取新医疗证号成功，请再次点击查询获取家庭成员信息。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Else
+                    MessageBox.Show(strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                End If
             Else
-                MessageBox.Show(strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                MessageBox.Show("未获取到读卡的加密串。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             End If
-        Else
-            MessageBox.Show("未获取到读卡的加密串。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-        End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub GetBCLB(ByVal i As Integer)

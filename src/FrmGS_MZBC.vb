@@ -824,28 +824,32 @@ Public Class FrmGS_MZBC
     ''' with ID cardNum yields the card string.
     ''' </summary>
     Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
-        '首先加载网页文件D:\ReadCard.htm
-        Dim ele As HtmlElement
-        Dim doc As Object = WebBrowser1.Document
-        ele = doc.GetElementById("btnRead")
-        ele.DomElement.Click()
-        txtJM.Text = doc.GetElementById("cardNum").GetAttribute("value")
+        Try
+            '首先加载网页文件D:\ReadCard.htm
+            Dim ele As HtmlElement
+            Dim doc As Object = WebBrowser1.Document
+            ele = doc.GetElementById("btnRead")
+            ele.DomElement.Click()
+            txtJM.Text = doc.GetElementById("cardNum").GetAttribute("value")
 
-        If txtJM.Text <> "" Then
-            ' The card string goes through the same lookup as query type 2, and the result is
-            ' turned into a new card number.
-            strResult = GsExecute.Execute_sql("Check_Ylzh_Bulsh", Strings.Left(cboDQ.Text, 6) & "&" & txtJM.Text)
-            If Strings.Left(strResult, 1) = "0" Then
-                strSCCS = strResult.Split(";")
-                cboYLZH.SelectedIndex = 0
-                txtYLZH.Text = strSCCS(1)
-                MessageBox.Show("获取新医疗证号成功，请再次点击查询获取家庭成员信息。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If txtJM.Text <> "" Then
+                ' The card string goes through the same lookup as query type 2, and the result is
+                ' turned into a new card number.
+                strResult = GsExecute.Execute_sql("Check_Ylzh_Bulsh", Strings.Left(cboDQ.Text, 6) & "&" & txtJM.Text)
+                If Strings.Left(strResult, 1) = "0" Then
+                    strSCCS = strResult.Split(";")
+                    cboYLZH.SelectedIndex = 0
+                    txtYLZH.Text = strSCCS(1)
+                    MessageBox.Show("获取新医疗证号成功，请再次点击查询获取家庭成员信息。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Else
+                    MessageBox.Show(strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End If
             Else
-                MessageBox.Show(strResult, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show("未获取到读卡的加密串。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
             End If
-        Else
-            MessageBox.Show("未获取到读卡的加密串。", Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-        End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
 

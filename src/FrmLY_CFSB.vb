@@ -278,22 +278,26 @@ Public Class FrmLY_CFSB
     End Sub
 
     Private Sub txtZYH_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZYH.KeyPress
-        If e.KeyChar = Chr(13) And txtZYH.Text <> "" Then
-            ' A number that is not 8 characters is padded behind the two-digit year. For example,
-            ' 123 in a year ending 25 becomes 25000123. Non-numeric text throws here.
-            If txtZYH.Text.Trim.Length <> 8 Then
-                txtZYH.Text = Format(Double.Parse(txtZYH.Text), Strings.Right(Now.Year, 2) & "000000")
+        Try
+            If e.KeyChar = Chr(13) And txtZYH.Text <> "" Then
+                ' A number that is not 8 characters is padded behind the two-digit year. For example,
+                ' 123 in a year ending 25 becomes 25000123. Non-numeric text throws here.
+                If txtZYH.Text.Trim.Length <> 8 Then
+                    txtZYH.Text = Format(Double.Parse(txtZYH.Text), Strings.Right(Now.Year, 2) & "000000")
 
+                End If
+                ' Unlike GetBR, this search does not filter on discharge or 医保, so any patient with
+                ' charges is found.
+                dv = db.RunSelectSQL("SELECT MAX(A.住院号) AS 住院号,MAX(A.姓名) AS 姓名,MAX(A.性别) AS 性别,MAX(A.age) AS 年龄,SUM(B.金额) AS 金额,MAX(yblx) AS 人员类别,MAX(jzbh) AS jzbh,MAX(保险证号) AS 保险证号 FROM 住院病人信息表 AS A,病房收费记录表 AS B WHERE A.住院号=B.住院号 AND A.住院号='" & SqlStr(txtZYH.Text) & "' GROUP BY A.住院号 ")
+                dgvBR.DataSource = dv
+                dt.Clear()
+                txtSum.Text = ""
+                Call btnMX_Click(Nothing, Nothing)
             End If
-            ' Unlike GetBR, this search does not filter on discharge or 医保, so any patient with
-            ' charges is found.
-            dv = db.RunSelectSQL("SELECT MAX(A.住院号) AS 住院号,MAX(A.姓名) AS 姓名,MAX(A.性别) AS 性别,MAX(A.age) AS 年龄,SUM(B.金额) AS 金额,MAX(yblx) AS 人员类别,MAX(jzbh) AS jzbh,MAX(保险证号) AS 保险证号 FROM 住院病人信息表 AS A,病房收费记录表 AS B WHERE A.住院号=B.住院号 AND A.住院号='" & SqlStr(txtZYH.Text) & "' GROUP BY A.住院号 ")
-            dgvBR.DataSource = dv
-            dt.Clear()
-            txtSum.Text = ""
-            Call btnMX_Click(Nothing, Nothing)
-        End If
 
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub btnMX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMX.Click
