@@ -2,17 +2,10 @@ Public Class FrmTest
     Dim Gsnh As New gsNh.Data_Update_IPortTypeClient
     Dim strResult As String
     Private Sub btnTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTest.Click
-        Dim strSep As String = PickSeparator(txtUser.Text & txtPwd.Text)
+        Dim strSep As String = GsExecute.PickSeparator(txtUser.Text, txtPwd.Text)
         strResult = Gsnh.Update_Data_String("PROC_CHECK_USER", txtUser.Text & strSep & txtPwd.Text, strSep)
         txtMsg.Text = strResult
     End Sub
-
-    Private Function PickSeparator(ByVal text As String) As String
-        For Each sep As String In New String() {"&", "|", "^", "~", "#", "`"}
-            If Not text.Contains(sep) Then Return sep
-        Next
-        Return "&"
-    End Function
 
     Private Sub btnCard_Click(sender As System.Object, e As System.EventArgs) Handles btnCard.Click
         ' Takes the six-digit code before the tab in each region item, e.g. "620100" from
