@@ -240,8 +240,8 @@ Partial Public Class FrmAH_CYDJ
 
     Private Sub dgvJB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJB.KeyPress
         Try
-            If dgvJB.RowCount > 1 Then
-                ' Any key press picks the row above the current cell, not only Enter.
+            If e.KeyChar = Chr(13) And dgvJB.RowCount > 1 Then
+                ' Enter picks the row above the current cell.
                 Dim i As Integer = dgvJB.CurrentCell.RowIndex - 1
                 GetJB(i)
             End If
@@ -790,7 +790,7 @@ Partial Public Class FrmAH_CYDJ
 
     Private Sub dgvMember_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles dgvMember.KeyPress
         Try
-            GetMember(dgvMember.CurrentCell.RowIndex - 1)
+            If e.KeyChar = Chr(13) Then GetMember(dgvMember.CurrentCell.RowIndex - 1)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -572,9 +572,9 @@ Partial Public Class FrmAH_MZBX
     End Sub
     Private Sub dgvJB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJB.KeyPress
         Try
-            If dgvJB.RowCount > 1 Then
-                ' Any key, not only Enter, picks the row above the current cell. On the first row
-                ' the index is -1, and the resulting error is caught and shown.
+            If e.KeyChar = Chr(13) And dgvJB.RowCount > 1 Then
+                ' Enter picks the row above the current cell. On the first row the index is -1,
+                ' and the resulting error is caught and shown.
                 Dim i As Integer = dgvJB.CurrentCell.RowIndex - 1
                 GetJB(i)
             End If
@@ -1090,9 +1090,9 @@ Partial Public Class FrmAH_MZBX
 
     Private Sub dgvMember_KeyPress(sender As Object, e As KeyPressEventArgs) Handles dgvMember.KeyPress
         Try
-            ' Uses the row above the current cell. When the current cell is on row 0 this passes
-            ' -1, so Item throws and the Catch shows the message.
-            GetMember(dgvMember.CurrentCell.RowIndex - 1)
+            ' Enter uses the row above the current cell. When the current cell is on row 0 this
+            ' passes -1, so Item throws and the Catch shows the message.
+            If e.KeyChar = Chr(13) Then GetMember(dgvMember.CurrentCell.RowIndex - 1)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -355,7 +355,7 @@ Public Class FrmGS_CYBC
 
     Private Sub dgvJB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJB.KeyPress
         Try
-            If dgvJB.RowCount > 1 Then
+            If e.KeyChar = Chr(13) And dgvJB.RowCount > 1 Then
                 GetJB(dgvJB.CurrentCell.RowIndex - 1)
             End If
         Catch ex As Exception
@@ -630,7 +630,7 @@ Public Class FrmGS_CYBC
 
     Private Sub dgvJTCY_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJTCY.KeyPress
         Try
-            If dgvJTCY.RowCount > 1 Then
+            If e.KeyChar = Chr(13) And dgvJTCY.RowCount > 1 Then
                 Dim i As Integer = dgvJTCY.CurrentCell.RowIndex - 1
                 GetGRXX(i)
             End If
@@ -687,7 +687,7 @@ Public Class FrmGS_CYBC
 
     Private Sub dgvBCLB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvBCLB.KeyPress
         Try
-            If dgvBCLB.RowCount > 1 Then
+            If e.KeyChar = Chr(13) And dgvBCLB.RowCount > 1 Then
                 GetBCLB(dgvBCLB.CurrentCell.RowIndex - 1)
             End If
         Catch ex As Exception

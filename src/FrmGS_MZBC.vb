@@ -409,7 +409,7 @@ Public Class FrmGS_MZBC
 
     Private Sub dgvJB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJB.KeyPress
         Try
-            If dgvJB.RowCount > 1 Then
+            If e.KeyChar = Chr(13) And dgvJB.RowCount > 1 Then
                 ' Enter has already moved the current cell down one row when KeyPress fires, so
                 ' the previous row is the one meant.
                 Call GetJB(dgvJB.CurrentCell.RowIndex - 1)
@@ -761,7 +761,7 @@ Public Class FrmGS_MZBC
     End Sub
     Private Sub dgvJTCY_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJTCY.KeyPress
         Try
-            If dgvJTCY.RowCount > 1 Then
+            If e.KeyChar = Chr(13) And dgvJTCY.RowCount > 1 Then
                 ' Enter has already moved the current cell down one row when KeyPress fires, so
                 ' the previous row is taken.
                 Dim i As Integer = dgvJTCY.CurrentCell.RowIndex - 1
@@ -794,7 +794,7 @@ Public Class FrmGS_MZBC
 
     Private Sub dgvBCLB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvBCLB.KeyPress
         Try
-            If dgvBCLB.RowCount > 1 Then
+            If e.KeyChar = Chr(13) And dgvBCLB.RowCount > 1 Then
                 ' Enter has already moved the current cell down one row when KeyPress fires, so
                 ' the previous row is taken.
                 Call GetBCLB(dgvBCLB.CurrentCell.RowIndex - 1)

@@ -489,7 +489,7 @@ MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
     End Sub
     Private Sub dgvJB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJB.KeyPress
         Try
-            If dgvJB.RowCount > 1 Then
+            If e.KeyChar = Chr(13) And dgvJB.RowCount > 1 Then
                 ' Takes the row above the current cell.
                 Dim i As Integer = dgvJB.CurrentCell.RowIndex - 1
                 GetJB(i)

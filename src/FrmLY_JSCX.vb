@@ -1026,7 +1026,7 @@ Partial Public Class FrmLY_JSCX
 
     Private Sub dgvJB_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJB.KeyPress
         Try
-            If dgvJB.RowCount > 1 Then
+            If e.KeyChar = Chr(13) And dgvJB.RowCount > 1 Then
                 '得到当前单元格行索引
                 Dim iRowIndex As Integer = dgvJB.CurrentCell.RowIndex - 1
                 GetJB(iRowIndex)

@@ -607,7 +607,7 @@ Private Shared Function CardTrans(ByVal InStr() As Byte, ByVal OutStr() As Byte)
 
     Private Sub dgvJB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJB.KeyPress
         Try
-            If dgvJB.RowCount > 1 Then
+            If e.KeyChar = Chr(13) And dgvJB.RowCount > 1 Then
                 Dim Index As Integer = dgvJB.CurrentCell.RowIndex - 1
                 GetJB(Index)
             End If

@@ -230,8 +230,8 @@ Public Class FrmRYDJ
     '------------------选择后键盘回车-----------------------
     Private Sub dgvJB_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgvJB.KeyPress
         Try
-            If dgvJB.RowCount > 1 Then
-                ' Takes the row above the current cell, and any key triggers it, not only Enter.
+            If e.KeyChar = Chr(13) And dgvJB.RowCount > 1 Then
+                ' Takes the row above the current cell, and only Enter triggers it.
                 ' On the first row the index is -1 and the lookup throws into the Catch.
                 Dim i As Integer = dgvJB.CurrentCell.RowIndex - 1
                 GetJB(i)
