@@ -323,9 +323,7 @@ Partial Public Class FrmAH_MZBX
         Try
             If dgvInfo.RowCount > 1 Then
                 Dim i = dgvInfo.CurrentCell.RowIndex
-                ' The grid's row index is used directly as the dtMX row index, which holds only
-                ' while the grid shows dtMX unsorted.
-                dtMX.Rows.RemoveAt(i)
+                dtMX.Rows.Remove(CType(dgvInfo.Rows(i).DataBoundItem, DataRowView).Row)
                 GetHJ()
             End If
         Catch ex As Exception

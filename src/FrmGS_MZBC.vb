@@ -199,9 +199,8 @@ Public Class FrmGS_MZBC
         Try
             If dgvInfo.RowCount > 1 Then
                 Dim i As Integer = dgvInfo.CurrentCell.RowIndex
-                ' The grid row index is used as the dtMX row index, so both must be in the same
-                ' order. The last remaining row cannot be deleted here; use Clear instead.
-                dtMX.Rows.RemoveAt(i)
+                ' The last remaining row cannot be deleted here; use Clear instead.
+                dtMX.Rows.Remove(CType(dgvInfo.Rows(i).DataBoundItem, DataRowView).Row)
                 '显示合计
                 Call GetHJ()
             End If

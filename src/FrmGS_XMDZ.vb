@@ -172,7 +172,7 @@ Public Class FrmGS_XMDZ
 
             dv = db.RunSelectSQL(strSql)
 
-            ' dv is kept with dt as its Table, so RemoveAt in the other handlers still works after
+            ' dv is kept with dt as its Table, so Remove in the other handlers still works after
             ' this grid is bound to dt.
             dt = dv.Table
 

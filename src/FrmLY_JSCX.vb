@@ -1329,9 +1329,7 @@ Partial Public Class FrmLY_JSCX
                     ' yb_ly_jsxx2016. The allocation query keeps only zt='0', so the settlement
                     ' drops out of that report.
                     db.RunDelOrInsSQL("UPDATE [yb_ly_jsxx2016] SET [zt]='撤消' WHERE id='" & Replace(dgvInfo.Item("ID", num).Value.ToString, "'", "''") & "'")
-                    ' The grid row index is also used as the index into dv.Table, so the two must
-                    ' list rows in the same order.
-                    dv.Table.Rows.RemoveAt(num)
+                    dv.Table.Rows.Remove(CType(dgvInfo.Rows(num).DataBoundItem, DataRowView).Row)
                 End If
             End If
         Catch ex As Exception

@@ -292,7 +292,7 @@ Private Shared Function CardTrans(ByVal InStr() As Byte, ByVal OutStr() As Byte)
         Try
             If dgvInfo.RowCount > 1 Then
                 Dim Index As Integer = dgvInfo.CurrentCell.RowIndex
-                dtMX.Rows.RemoveAt(Index)
+                dtMX.Rows.Remove(CType(dgvInfo.Rows(Index).DataBoundItem, DataRowView).Row)
                 GetHJ()
             End If
         Catch ex As Exception

@@ -163,9 +163,8 @@ Public Class FrmXMDZ
                 End If
                 txtZXXM.Text = ""
                 ' Only the in-memory row is removed, so the linked item leaves the list without a
-                ' re-query. The grid row index is used as an index into dv.Table, so the grid must
-                ' show that table's rows in their own order.
-                dv.Table.Rows.RemoveAt(dgvInfo.CurrentCell.RowIndex)
+                ' re-query.
+                dv.Table.Rows.Remove(CType(dgvInfo.CurrentRow.DataBoundItem, DataRowView).Row)
                 ' The search box and the centre list then follow the row now highlighted.
                 dgvInfo_SelectionChanged(dgvInfo, EventArgs.Empty)
             End If
