@@ -160,14 +160,14 @@ Partial Public Class FrmAH_CYDJ
                 ' literals. The lookup needs both the admission number and the admission count.
                 dv = db.RunSelectSQL("SELECT * FROM 住院病人信息表 WHERE 住院号='" & Replace(txtZYH.Text.Trim, "'", "''") & "' AND 入院次数='" & Replace(txtRYCS.Text, "'", "''") & "'")
                 If dv.Count > 0 Then
-                    dtpRYRQ.Value = dv(0)("入院日期")
+                    dtpRYRQ.Value = If(IsDBNull(dv(0)("入院日期")), Now, CDate(dv(0)("入院日期")))
                     txtName.Text = dv(0)("姓名").ToString
-                    txtSex.Text = dv(0)("性别")
+                    txtSex.Text = dv(0)("性别").ToString
                     txtAge.Text = dv(0)("age").ToString
                     txtJBBM.Text = dv(0)("jbbm").ToString
                     txtRYZD.Text = dv(0)("jbmc").ToString
                     txtTel.Text = dv(0)("tel").ToString
-                    dtpCSRQ.Value = dv(0)("出生日期")
+                    dtpCSRQ.Value = If(IsDBNull(dv(0)("出生日期")), Now, CDate(dv(0)("出生日期")))
                     txtNHDJH.Text = dv(0)("jzbh").ToString
                     ' strJBBM holds the diagnosis code sent to the insurer, while txtJBBM shows
                     ' text for the user. After a pick, txtJBBM shows the name, not the code.

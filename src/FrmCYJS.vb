@@ -71,10 +71,10 @@ Public Class FrmCYJS
                     txtGRBM.Text = dv(0)("保险证号").ToString
                     strJBBM = dv(0)("jbbm").ToString
                     txtRYCS.Text = dv(0)("入院次数")
-                    txtName.Text = dv(0)("姓名")
-                    txtSex.Text = dv(0)("性别")
+                    txtName.Text = dv(0)("姓名").ToString
+                    txtSex.Text = dv(0)("性别").ToString
                     txtAge.Text = dv(0)("age").ToString
-                    dtpRYRQ.Value = dv(0)("入院日期")
+                    dtpRYRQ.Value = If(IsDBNull(dv(0)("入院日期")), Now, CDate(dv(0)("入院日期")))
                     ' Only a row already marked discharged with "1" keeps its stored discharge
                     ' date; otherwise the picker starts at the current time.
                     If dv(0)("已出院").ToString = "1" Then
@@ -82,7 +82,7 @@ Public Class FrmCYJS
                     Else
                         dtpCYRQ.Value = Now
                     End If
-                    txtAds.Text = dv(0)("住址")
+                    txtAds.Text = dv(0)("住址").ToString
 
                     strGRBH = dv(0)("保险证号").ToString
                     ' strJBBM starts as the stored diagnosis code and is replaced only when a row

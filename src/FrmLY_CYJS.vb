@@ -228,17 +228,17 @@ Partial Public Class FrmLY_CYJS
                 dv = db.RunSelectSQL("SELECT * FROM 住院病人信息表 WHERE 住院号='" & SqlEsc(txtZYH.Text.Trim) & "' AND 入院次数='" & SqlEsc(txtRYCS.Text) & "' ")
                 If dv.Count > 0 Then
                     txtRYCS.Text = dv(0)("入院次数")
-                    txtName.Text = dv(0)("姓名")
-                    txtSex.Text = dv(0)("性别")
+                    txtName.Text = dv(0)("姓名").ToString
+                    txtSex.Text = dv(0)("性别").ToString
                     txtAge.Text = dv(0)("age").ToString
-                    dtpRYRQ.Value = dv(0)("入院日期")
+                    dtpRYRQ.Value = If(IsDBNull(dv(0)("入院日期")), Now, CDate(dv(0)("入院日期")))
                     ' When 已出院 is "1", the stored discharge date is kept. Otherwise the current
                     ' time is used.
                     If dv(0)("已出院").ToString = "1" Then   ''为1不是护士登记的不变其金额
                         dtpCYRQ.Value = dv(0)("出院日期")
                     Else : dtpCYRQ.Value = Now()
                     End If
-                    txtAds.Text = dv(0)("住址")
+                    txtAds.Text = dv(0)("住址").ToString
                     txtHZLB.Text = dv(0)("brlb").ToString
                     strGRBH = dv(0)("保险证号").ToString    ''得到个人编号
                     strJBBM = dv(0)("jbbm").ToString

@@ -70,14 +70,14 @@ Public Class FrmRYDJ
                 dv = db.RunSelectSQL("SELECT * FROM 住院病人信息表 WHERE 住院号='" & Replace(txtZYH.Text.Trim, "'", "''") & "' AND 入院次数='" & Replace(txtRYCS.Text, "'", "''") & "'")
                 If dv.Count > 0 Then
                     Me.txtGRBM.Text = dv.Item(0).Item("ylzh").ToString
-                    Me.dtpRYRQ.Value = dv.Item(0).Item("入院日期")
+                    Me.dtpRYRQ.Value = If(IsDBNull(dv.Item(0).Item("入院日期")), Now, CDate(dv.Item(0).Item("入院日期")))
                     Me.txtName.Text = dv.Item(0).Item("姓名").ToString
-                    Me.txtSex.Text = dv.Item(0).Item("性别")
+                    Me.txtSex.Text = dv.Item(0).Item("性别").ToString
                     Me.txtAge.Text = dv.Item(0).Item("age").ToString
                     Me.txtJBBM.Text = dv.Item(0).Item("jbbm").ToString
                     Me.txtJBMC.Text = dv.Item(0).Item("jbmc").ToString
-                    Me.txtCWH.Text = dv.Item(0).Item("床位号")
-                    Me.dtpCSRQ.Value = dv.Item(0).Item("出生日期")
+                    Me.txtCWH.Text = dv.Item(0).Item("床位号").ToString
+                    Me.dtpCSRQ.Value = If(IsDBNull(dv.Item(0).Item("出生日期")), Now, CDate(dv.Item(0).Item("出生日期")))
                     Me.txtJYLSH.Text = dv.Item(0).Item("jzbh").ToString
                     Dim dv1 As New DataView
                     ' Category 1 rows hold departments. If no name is found, the raw department
