@@ -132,6 +132,11 @@ Public Class GansuTests
         Type(f, "txtJBMC", "GXY")
         Ui.Key(f, "txtJBMC", ChrW(13))
         Assert.Equal("验证成功", Pick(f, "dgvJB", 0))
+        Ui.Families(f, "btnFind", "dgvJTCY", ("620103000108", 1))         ' a member the centre refuses leaves none to settle
+        Assert.Equal("此病人在本院已经做过入院登记。", Pick(f, "dgvJTCY", 0))
+        Assert.Equal("请先验证住院信息后再操作。", Press(f, "btnYJS"))
+        Ui.Families(f, "btnFind", "dgvJTCY", ("620103000109", 1))
+        Pick(f, "dgvJTCY", 0) : Pick(f, "dgvBCLB", 1)
         Assert.StartsWith("门诊补偿试算成功", Press(f, "btnYJS"))
         Assert.Equal("31.25", Text(f, "txtSJBC"))
         Type(f, "txtZFY", "1.00")                                         ' figures that differ from the trial are refused
@@ -139,6 +144,7 @@ Public Class GansuTests
         Type(f, "txtZFY", "102.50")
         Assert.Equal("门诊补偿结算成功，点确定后打印补偿单。", Press(f, "btnJS"))
         Assert.True(Ui.Printed())
+        Assert.Equal("0", Text(f, "txtSJBC"))                            ' the next patient starts without this one's trial figures
         Dim jsh = Scalar("SELECT ybjsh FROM 门诊收费记录表 WHERE 流水号='2026121400000106'")
         Assert.StartsWith("MZ", jsh)
         Type(f, "txtLSH", "2026121400000106")
