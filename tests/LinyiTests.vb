@@ -67,6 +67,7 @@ Public Class LinyiTests
         Dim f = Ui.Open("FrmLY_CFSB")
         T(f, "txtZYH").Text = "26000402"
         Ui.Key(f, "txtZYH", ChrW(13))
+        T(f, "txtZYH").Text = "26000403"                                  ' typed but not looked up: the listed patient's charges are sent
         Ui.Click(f, "btnSC")
         Said("明细上报结束")
         Assert.Equal(3, Ui.Sql("SELECT * FROM yb_ly_cfsb WHERE zyh='26000402'").Count)
