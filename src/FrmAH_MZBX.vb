@@ -446,9 +446,11 @@ Partial Public Class FrmAH_MZBX
                         msg = "操作成功。"
                         strSettlementNo = FromBase64String(rt.clinicRedeemNo)
                         txtOut.Text = strSettlementNo
-                        ' The settlement number is saved on the visit so it is linked to the
-                        ' billing record.
-                        db.RunDelOrInsSQL("UPDATE 门诊收费记录表 SET ybjsh='" + Replace(strSettlementNo, "'", "''") + "' WHERE 流水号='" + Replace(txtLSH.Text, "'", "''") + "'")
+                        ' The settlement number is saved on each loaded serial so it is linked to
+                        ' the billing records.
+                        For Each rLSH As DataRow In dtMX.DefaultView.ToTable(True, "流水号").Rows
+                            db.RunDelOrInsSQL("UPDATE 门诊收费记录表 SET ybjsh='" + Replace(strSettlementNo, "'", "''") + "' WHERE 流水号='" + Replace(rLSH("流水号").ToString, "'", "''") + "'")
+                        Next
                         MessageBox.Show("门诊补偿核算成功。" & vbCrLf & "门诊补偿单号：" & strSettlementNo, Database.strDialog, MessageBoxButtons.OK, MessageBoxIcon.Information)
                         txtZFY.Text = FromBase64String(rt.totalCosts)
                         txtTCFY.Text = FromBase64String(rt.enableMoney)
