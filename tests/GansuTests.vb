@@ -102,6 +102,7 @@ Public Class GansuTests
         Dim info = Ui.Ctl(Of DataGridView)(f, "dgvInfo")
         Assert.Equal("620103900106", Text(f, "txtDJH"))
         Assert.Equal(205, info.RowCount)                                 ' three batches: rows 0-100, 101-200 and 201-204
+        Type(f, "txtZYH", "26000107")                                    ' typed but not looked up: the sent rows are marked
         Dim saved = Press(f, "btnSC")
         Assert.Contains("住院总费用:1095.00", saved)
         Assert.Contains("住院自费费用:40.00", saved)
@@ -111,6 +112,7 @@ Public Class GansuTests
         Assert.Equal("0", Scalar("SELECT 统筹结帐 FROM 病房收费记录表 WHERE ID=102"))      ' row 1: the first item line
         Assert.Contains("撤消失败", Press(f, "btnOne"))
         Assert.EndsWith("项目全部撤消成功。", Press(f, "btnDel"))
+        Type(f, "txtZYH", "26000106")
         Assert.EndsWith("病人费用重置成功。", Press(f, "btnAll"))
         Assert.Equal("0", Scalar("SELECT COUNT(*) FROM 病房收费记录表 WHERE 住院号='26000106' AND 统筹结帐<>'0'"))
         Ui.Close(f)
