@@ -236,8 +236,11 @@ Public Class AnhuiTests
         Assert.Equal(2, info.RowCount)
         Assert.Equal({"32.50", "MZ0220"}, {Text(f, "txtJE"), Text(f, "txtClinicNo")})
         Assert.Equal("11", Ui.Ctl(Of ComboBox)(f, "cboBCLX").SelectedValue)
+        info.Sort(info.Columns("金额"), System.ComponentModel.ListSortDirection.Descending)   ' as a header click does
+        info.CurrentCell = info.Rows(0).Cells(0)
         Ui.Click(f, "tsbDel")
         Assert.Equal(1, info.RowCount)
+        Assert.Equal("12.50", Text(f, "txtJE"))                            ' the 20.00 line on top went
         Ui.Click(f, "tsbClear")
         Assert.Equal(0, info.RowCount)
         Ui.Close(f)
