@@ -18,101 +18,101 @@ Module Anhui
         Dim content = If(name = "inpCancelFee" OrElse name = "cliCancelFee" OrElse name = "matchUpdate", Nothing, New XElement("return"))
         Select Case name
             Case "getPersonInfo"
-                Dim rows = Db.Rows("SELECT m.*, f.* FROM ah_member m JOIN ah_family f ON f.familyNo = m.familyNo WHERE f.bookNo = @p0 OR m.cardNo = @p0 ORDER BY m.memberNo", A("bookno"))
-                Need(rows.Count > 0, "未找到该医疗证号的参合信息：" & A("bookno"))
-                content.Add(rows.Select(Function(r) Item("MemberList", F("memberNO", r!memberNo), F("name", r!name), F("countryTeamCode", r!teamCode),
-                    F("familySysno", r!familyNo), F("sexId", r!sexId), F("idcardNo", r!idcardNo), F("age", Age(r!birthday)), F("birthday", r!birthday),
-                    F("bookNo", r!bookNo), F("cardNo", r!cardNo), F("familyAddress", r!address), F("tel", r!tel), F("ideName", r!ideName))))
+                Dim rows = Db.Rows("SELECT m.*, f.* FROM ah_member m JOIN ah_family f ON f.familyNo = m.familyNo WHERE f.bookNo = @p0 OR m.cardNo = @p0 ORDER BY m.memberNo", Arg("bookno"))
+                Need(rows.Count > 0, "未找到该医疗证号的参合信息：" & Arg("bookno"))
+                content.Add(rows.Select(Function(r) Item("MemberList", Field("memberNO", r!memberNo), Field("name", r!name), Field("countryTeamCode", r!teamCode),
+                    Field("familySysno", r!familyNo), Field("sexId", r!sexId), Field("idcardNo", r!idcardNo), Field("age", Age(r!birthday)), Field("birthday", r!birthday),
+                    Field("bookNo", r!bookNo), Field("cardNo", r!cardNo), Field("familyAddress", r!address), Field("tel", r!tel), Field("ideName", r!ideName))))
             Case "leaveInpatientRegister", "cancelLeaveInpatientRegister", "inpatientCalculate", "creareInpatientRedeem", "inpatientPay", "cancelInpatientPay", "cancelInpatientRedeem"
                 content.Add(Inpatient(name))
             Case "getInpatientGradeList"
-                Dim c = Calc(Registration(A("inpatientSn")), "Inpatient")
-                content.Add(c.Tiers.Select(Function(t) Item("inpatientGradeList", F("inpatientSn", A("inpatientSn")), F("startMoney", t(0)), F("endMoney", t(1)), F("ratio", t(2)), F("redeemMoney", t(3)))))
+                Dim c = Calc(Registration(Arg("inpatientSn")), "Inpatient")
+                content.Add(c.Tiers.Select(Function(t) Item("inpatientGradeList", Field("inpatientSn", Arg("inpatientSn")), Field("startMoney", t(0)), Field("endMoney", t(1)), Field("ratio", t(2)), Field("redeemMoney", t(3)))))
             Case "getInpatientInfo"
-                Dim r = Registration(A("inpatientNo"))
+                Dim r = Registration(Arg("inpatientNo"))
                 Dim s = Redeem(r!regNo), c = Calc(r, "Inpatient"), year = FamilyYear(r)
-                content.Add(F("memberNo", r!memberNo), F("name", r!name), F("bookNo", r!bookNo), F("masterName", r!masterName), F("idCard", r!idcardNo),
-                    N("currYearRedeemCount", year!n), F("familyNo", r!familyNo), F("address", r!address), F("joinPropName", r!ideName),
-                    N("currFamilyEnableMoney", M(year!enable)), N("currFamilyReddemMoney", M(year!redeem)), N("totalCosts", M(c.Total)), N("enableMoney", M(c.Enable)),
-                    N("startMoney", M(c.Deductible)), N("redeemMoney", M(If(s Is Nothing, 0, s!redeemMoney))), F("RedeemTypeName", If(s Is Nothing, "", TypeName(s!redeemType))),
-                    F("redeemDate", If(s Is Nothing, "", s!redeemDate)), F("isSpecial", "0"), F("isPaul", "0"), F("phonecode", r!tel), N("anlagernMoney", "0"))
+                content.Add(Field("memberNo", r!memberNo), Field("name", r!name), Field("bookNo", r!bookNo), Field("masterName", r!masterName), Field("idCard", r!idcardNo),
+                    NumberField("currYearRedeemCount", year!n), Field("familyNo", r!familyNo), Field("address", r!address), Field("joinPropName", r!ideName),
+                    NumberField("currFamilyEnableMoney", Money(year!enable)), NumberField("currFamilyReddemMoney", Money(year!redeem)), NumberField("totalCosts", Money(c.Total)), NumberField("enableMoney", Money(c.Enable)),
+                    NumberField("startMoney", Money(c.Deductible)), NumberField("redeemMoney", Money(If(s Is Nothing, 0, s!redeemMoney))), Field("RedeemTypeName", If(s Is Nothing, "", TypeName(s!redeemType))),
+                    Field("redeemDate", If(s Is Nothing, "", s!redeemDate)), Field("isSpecial", "0"), Field("isPaul", "0"), Field("phonecode", r!tel), NumberField("anlagernMoney", "0"))
             Case "redeemTypeDownLoad"
-                content.Add(Db.Rows("SELECT * FROM ah_redeem_type ORDER BY rowid").Select(Function(r) Item("redeemTypeDownLoadList", F("code", r!code), F("name", r!name))))
+                content.Add(Db.Rows("SELECT * FROM ah_redeem_type ORDER BY rowid").Select(Function(r) Item("redeemTypeDownLoadList", Field("code", r!code), Field("name", r!name))))
             Case "treatmentModeUpdate"
                 Need(LoggedIn(), BadLogin)
-                content.Add(Db.Rows("SELECT * FROM ah_treatment ORDER BY rowid").Select(Function(r) Item("treatmentModeList", F("code", r!code), F("name", r!name),
-                    F("isDiseaseAppointed", r!isDiseaseAppointed), F("remark", r!remark))))
+                content.Add(Db.Rows("SELECT * FROM ah_treatment ORDER BY rowid").Select(Function(r) Item("treatmentModeList", Field("code", r!code), Field("name", r!name),
+                    Field("isDiseaseAppointed", r!isDiseaseAppointed), Field("remark", r!remark))))
             Case "inpDetailInput", "cliDetailInput"
                 Dim inp = name = "inpDetailInput"
-                Dim r = Registration(A(If(inp, "inpatientSn", "no")))
-                Dim rx = A(If(inp, "inpatientRxno", "clinicRxNo"))
+                Dim r = Registration(Arg(If(inp, "inpatientSn", "no")))
+                Dim rx = Arg(If(inp, "inpatientRxno", "clinicRxNo"))
                 Need(Redeem(r!regNo) Is Nothing, "已结算，不能再上传明细：" & r!regNo)
                 Need(Db.Rows("SELECT 1 FROM ah_fee WHERE regNo = @p0 AND rxNo = @p1", r!regNo, rx).Count = 0, "明细已上传：" & rx)
                 Dim no = "MX" & Db.NextNo("ahdetail")
-                Db.Exec("INSERT INTO ah_fee VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)", no, r!regNo, rx, A(If(inp, "insureId", "code")), A("name"),
-                        D(A("price")), D(A("quantity")), D(A("money")), A("useDate"))
+                Db.Exec("INSERT INTO ah_fee VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)", no, r!regNo, rx, Arg(If(inp, "insureId", "code")), Arg("name"),
+                        Amount(Arg("price")), Amount(Arg("quantity")), Amount(Arg("money")), Arg("useDate"))
                 content.Value = B64(no)
             Case "inpCancelFee", "cliCancelFee"
-                Dim r = Registration(A(If(name = "inpCancelFee", "no", "clinicNo")))
+                Dim r = Registration(Arg(If(name = "inpCancelFee", "no", "clinicNo")))
                 Need(Redeem(r!regNo) Is Nothing, "已结算，不能撤销明细：" & r!regNo)
                 Need(Db.Exec("DELETE FROM ah_fee WHERE regNo = @p0", r!regNo) > 0, "没有已上传的明细：" & r!regNo)
             Case "clinicRegister", "clinicUpdate"
                 Need(LoggedIn(), BadLogin)
-                Need(Db.Rows("SELECT 1 FROM ah_member WHERE memberNo = @p0 AND familyNo = @p1", A("memberNo"), A("familyNo")).Count > 0, "未找到参合成员：" & A("memberNo"))
-                Dim no = A("clinicNo")
+                Need(Db.Rows("SELECT 1 FROM ah_member WHERE memberNo = @p0 AND familyNo = @p1", Arg("memberNo"), Arg("familyNo")).Count > 0, "未找到参合成员：" & Arg("memberNo"))
+                Dim no = Arg("clinicNo")
                 If name = "clinicRegister" Then
-                    Dim old = Db.Scalar("SELECT clinicNo FROM ah_clinic WHERE hisClinicNo = @p0 AND hospCode = @p1", A("hisClinicNo"), A("hosNo"))
+                    Dim old = Db.Scalar("SELECT clinicNo FROM ah_clinic WHERE hisClinicNo = @p0 AND hospCode = @p1", Arg("hisClinicNo"), Arg("hosNo"))
                     Need(old Is Nothing, "该就诊已登记，门诊登记号：" & old)
                     no = "MZ" & Db.NextNo("ahclinic")
-                    Db.Exec("INSERT INTO ah_clinic (clinicNo, hisClinicNo, hospCode) VALUES (@p0, @p1, @p2)", no, A("hisClinicNo"), A("hosNo"))
+                    Db.Exec("INSERT INTO ah_clinic (clinicNo, hisClinicNo, hospCode) VALUES (@p0, @p1, @p2)", no, Arg("hisClinicNo"), Arg("hosNo"))
                 ElseIf Redeem(Registration(no)!regNo) IsNot Nothing Then
                     Throw New Refusal("已结算，不能修改登记：" & no)
                 End If
                 Db.Exec("UPDATE ah_clinic SET memberNo = @p1, icdNo = @p2, officeNo = @p3, clinicDate = @p4, doctor = @p5 WHERE clinicNo = @p0",
-                        no, A("memberNo"), A("firstIcdNo"), A("inOfficeNo"), A("clinicDate"), A("clinicDoctor"))
-                content.Add(F("clinicNo", no))
+                        no, Arg("memberNo"), Arg("firstIcdNo"), Arg("inOfficeNo"), Arg("clinicDate"), Arg("clinicDoctor"))
+                content.Add(Field("clinicNo", no))
             Case "clinicRegisterSeek"
                 Need(LoggedIn(), BadLogin)
-                Dim r = Registration(A("clinicNo"))
-                content.Add(F("clinicNo", r!regNo), F("familySysNo", r!familyNo), F("memberSysNo", r!memberNo), F("memberName", r!name),
-                            F("firstIcdNo", r!icdNo), F("clinicDate", r!clinicDate), F("obligateOne", r!poor))
+                Dim r = Registration(Arg("clinicNo"))
+                content.Add(Field("clinicNo", r!regNo), Field("familySysNo", r!familyNo), Field("memberSysNo", r!memberNo), Field("memberName", r!name),
+                            Field("firstIcdNo", r!icdNo), Field("clinicDate", r!clinicDate), Field("obligateOne", r!poor))
             Case "cancelClinicRegister", "clinicCalculate", "createClinicCalculate", "clinicPay", "cancelClinicPay", "cancelClinicRedeem"
                 content.Add(Clinic(name))
             Case "isCashRedeem", "cliAuditingSeek"
                 Dim s = Db.Rows("SELECT r.*, f.balance FROM ah_redeem r LEFT JOIN ah_clinic c ON c.clinicNo = r.regNo LEFT JOIN ah_member m ON m.memberNo = c.memberNo " &
-                                "LEFT JOIN ah_family f ON f.familyNo = m.familyNo WHERE r.redeemNo = @p0", A("settlementNo")).FirstOrDefault()
-                Need(s IsNot Nothing, "未找到门诊补偿单：" & A("settlementNo"))
+                                "LEFT JOIN ah_family f ON f.familyNo = m.familyNo WHERE r.redeemNo = @p0", Arg("settlementNo")).FirstOrDefault()
+                Need(s IsNot Nothing, "未找到门诊补偿单：" & Arg("settlementNo"))
                 If name = "isCashRedeem" Then
                     content.Value = B64(If(s!state = 1 AndAlso s!balance >= s!redeemMoney, "0", "1"))
                 Else
                     content.Value = B64(Format(s!state, "00"))
                 End If
             Case "getClinicInfo"
-                Dim no = If(Db.Scalar("SELECT regNo FROM ah_redeem WHERE redeemNo = @p0", A("redeemNo")), A("redeemNo"))
+                Dim no = If(Db.Scalar("SELECT regNo FROM ah_redeem WHERE redeemNo = @p0", Arg("redeemNo")), Arg("redeemNo"))
                 Dim r = Registration(no), s = Redeem(no), c = Calc(r, "Clinic")
-                content.Add(F("memberNo", r!memberNo), F("name", r!name), F("bookNo", r!bookNo), New XElement("totalCosts", M(c.Total)),
-                    New XElement("enableMoney", M(c.Enable)), New XElement("redeemMoney", M(If(s Is Nothing, 0, s!redeemMoney))), F("phonecode", r!tel))
+                content.Add(Field("memberNo", r!memberNo), Field("name", r!name), Field("bookNo", r!bookNo), New XElement("totalCosts", Money(c.Total)),
+                    New XElement("enableMoney", Money(c.Enable)), New XElement("redeemMoney", Money(If(s Is Nothing, 0, s!redeemMoney))), Field("phonecode", r!tel))
             Case "getHospitalInfo"
-                Dim rows = Db.Rows("SELECT * FROM ah_hospital WHERE hospName = @p0", A("name"))
-                Need(rows.Count > 0, "未找到定点医疗机构：" & A("name"))
-                content.Add(rows.Select(Function(r) Item("HospitalList", F("hospCode", r!hospCode), F("hospLevel", r!hospLevel), F("hospName", r!hospName), F("centerNo", r!centerNo))))
+                Dim rows = Db.Rows("SELECT * FROM ah_hospital WHERE hospName = @p0", Arg("name"))
+                Need(rows.Count > 0, "未找到定点医疗机构：" & Arg("name"))
+                content.Add(rows.Select(Function(r) Item("HospitalList", Field("hospCode", r!hospCode), Field("hospLevel", r!hospLevel), Field("hospName", r!hospName), Field("centerNo", r!centerNo))))
             Case "cliSeek"
-                Dim b = Db.Scalar("SELECT balance FROM ah_family f JOIN ah_member m ON m.familyNo = f.familyNo WHERE m.memberNo = @p0", A("memberNo"))
-                Need(b IsNot Nothing, "未找到参合成员：" & A("memberNo"))
-                content.Value = B64(M(b))
+                Dim b = Db.Scalar("SELECT balance FROM ah_family f JOIN ah_member m ON m.familyNo = f.familyNo WHERE m.memberNo = @p0", Arg("memberNo"))
+                Need(b IsNot Nothing, "未找到参合成员：" & Arg("memberNo"))
+                content.Value = B64(Money(b))
             Case "updateLeechdom"
-                content.Add(Db.Rows("SELECT * FROM ah_leechdom WHERE updateTime > @p0 ORDER BY insureId", A("lastTime")).Select(Function(r) Item("leechdomDetailList",
+                content.Add(Db.Rows("SELECT * FROM ah_leechdom WHERE updateTime > @p0 ORDER BY insureId", Arg("lastTime")).Select(Function(r) Item("leechdomDetailList",
                     {"insureId", "name", "spec", "unit", "conf", "price", "everyMoney", "ratio", "adminLevel", "isClinic", "remark", "inputPyCode", "inputWbCode",
-                     "approveMinPrice", "approveMaxPrice", "grade", "updateTime", "classNo"}.Select(Function(k) F(k, r(k))).ToArray())))
+                     "approveMinPrice", "approveMaxPrice", "grade", "updateTime", "classNo"}.Select(Function(k) Field(k, r(k))).ToArray())))
             Case "updateDisease"
-                content = New XElement("diseaseList", Db.Rows("SELECT * FROM ah_disease WHERE updateTime > @p0 ORDER BY icdAllno", A("lastTime")).Select(Function(r) Item("DiseaseList",
-                    F("icdAllno", r!icdAllno), F("icdName", r!icdName), F("scienceName", r!icdName), F("enName", ""), F("description", ""), F("icdType", "1"), F("icdFlag", "1"),
-                    F("sexLimited", "0"), F("createTime", r!updateTime), F("updateTime", r!updateTime), F("inputcodePy", r!inputcodePy), F("inputcodeWb", ""),
-                    F("chronicFlag", r!chronicFlag), F("state", "1"), F("remark", ""), F("useFrequency", "0"))))
+                content = New XElement("diseaseList", Db.Rows("SELECT * FROM ah_disease WHERE updateTime > @p0 ORDER BY icdAllno", Arg("lastTime")).Select(Function(r) Item("DiseaseList",
+                    Field("icdAllno", r!icdAllno), Field("icdName", r!icdName), Field("scienceName", r!icdName), Field("enName", ""), Field("description", ""), Field("icdType", "1"), Field("icdFlag", "1"),
+                    Field("sexLimited", "0"), Field("createTime", r!updateTime), Field("updateTime", r!updateTime), Field("inputcodePy", r!inputcodePy), Field("inputcodeWb", ""),
+                    Field("chronicFlag", r!chronicFlag), Field("state", "1"), Field("remark", ""), Field("useFrequency", "0"))))
             Case "matchUpdate"
-                Need(Db.Scalar("SELECT insureId FROM ah_leechdom WHERE insureId = @p0", A("code")) IsNot Nothing, "中心目录中没有此项目：" & A("code"))
-                Db.Exec("INSERT OR REPLACE INTO ah_match VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", A("hospitalSysno"), A("hisCode"), A("code"),
-                        A("hisName"), A("hisSpec"), A("hisUnit"), A("hisConf"), A("hisPrice"))
+                Need(Db.Scalar("SELECT insureId FROM ah_leechdom WHERE insureId = @p0", Arg("code")) IsNot Nothing, "中心目录中没有此项目：" & Arg("code"))
+                Db.Exec("INSERT OR REPLACE INTO ah_match VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7)", Arg("hospitalSysno"), Arg("hisCode"), Arg("code"),
+                        Arg("hisName"), Arg("hisSpec"), Arg("hisUnit"), Arg("hisConf"), Arg("hisPrice"))
             Case Else
                 Throw New Exception("不支持的操作：" & name)
         End Select
@@ -122,38 +122,38 @@ Module Anhui
     ''' <summary>Discharge, trial, settlement, payment and their cancellations of an inpatient registration.</summary>
     Private Function Inpatient(name As String) As Object()
         If Not LoggedIn() Then Return Sign("0", BadLogin)
-        Dim r = Db.Rows(Person("ah_inpatient i", "inpatientSn"), A("inpatientSn")).FirstOrDefault()
+        Dim r = Db.Rows(Person("ah_inpatient i", "inpatientSn"), Arg("inpatientSn")).FirstOrDefault()
         If r Is Nothing Then Return Sign("9", "未找到住院登记")
         Dim s = Redeem(r!regNo)
         Select Case name
             Case "leaveInpatientRegister"
                 If r!isLeave = 1 Then Return Sign("0", "已办理出院")
                 Db.Exec("UPDATE ah_inpatient SET isLeave = 1, leaveDate = @p1, outOfficeId = @p2, icdAllNo = @p3, treatCode = @p4 WHERE inpatientSn = @p0",
-                        r!regNo, A("leaveDate"), A("outOfficeId"), A("icdAllNo"), A("treatCode"))
-                Return {F("sign", "1"), F("totalCosts", M(Calc(r, "Inpatient").Total))}
+                        r!regNo, Arg("leaveDate"), Arg("outOfficeId"), Arg("icdAllNo"), Arg("treatCode"))
+                Return {Field("sign", "1"), Field("totalCosts", Money(Calc(r, "Inpatient").Total))}
             Case "cancelLeaveInpatientRegister"
                 If r!isLeave = 0 Then Return Sign("0", "未办理出院")
                 If s IsNot Nothing Then Return Sign("0", "已结算，请先撤销结算")
                 Db.Exec("UPDATE ah_inpatient SET isLeave = 0, leaveDate = NULL WHERE inpatientSn = @p0", r!regNo)
             Case "inpatientCalculate"
                 Dim c = Calc(r, "Inpatient")
-                Return {F("sign", "1"), F("name", r!name), F("totalCosts", M(c.Total)), F("enableMoney", M(c.Enable)), F("startMoney", M(c.Deductible)),
-                        F("calculateMoney", M(c.Redeem)), F("personalPayMoney", M(c.Total - c.Redeem)), F("civilRedeemMoney", "0.00"), F("obligateOne", "0.00"), F("obligateTwo", "0.00")}
+                Return {Field("sign", "1"), Field("name", r!name), Field("totalCosts", Money(c.Total)), Field("enableMoney", Money(c.Enable)), Field("startMoney", Money(c.Deductible)),
+                        Field("calculateMoney", Money(c.Redeem)), Field("personalPayMoney", Money(c.Total - c.Redeem)), Field("civilRedeemMoney", "0.00"), Field("obligateOne", "0.00"), Field("obligateTwo", "0.00")}
             Case "creareInpatientRedeem"
                 If r!isLeave = 0 Then Return Sign("0", "未办理出院")
                 If s IsNot Nothing Then Return Sign("0", "已结算，补偿单号：" & s!redeemNo)
                 Dim c = Calc(r, "Inpatient")
                 Dim no = "BC" & Db.NextNo("ahredeem")
-                Db.Exec("INSERT INTO ah_redeem VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1, @p6)", no, r!regNo, A("redeemNo"), c.Total, c.Enable, c.Redeem, Now.ToString("yyyy-MM-dd HH:mm:ss"))
-                Return {F("sign", "1"), F("redeemno", no), F("memberNo", r!memberNo), F("name", r!name), F("bookNo", r!bookNo), F("joinPropName", r!ideName),
-                        F("totalCosts", M(c.Total)), F("enableMoney", M(c.Enable)), F("startMoney", M(c.Deductible)), F("checkMoney", M(c.Redeem)),
-                        F("redeemTypeName", TypeName(A("redeemNo"))), F("fundPayMoney", M(c.Redeem)), F("hospAssumeMoney", "0.00"), F("personalPayMoney", M(c.Total - c.Redeem)),
-                        F("civilRedeemMoney", "0.00"), F("materialMoney", "0.00")}
+                Db.Exec("INSERT INTO ah_redeem VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1, @p6)", no, r!regNo, Arg("redeemNo"), c.Total, c.Enable, c.Redeem, Now.ToString("yyyy-MM-dd HH:mm:ss"))
+                Return {Field("sign", "1"), Field("redeemno", no), Field("memberNo", r!memberNo), Field("name", r!name), Field("bookNo", r!bookNo), Field("joinPropName", r!ideName),
+                        Field("totalCosts", Money(c.Total)), Field("enableMoney", Money(c.Enable)), Field("startMoney", Money(c.Deductible)), Field("checkMoney", Money(c.Redeem)),
+                        Field("redeemTypeName", TypeName(Arg("redeemNo"))), Field("fundPayMoney", Money(c.Redeem)), Field("hospAssumeMoney", "0.00"), Field("personalPayMoney", Money(c.Total - c.Redeem)),
+                        Field("civilRedeemMoney", "0.00"), Field("materialMoney", "0.00")}
             Case "inpatientPay"
                 If s Is Nothing Then Return Sign("9", "未找到住院补偿")
                 If s!state = 4 Then Return Sign("0", "已兑付")
                 Db.Exec("UPDATE ah_redeem SET state = 4 WHERE redeemNo = @p0", s!redeemNo)
-                Return {F("sign", "1"), F("redeemno", s!redeemNo)}
+                Return {Field("sign", "1"), Field("redeemno", s!redeemNo)}
             Case "cancelInpatientPay"
                 If s Is Nothing Then Return Sign("9", "未找到住院补偿")
                 If s!state <> 4 Then Return Sign("0", "未兑付")
@@ -169,7 +169,7 @@ Module Anhui
     ''' <summary>Cancelling, trial, settlement, payment and their cancellations of an outpatient visit.</summary>
     Private Function Clinic(name As String) As Object()
         If Not LoggedIn() Then Return Sign("0", BadLogin)
-        Dim r = Db.Rows(Person("ah_clinic i", "clinicNo"), A("clinicNo")).FirstOrDefault()
+        Dim r = Db.Rows(Person("ah_clinic i", "clinicNo"), Arg("clinicNo")).FirstOrDefault()
         If r Is Nothing Then Return Sign("9", "未找到门诊登记")
         Dim s = Redeem(r!regNo)
         Select Case name
@@ -179,24 +179,24 @@ Module Anhui
                 Db.Exec("DELETE FROM ah_clinic WHERE clinicNo = @p0", r!regNo)
             Case "clinicCalculate"
                 Dim c = Calc(r, "Clinic")
-                Return {F("sign", "1"), F("name", r!name), F("totalCosts", M(c.Total)), F("enableMoney", M(c.Enable)), F("startMoney", M(c.Deductible)),
-                        F("personalPayMoney", M(c.Total - c.Redeem)), F("civilRedeemMoney", "0.00"), F("calculateMoney", M(c.Redeem)),
-                        N("familyAccountMoney", M(r!balance)), F("obligateOne", "0.00"), F("obligateTwo", "0.00")}
+                Return {Field("sign", "1"), Field("name", r!name), Field("totalCosts", Money(c.Total)), Field("enableMoney", Money(c.Enable)), Field("startMoney", Money(c.Deductible)),
+                        Field("personalPayMoney", Money(c.Total - c.Redeem)), Field("civilRedeemMoney", "0.00"), Field("calculateMoney", Money(c.Redeem)),
+                        NumberField("familyAccountMoney", Money(r!balance)), Field("obligateOne", "0.00"), Field("obligateTwo", "0.00")}
             Case "createClinicCalculate"
                 If s IsNot Nothing Then Return Sign("0", "已结算，补偿单号：" & s!redeemNo)
                 Dim c = Calc(r, "Clinic")
                 Dim no = "BM" & Db.NextNo("ahredeem")
-                Db.Exec("INSERT INTO ah_redeem VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1, @p6)", no, r!regNo, A("redeemNo"), c.Total, c.Enable, c.Redeem, Now.ToString("yyyy-MM-dd HH:mm:ss"))
-                Return {F("sign", "1"), F("clinicRedeemNo", no), F("name", r!name), F("totalCosts", M(c.Total)), F("enableMoney", M(c.Enable)),
-                        F("startMoney", M(c.Deductible)), F("checkMoney", M(c.Redeem)), F("redeemTypeName", TypeName(A("redeemNo"))), F("fundPayMoney", M(c.Redeem)),
-                        F("personalPayMoney", M(c.Total - c.Redeem)), F("civilRedeemMoney", "0.00"), N("familyAccountMoney", M(r!balance)), F("obligateOne", "0.00"), F("obligateTwo", "0.00")}
+                Db.Exec("INSERT INTO ah_redeem VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1, @p6)", no, r!regNo, Arg("redeemNo"), c.Total, c.Enable, c.Redeem, Now.ToString("yyyy-MM-dd HH:mm:ss"))
+                Return {Field("sign", "1"), Field("clinicRedeemNo", no), Field("name", r!name), Field("totalCosts", Money(c.Total)), Field("enableMoney", Money(c.Enable)),
+                        Field("startMoney", Money(c.Deductible)), Field("checkMoney", Money(c.Redeem)), Field("redeemTypeName", TypeName(Arg("redeemNo"))), Field("fundPayMoney", Money(c.Redeem)),
+                        Field("personalPayMoney", Money(c.Total - c.Redeem)), Field("civilRedeemMoney", "0.00"), NumberField("familyAccountMoney", Money(r!balance)), Field("obligateOne", "0.00"), Field("obligateTwo", "0.00")}
             Case "clinicPay"
                 If s Is Nothing Then Return Sign("9", "未找到门诊补偿")
                 If s!state = 4 Then Return Sign("0", "已兑付")
                 If r!balance < s!redeemMoney Then Return Sign("0", "家庭账户余额不足")
                 Db.Exec("UPDATE ah_family SET balance = balance - @p1 WHERE familyNo = @p0", r!familyNo, s!redeemMoney)
                 Db.Exec("UPDATE ah_redeem SET state = 4 WHERE redeemNo = @p0", s!redeemNo)
-                Return {F("sign", "1"), F("clinicRedeemNo", s!redeemNo)}
+                Return {Field("sign", "1"), Field("clinicRedeemNo", s!redeemNo)}
             Case "cancelClinicPay"
                 If s Is Nothing Then Return Sign("9", "未找到门诊补偿")
                 If s!state <> 4 Then Return Sign("0", "未兑付")
@@ -239,25 +239,25 @@ Module Anhui
     Private Function Calc(r As Dictionary(Of String, Object), kind As String) As (Total As Double, Enable As Double, Deductible As Double, Redeem As Double, Tiers As List(Of String()))
         Dim total = CDbl(If(Db.Scalar("SELECT SUM(money) FROM ah_fee WHERE regNo = @p0", r!regNo), 0.0))
         Dim enable = CDbl(If(Db.Scalar("SELECT SUM(money) FROM ah_fee WHERE regNo = @p0 AND insureId IN (SELECT insureId FROM ah_leechdom)", r!regNo), 0.0))
-        Dim deductible = D(Conf("Anhui" & kind & "Deductible")), base = Math.Max(0, enable - deductible), sum = 0.0
+        Dim deductible = Amount(Conf("Anhui" & kind & "Deductible")), base = Math.Max(0, enable - deductible), sum = 0.0
         Dim tiers As New List(Of String())
         For Each t In Conf("Anhui" & kind & "Tiers").Split(","c)
-            Dim range = t.Split(":"c)(0).Split("-"c), ratio = D(t.Split(":"c)(1))
-            Dim part = Math.Round(Math.Max(0, Math.Min(base, If(range(1) = "", base, D(range(1)))) - D(range(0))) * ratio, 2)
+            Dim range = t.Split(":"c)(0).Split("-"c), ratio = Amount(t.Split(":"c)(1))
+            Dim part = Math.Round(Math.Max(0, Math.Min(base, If(range(1) = "", base, Amount(range(1)))) - Amount(range(0))) * ratio, 2)
             sum += part
-            tiers.Add({range(0), range(1), t.Split(":"c)(1), M(part)})
+            tiers.Add({range(0), range(1), t.Split(":"c)(1), Money(part)})
         Next
-        Return (total, enable, deductible, Math.Min(sum, D(Conf("Anhui" & kind & "Cap"))), tiers)
+        Return (total, enable, deductible, Math.Min(sum, Amount(Conf("Anhui" & kind & "Cap"))), tiers)
     End Function
 
     Private Const BadLogin = "用户名或密码错误"
 
     Private Function LoggedIn() As Boolean
-        Return Db.Rows("SELECT 1 FROM ah_user WHERE userName = @p0 AND userPwd = @p1 AND hospCode = @p2", A("userName"), A("userPwd"), A("hospCode", "hosNo")).Count > 0
+        Return Db.Rows("SELECT 1 FROM ah_user WHERE userName = @p0 AND userPwd = @p1 AND hospCode = @p2", Arg("userName"), Arg("userPwd"), Arg("hospCode", "hosNo")).Count > 0
     End Function
 
     ''' <summary>The decoded text of the first of these arguments that the request carries (names match in any case).</summary>
-    Private Function A(ParamArray names As String()) As String
+    Private Function Arg(ParamArray names As String()) As String
         For Each key In names
             Dim e = Op.Elements().FirstOrDefault(Function(x) String.Equals(x.Name.LocalName, key, StringComparison.OrdinalIgnoreCase))
             If e IsNot Nothing Then
@@ -272,7 +272,7 @@ Module Anhui
     End Function
 
     Private Function Sign(code As String, message As String) As Object()
-        Return {F("sign", code), F("obligateOne", message)}
+        Return {Field("sign", code), Field("obligateOne", message)}
     End Function
 
     Private Function Item(list As String, ParamArray fields As Object()) As XElement
@@ -288,11 +288,11 @@ Module Anhui
     End Function
 
     ''' <summary>A reply field in Base64 and one as plain text (the client's number fields).</summary>
-    Private Function F(name As String, value As Object) As XElement
+    Private Function Field(name As String, value As Object) As XElement
         Return New XElement(name, B64(If(value Is Nothing, "", Convert.ToString(value, Inv))))
     End Function
 
-    Private Function N(name As String, value As Object) As XElement
+    Private Function NumberField(name As String, value As Object) As XElement
         Return New XElement(name, Convert.ToString(value, Inv))
     End Function
 
@@ -300,11 +300,11 @@ Module Anhui
         Return Convert.ToBase64String(Encoding.UTF8.GetBytes(s))
     End Function
 
-    Private Function M(x As Object) As String
+    Private Function Money(x As Object) As String
         Return CDbl(x).ToString("0.00", Inv)
     End Function
 
-    Private Function D(s As String) As Double
+    Private Function Amount(s As String) As Double
         Return Double.Parse(If(s = "", "0", s), Inv)
     End Function
 End Module

@@ -17,41 +17,41 @@ Module Gansu
         Dim m, n As Dictionary(Of String, Object)
         Select Case proc
             Case "Update_Data_String.PROC_CHECK_USER"     ' code & password
-                Dim u = Row("SELECT * FROM gs_users WHERE code=@p0 AND pass=@p1", p(0), P1(p))
+                Dim u = Row("SELECT * FROM gs_users WHERE code=@p0 AND pass=@p1", p(0), Second(p))
                 If u Is Nothing Then Return "1;用户名或密码错误"
-                Return Join0(u, "user_id", "code", "role", "user_name", "dep_id", "dep_code", "dep_name", "dep_area", "dep_type", "dep_level", "area_code")
+                Return Done(u, "user_id", "code", "role", "user_name", "dep_id", "dep_code", "dep_name", "dep_area", "dep_type", "dep_level", "area_code")
             Case "Execute_Sql.Get_Member"                 ' region & card number: serial/sex/name of each member
-                If Family(p(0), P1(p)) Is Nothing Then Return "1;医疗证号不存在：" & P1(p)
-                Return "0;" & String.Join(";", Db.Rows("SELECT * FROM gs_members WHERE ylzh=@p0 ORDER BY grxh", P1(p)).Select(Function(r) r("grxh") & "/" & r("sex") & "/" & r("name")))
+                If Family(p(0), Second(p)) Is Nothing Then Return "1;医疗证号不存在：" & Second(p)
+                Return "0;" & String.Join(";", Db.Rows("SELECT * FROM gs_members WHERE ylzh=@p0 ORDER BY grxh", Second(p)).Select(Function(r) r("grxh") & "/" & r("sex") & "/" & r("name")))
             Case "Execute_Sql.Get_New_Ylzh", "Execute_Sql.Check_Ylzh_Bulsh"   ' region & old card number or card string
-                Dim f = Row("SELECT ylzh FROM gs_families WHERE " & If(proc.EndsWith("Ylzh"), "old_ylzh", "card") & "=@p0 AND region LIKE @p1", P1(p), Rg(p(0)))
-                Return If(f Is Nothing, "1;未找到该医疗证：" & P1(p), "0;" & f("ylzh"))
+                Dim f = Row("SELECT ylzh FROM gs_families WHERE " & If(proc.EndsWith("Ylzh"), "old_ylzh", "card") & "=@p0 AND region LIKE @p1", Second(p), RegionPattern(p(0)))
+                Return If(f Is Nothing, "1;未找到该医疗证：" & Second(p), "0;" & f("ylzh"))
             Case "Execute_Sql.Find_New_Ylzh"              ' region & hospital & inpatient number
-                n = Row("SELECT ylzh FROM gs_notices WHERE dep_id=@p0 AND zyh=@p1 AND state<>'9' ORDER BY rowid DESC", P1(p), p(2))
+                n = Row("SELECT ylzh FROM gs_notices WHERE dep_id=@p0 AND zyh=@p1 AND state<>'9' ORDER BY rowid DESC", Second(p), p(2))
                 Return If(n Is Nothing, "1;未找到该住院号的入院登记", "0;" & n("ylzh"))
             Case "Execute_Sql.PROC_DIAGNOSIS_CHECK"       ' diagnosis code
                 Dim d = Db.Scalar("SELECT name FROM gs_diagnoses WHERE code=@p0", p(0))
                 Return If(d Is Nothing, "1;疾病编码不在疾病库中：" & p(0), "0;" & d)
             Case "Update_Data_String.PROC_ZYBZ_NOTICE_CHECK"   ' region & card & serial & hospital
-                If Member(p(0), P1(p), p(2)) Is Nothing Then Return "4;未找到该参合人员"
-                n = Row("SELECT n.*, u.dep_name FROM gs_notices n LEFT JOIN gs_users u ON u.dep_id=n.dep_id WHERE ylzh=@p0 AND grxh=@p1 AND state='0'", P1(p), p(2))
+                If Member(p(0), Second(p), p(2)) Is Nothing Then Return "4;未找到该参合人员"
+                n = Row("SELECT n.*, u.dep_name FROM gs_notices n LEFT JOIN gs_users u ON u.dep_id=n.dep_id WHERE ylzh=@p0 AND grxh=@p1 AND state='0'", Second(p), p(2))
                 If n Is Nothing Then Return "0;可以办理"
                 Return If(n("dep_id") = p(3), "1;已在本院入院登记：" & n("jzbh"), "2;已在" & n("dep_name") & "入院登记：" & n("jzbh"))
             Case "Update_Data_String.PROC_ZYH_CHECK"      ' hospital & inpatient number
-                n = Row("SELECT jzbh FROM gs_notices WHERE dep_id=@p0 AND zyh=@p1 AND state='0'", p(0), P1(p))
+                n = Row("SELECT jzbh FROM gs_notices WHERE dep_id=@p0 AND zyh=@p1 AND state='0'", p(0), Second(p))
                 Return If(n Is Nothing, "0;住院号可用", "1;住院号已登记：" & n("jzbh"))
             Case "Execute_Sql.Get_Member_Information"     ' region & card & serial: outpatient view
-                m = Member(p(0), P1(p), p(2))
+                m = Member(p(0), Second(p), p(2))
                 If m Is Nothing Then Return "1;未找到该参合人员"
                 Return "0;" & Fields(m("name"), m("sfzh"), m("sex"), Age(m("birth")), m("address"), m("nation"), Money(m("balance")), LastPaid(m),
                                      Money(Cfg("GansuCap") - Cum(m, True, "")), Money(Cum(m, True, "mz")), Money(Cum(m, False, "mz")), m("birth"))
             Case "Execute_Sql.Get_Member_Information_Rydj"   ' region & card & serial: admission view
-                m = Member(p(0), P1(p), p(2))
+                m = Member(p(0), Second(p), p(2))
                 If m Is Nothing Then Return "1;未找到该参合人员"
                 Dim last = Db.Scalar("SELECT MAX(rydate) FROM gs_notices WHERE ylzh=@p0 AND grxh=@p1 AND state<>'9'", m("ylzh"), m("grxh"))
                 Return "0;" & Fields(m("ylzh"), m("grxh"), m("name"), m("sex"), If(m("sex") = "男", "1", "2"), m("sfzh"), Age(m("birth")), m("address"), last, m("nature"))
             Case "Execute_Sql.Get_Member_Zy_Information"  ' region & card & serial & hospital: the member's open stay here
-                m = Member(p(0), P1(p), p(2))
+                m = Member(p(0), Second(p), p(2))
                 If m Is Nothing Then Return "1;未找到该参合人员"
                 n = Row("SELECT * FROM gs_notices WHERE ylzh=@p0 AND grxh=@p1 AND dep_id=@p2 AND state='0'", m("ylzh"), m("grxh"), p(3))
                 If n Is Nothing Then Return "1;该人员在本院没有入院登记"
@@ -75,14 +75,14 @@ Module Gansu
                         jzbh, p(1), p(2), p(3), p(8), p(9), p(10), p(11), p(12), p(13), p(14), p(15))
                 Return "0;" & jzbh
             Case "Update_Data_String.PROC_UPDATE_NOTICE"  ' region & notice & diagnosis & inpatient number & visit type & arrival state & department & date & phone
-                If Open(P1(p)) Is Nothing Then Return "1;没有该入院登记或已结算：" & P1(p)
+                If Open(Second(p)) Is Nothing Then Return "1;没有该入院登记或已结算：" & Second(p)
                 If DiagName(p(2)) = "" Then Return "1;疾病编码不在疾病库中：" & p(2)
-                Db.Exec("UPDATE gs_notices SET jbbm=@p1,zyh=@p2,jzlx=@p3,lyzt=@p4,ks=@p5,rydate=@p6,tel=@p7 WHERE jzbh=@p0", P1(p), p(2), p(3), p(4), p(5), p(6), p(7), p(8))
+                Db.Exec("UPDATE gs_notices SET jbbm=@p1,zyh=@p2,jzlx=@p3,lyzt=@p4,ks=@p5,rydate=@p6,tel=@p7 WHERE jzbh=@p0", Second(p), p(2), p(3), p(4), p(5), p(6), p(7), p(8))
                 Return "0;修改成功"
             Case "Update_Data_String.PROC_DELETE_NOTICE"  ' region & notice
-                If Open(P1(p)) Is Nothing Then Return "1;没有该入院登记或已结算：" & P1(p)
-                Db.Exec("DELETE FROM gs_lines WHERE owner=@p0", P1(p))
-                Db.Exec("DELETE FROM gs_notices WHERE jzbh=@p0", P1(p))
+                If Open(Second(p)) Is Nothing Then Return "1;没有该入院登记或已结算：" & Second(p)
+                Db.Exec("DELETE FROM gs_lines WHERE owner=@p0", Second(p))
+                Db.Exec("DELETE FROM gs_notices WHERE jzbh=@p0", Second(p))
                 Return "0;删除成功"
             Case "Update_Data_String.Save_Row"
                 ' notice & area & region & codes & quantities & prices & flags & ids (lists joined by ";") & user & hospital & user name & level
@@ -97,15 +97,15 @@ Module Gansu
                 Dim c = Calc(Lines(p(0)))
                 Return "0;" & Fields(batch, Money(c("总")), Money(c("合理")), Money(c("自费")))
             Case "Update_Data_String.PROC_DELETE_PRICE_LIST"   ' region & notice & NULL & NULL
-                If Open(P1(p)) Is Nothing Then Return "1;没有该入院登记或已结算：" & P1(p)
-                Return "0;" & Db.Exec("DELETE FROM gs_lines WHERE owner=@p0", P1(p))
+                If Open(Second(p)) Is Nothing Then Return "1;没有该入院登记或已结算：" & Second(p)
+                Return "0;" & Db.Exec("DELETE FROM gs_lines WHERE owner=@p0", Second(p))
             Case "Update_Data_String.PROC_DELETE_PRICE_LIST_PER"   ' region & notice & line id
-                If Open(P1(p)) Is Nothing Then Return "1;没有该入院登记或已结算：" & P1(p)
-                Return If(Db.Exec("DELETE FROM gs_lines WHERE owner=@p0 AND id=@p1", P1(p), p(2)) = 0, "1;该明细未上传：" & p(2), "0;1")
+                If Open(Second(p)) Is Nothing Then Return "1;没有该入院登记或已结算：" & Second(p)
+                Return If(Db.Exec("DELETE FROM gs_lines WHERE owner=@p0 AND id=@p1", Second(p), p(2)) = 0, "1;该明细未上传：" & p(2), "0;1")
             Case "Update_Data_String.PROC_CALE_PRICE_LIST"
                 ' 0 region 1 card 2 serial 3 hospital 4 diagnosis 5 type 6 level 8 date 9 user 10 flag (1 trial, 2 settle)
                 ' 11 codes 12 quantities 13 prices 15 department 16 doctor 18 total of the trial 24 user name 25 hospital name
-                m = Member(p(0), P1(p), p(2))
+                m = Member(p(0), Second(p), p(2))
                 If m Is Nothing Then Return "1;未找到该参合人员"
                 If DiagName(p(4)) = "" Then Return "1;疾病编码不在疾病库中：" & p(4)
                 If TypeName("mz", p(5)) = "" Then Return "1;请选择门诊补偿类别"
@@ -125,11 +125,11 @@ Module Gansu
                 Settle(jsh, "mz", "", m, p(3), p(25), p(6), p(4), p(5), p(15), p(16), p(8), c, comp, comp, 0, ratio, p(24))
                 Return "0;" & jsh
             Case "Update_Data_String.MZCZ"                ' region & settlement
-                If Db.Exec("UPDATE gs_settles SET state='1' WHERE jsh=@p0 AND kind='mz' AND state='0'", P1(p)) = 0 Then Return "1;无此结算或已冲正：" & P1(p)
+                If Db.Exec("UPDATE gs_settles SET state='1' WHERE jsh=@p0 AND kind='mz' AND state='0'", Second(p)) = 0 Then Return "1;无此结算或已冲正：" & Second(p)
                 Return "0;冲正成功"
             Case "Execute_Sql.Print_Mz_New"               ' region & settlement
-                Dim s = Row("SELECT * FROM gs_settles s JOIN gs_members m USING(ylzh,grxh) JOIN gs_families f USING(ylzh) WHERE jsh=@p0 AND kind='mz' AND state='0'", P1(p))
-                If s Is Nothing Then Return "1;无此结算或已冲正：" & P1(p)
+                Dim s = Row("SELECT * FROM gs_settles s JOIN gs_members m USING(ylzh,grxh) JOIN gs_families f USING(ylzh) WHERE jsh=@p0 AND kind='mz' AND state='0'", Second(p))
+                If s Is Nothing Then Return "1;无此结算或已冲正：" & Second(p)
                 Return "0;" & Fields(s("jsh"), s("name"), s("sex"), s("birth"), s("ylzh"), s("address"), Db.Scalar("SELECT COUNT(*) FROM gs_members WHERE ylzh=@p0", s("ylzh")),
                                      Money(Cum(s, False, "mz")), Money(Cum(s, True, "mz")), s("visit"), s("dep_name"), s("ks"), DiagName(s("jbbm")), Money(s("total")),
                                      Money(s("reasonable")), Money(s("self")), Money(s("comp")), Money(s("total") - s("comp")),
@@ -149,41 +149,41 @@ Module Gansu
             Case "Update_Data_String.shoufei"
                 ' 0 region 1 notice 2 discharge date 3 level 4 department 5 doctor 6 discharge state 8 total 11 type
                 ' 13 hospital 14 user name 16 patient 17 mid-stay/final 21 diagnosis
-                n = Open(P1(p))
-                If n Is Nothing Then Return "1;没有该入院登记或已结算：" & P1(p)
+                n = Open(Second(p))
+                If n Is Nothing Then Return "1;没有该入院登记或已结算：" & Second(p)
                 If DiagName(p(21)) = "" Then Return "1;疾病编码不在疾病库中：" & p(21)
-                Dim z = ZyCalc(P1(p))
+                Dim z = ZyCalc(Second(p))
                 If Num(p(8)) <> z("总") Then Return "1;费用与试算不符，请重新试算"
                 Dim jsh = "ZY" & Db.NextNo("gs_settle").ToString("00000000")
-                Settle(jsh, "zy", P1(p), Member(p(0), n("ylzh"), n("grxh")), p(13), Db.Scalar("SELECT dep_name FROM gs_users WHERE dep_id=@p0", p(13)), p(3),
+                Settle(jsh, "zy", Second(p), Member(p(0), n("ylzh"), n("grxh")), p(13), Db.Scalar("SELECT dep_name FROM gs_users WHERE dep_id=@p0", p(13)), p(3),
                        p(21), p(11), p(4), p(5), p(2), z, z("核算"), z("实补"), z("起付"), z("比例"), p(14))
-                Db.Exec("UPDATE gs_notices SET state='1' WHERE jzbh=@p0", P1(p))
+                Db.Exec("UPDATE gs_notices SET state='1' WHERE jzbh=@p0", Second(p))
                 Return "0;" & jsh
             Case "Update_Data_String.Zycz"                ' region & notice & yes (keep the notice under a new number) / no
-                Dim s = Row("SELECT jsh FROM gs_settles WHERE jzbh=@p0 AND kind='zy' AND state='0'", P1(p))
-                If s Is Nothing Then Return "1;该登记没有有效的住院结算：" & P1(p)
+                Dim s = Row("SELECT jsh FROM gs_settles WHERE jzbh=@p0 AND kind='zy' AND state='0'", Second(p))
+                If s Is Nothing Then Return "1;该登记没有有效的住院结算：" & Second(p)
                 Db.Exec("UPDATE gs_settles SET state='1' WHERE jsh=@p0", s("jsh"))
                 If p(2) <> "yes" Then
-                    Db.Exec("UPDATE gs_notices SET state='9' WHERE jzbh=@p0", P1(p))
+                    Db.Exec("UPDATE gs_notices SET state='9' WHERE jzbh=@p0", Second(p))
                     Return "0;冲正成功"
                 End If
                 Dim jzbh = Left(p(0), 6) & Db.NextNo("gs_notice").ToString("000000")
-                Db.Exec("UPDATE gs_notices SET jzbh=@p1, state='0' WHERE jzbh=@p0", P1(p), jzbh)
-                Db.Exec("UPDATE gs_lines SET owner=@p1 WHERE owner=@p0", P1(p), jzbh)
+                Db.Exec("UPDATE gs_notices SET jzbh=@p1, state='0' WHERE jzbh=@p0", Second(p), jzbh)
+                Db.Exec("UPDATE gs_lines SET owner=@p1 WHERE owner=@p0", Second(p), jzbh)
                 Return "0;" & jzbh
             Case "Update_Data_String.sqlp"                ' region & notice & user name: delayed claim of the settled stay
-                Dim s = Row("SELECT s.*, n.zyh, n.rydate FROM gs_settles s JOIN gs_notices n USING(jzbh) WHERE jzbh=@p0 AND kind='zy' AND s.state='0'", P1(p))
-                If s Is Nothing Then Return "1;该登记没有有效的住院结算：" & P1(p)
-                If Db.Scalar("SELECT no FROM gs_claims WHERE jzbh=@p0", P1(p)) IsNot Nothing Then Return "1;已申请过滞后理赔：" & P1(p)
+                Dim s = Row("SELECT s.*, n.zyh, n.rydate FROM gs_settles s JOIN gs_notices n USING(jzbh) WHERE jzbh=@p0 AND kind='zy' AND s.state='0'", Second(p))
+                If s Is Nothing Then Return "1;该登记没有有效的住院结算：" & Second(p)
+                If Db.Scalar("SELECT no FROM gs_claims WHERE jzbh=@p0", Second(p)) IsNot Nothing Then Return "1;已申请过滞后理赔：" & Second(p)
                 Dim no = "LP" & Db.NextNo("gs_claim").ToString("00000000"), at = Now.ToString("yyyy-MM-dd HH:mm:ss")
-                Db.Exec("INSERT INTO gs_claims VALUES(@p0,@p1,@p2,@p3,@p4)", no, P1(p), s("big"), p(2), at)
+                Db.Exec("INSERT INTO gs_claims VALUES(@p0,@p1,@p2,@p3,@p4)", no, Second(p), s("big"), p(2), at)
                 Dim stays = Db.Scalar("SELECT COUNT(*) FROM gs_settles WHERE ylzh=@p0 AND grxh=@p1 AND kind='zy' AND state='0'", s("ylzh"), s("grxh"))
                 Return "0;" & String.Join("//", s("zyh"), stays, no, "sqlp", Left(s("paid"), 4), Left(p(0), 6), s("jzbh"), Money(s("big")),
                                           s("bcbm"), DiagName(s("jbbm")), Days(s("rydate"), s("visit")), Money(s("reasonable")), "滞后理赔", at)
             Case "Execute_Sql.Print_Zy_New"               ' region & notice
                 Dim s = Row("SELECT s.*, n.zyh, n.rydate, n.tel, m.name, m.sex, m.sfzh, m.birth, m.nature, f.address FROM gs_settles s JOIN gs_notices n USING(jzbh) " &
-                            "JOIN gs_members m ON m.ylzh=s.ylzh AND m.grxh=s.grxh JOIN gs_families f ON f.ylzh=s.ylzh WHERE jzbh=@p0 AND kind='zy' AND s.state='0'", P1(p))
-                If s Is Nothing Then Return "1;该登记没有有效的住院结算：" & P1(p)
+                            "JOIN gs_members m ON m.ylzh=s.ylzh AND m.grxh=s.grxh JOIN gs_families f ON f.ylzh=s.ylzh WHERE jzbh=@p0 AND kind='zy' AND s.state='0'", Second(p))
+                If s Is Nothing Then Return "1;该登记没有有效的住院结算：" & Second(p)
                 Return "0;" & Fields(s("jsh"), s("dep_name"), s("paid"), s("name"), s("ylzh"), s("nature"),
                                      Db.Scalar("SELECT name FROM gs_members WHERE ylzh=@p0 ORDER BY grxh", s("ylzh")), s("sfzh"), s("ys"), s("sex"), s("address"),
                                      s("tel"), Age(s("birth")), s("dep_name"), s("dep_level"), s("zyh"), DiagName(s("jbbm")), TypeName("zy", s("bcbm")),
@@ -200,21 +200,21 @@ Module Gansu
         Return Db.Rows(sql, args).FirstOrDefault()
     End Function
 
-    Private Function P1(p As String()) As String
+    Private Function Second(p As String()) As String
         Return If(p.Length > 1, p(1), "")
     End Function
 
     ''' <summary>LIKE pattern of a region code: 620000 covers the province, 620100 the city, 620103 the county.</summary>
-    Private Function Rg(region As String) As String
+    Private Function RegionPattern(region As String) As String
         Return Left(region, 6).TrimEnd("0"c) & "%"
     End Function
 
     Private Function Family(region As String, ylzh As String) As Dictionary(Of String, Object)
-        Return Row("SELECT * FROM gs_families WHERE ylzh=@p0 AND region LIKE @p1", ylzh, Rg(region))
+        Return Row("SELECT * FROM gs_families WHERE ylzh=@p0 AND region LIKE @p1", ylzh, RegionPattern(region))
     End Function
 
     Private Function Member(region As String, ylzh As String, grxh As String) As Dictionary(Of String, Object)
-        Return Row("SELECT * FROM gs_members JOIN gs_families USING(ylzh) WHERE ylzh=@p0 AND grxh=@p1 AND region LIKE @p2", ylzh, grxh, Rg(region))
+        Return Row("SELECT * FROM gs_members JOIN gs_families USING(ylzh) WHERE ylzh=@p0 AND grxh=@p1 AND region LIKE @p2", ylzh, grxh, RegionPattern(region))
     End Function
 
     Private Function Open(jzbh As String) As Dictionary(Of String, Object)
@@ -294,7 +294,7 @@ Module Gansu
         Return String.Join(";", values.Select(Function(v) If(v, "").ToString()))
     End Function
 
-    Private Function Join0(r As Dictionary(Of String, Object), ParamArray names As String()) As String
+    Private Function Done(r As Dictionary(Of String, Object), ParamArray names As String()) As String
         Return "0;" & Fields(names.Select(Function(k) r(k)).ToArray())
     End Function
 

@@ -12,7 +12,7 @@ Module NhCentre
         "cwf hlf xyf zyf hyf zlf ssf jcf other hj fcwf fhlf fxyf fzyf fhyf fzlf fssf fjcf fother fhj zcbc jyzje jybc hsjg hsbc zffy " &
         "ljybc mzbce tbreason tbbc remark telephone").Split(" "c)
 
-    Private Function X(name As String, Optional value As Object = "") As XElement
+    Private Function Element(name As String, Optional value As Object = "") As XElement
         Return New XElement(T + name, If(value, ""))
     End Function
 
@@ -21,13 +21,13 @@ Module NhCentre
         Return e.Elements().FirstOrDefault(Function(c) String.Equals(c.Name.LocalName, name, StringComparison.OrdinalIgnoreCase))
     End Function
 
-    Private Function A(e As XElement, name As String) As String
+    Private Function ChildText(e As XElement, name As String) As String
         Dim c = Kid(e, name)
         Return If(c Is Nothing, "", c.Value.Trim())
     End Function
 
     Private Function Ok() As Object()
-        Return {X("falsemessage"), X("truemessage", "true")}
+        Return {Element("falsemessage"), Element("truemessage", "true")}
     End Function
 
     Private Function Stamp(d As Date) As String
@@ -53,7 +53,7 @@ Module NhCentre
         Try
             result = Work(op.Name.LocalName, op)
         Catch ex As Refusal
-            result = {X("falsemessage", ex.Message), X("truemessage", "false")}
+            result = {Element("falsemessage", ex.Message), Element("truemessage", "false")}
         End Try
         Return Soap.Envelope(New XElement(T + (op.Name.LocalName & "Response"), New XElement(T + (op.Name.LocalName & "Result"), result)))
     End Function
@@ -61,7 +61,7 @@ Module NhCentre
     Private Function Work(name As String, op As XElement) As Object()
         ' Hospital, operator and person come either as the operation's own arguments or in vinfo.
         Dim v = If(Kid(op, "vinfo"), op)
-        Dim hosp = A(v, "HACCCODE"), pc = A(v, "PERSONCODE")
+        Dim hosp = ChildText(v, "HACCCODE"), pc = ChildText(v, "PERSONCODE")
         If Kid(v, "HACCCODE") IsNot Nothing Then
             Need(CLng(If(Db.Scalar("SELECT accredited FROM nhs_hosp WHERE hacccode=@p0", hosp), 0L)) = 1, "医疗机构[" & hosp & "]未通过农合定点认证。")
         End If
@@ -77,57 +77,57 @@ Module NhCentre
                 Return Ok()
             Case "IsPatient1"
                 If Admission("personcode=@p0 AND cytime IS NULL", pc) IsNot Nothing Then Return Ok()
-                Return {X("falsemessage", "false"), X("truemessage", "false")}
+                Return {Element("falsemessage", "false"), Element("truemessage", "false")}
             Case "RYHandle", "ModifyRY"
-                Need(A(op, "JZTYPE") Like "[259]" AndAlso A(op, "RYSTATUS") Like "[1239]", "就诊类型或入院状态代码无效。")
+                Need(ChildText(op, "JZTYPE") Like "[259]" AndAlso ChildText(op, "RYSTATUS") Like "[1239]", "就诊类型或入院状态代码无效。")
                 Dim jb = String.Join(",", Kid(op, "jbbm").Elements().Select(Function(j) j.Value))
                 If name = "RYHandle" Then
                     Need(Admission("personcode=@p0 AND cytime IS NULL", pc) Is Nothing, "该人员正在住院，不能重复办理入院。")
-                    Need(Admission("hacccode=@p0 AND zycode=@p1", hosp, A(op, "ZYCODE")) Is Nothing, "住院号[" & A(op, "ZYCODE") & "]已办理过入院。")
+                    Need(Admission("hacccode=@p0 AND zycode=@p1", hosp, ChildText(op, "ZYCODE")) Is Nothing, "住院号[" & ChildText(op, "ZYCODE") & "]已办理过入院。")
                     Db.Exec("INSERT INTO nhs_zy(hacccode,zycode,personcode,jztype,ryks,cwcode,doctor,rystatus,operator,jbbm,rytime) VALUES(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10)",
-                            hosp, A(op, "ZYCODE"), pc, A(op, "JZTYPE"), A(op, "RYKS"), A(op, "CWCODE"), A(op, "DOCTORNAME"), A(op, "RYSTATUS"), A(op, "RYOPERATOR"), jb, Stamp(Now))
+                            hosp, ChildText(op, "ZYCODE"), pc, ChildText(op, "JZTYPE"), ChildText(op, "RYKS"), ChildText(op, "CWCODE"), ChildText(op, "DOCTORNAME"), ChildText(op, "RYSTATUS"), ChildText(op, "RYOPERATOR"), jb, Stamp(Now))
                 Else
-                    Dim zy = Admission("hacccode=@p0 AND zycode=@p1", hosp, A(op, "ZYID"))
-                    Need(zy IsNot Nothing, "住院号[" & A(op, "ZYID") & "]没有入院登记。")
-                    Need(zy("cytime") Is Nothing, "住院号[" & A(op, "ZYID") & "]已出院，不能修改入院信息。")
+                    Dim zy = Admission("hacccode=@p0 AND zycode=@p1", hosp, ChildText(op, "ZYID"))
+                    Need(zy IsNot Nothing, "住院号[" & ChildText(op, "ZYID") & "]没有入院登记。")
+                    Need(zy("cytime") Is Nothing, "住院号[" & ChildText(op, "ZYID") & "]已出院，不能修改入院信息。")
                     Db.Exec("UPDATE nhs_zy SET jztype=@p2,ryks=@p3,cwcode=@p4,doctor=@p5,rystatus=@p6,jbbm=@p7 WHERE hacccode=@p0 AND zycode=@p1",
-                            hosp, A(op, "ZYID"), A(op, "JZTYPE"), A(op, "RYKS"), A(op, "CWCODE"), A(op, "DOCTORNAME"), A(op, "RYSTATUS"), jb)
+                            hosp, ChildText(op, "ZYID"), ChildText(op, "JZTYPE"), ChildText(op, "RYKS"), ChildText(op, "CWCODE"), ChildText(op, "DOCTORNAME"), ChildText(op, "RYSTATUS"), jb)
                 End If
                 Return Ok()
             Case "ModifyRYTime", "ModifyCYTime"
                 Dim t = Kid(op, "intime")
-                Dim time = New Date(CInt(A(t, "year")), CInt(A(t, "month")), CInt(A(t, "day")), CInt(A(t, "hour")), CInt(A(t, "minute")), CInt(A(t, "second")))
+                Dim time = New Date(CInt(ChildText(t, "year")), CInt(ChildText(t, "month")), CInt(ChildText(t, "day")), CInt(ChildText(t, "hour")), CInt(ChildText(t, "minute")), CInt(ChildText(t, "second")))
                 Dim zy = Admission("hacccode=@p0 AND personcode=@p1 AND cytime IS " & If(name = "ModifyRYTime", "NULL", "NOT NULL"), hosp, pc)
                 Need(zy IsNot Nothing, If(name = "ModifyRYTime", "该人员没有在院的入院登记。", "该人员没有办理出院。"))
                 Db.Exec("UPDATE nhs_zy SET " & If(name = "ModifyRYTime", "rytime", "cytime") & "=@p2 WHERE hacccode=@p0 AND zycode=@p1", hosp, zy("zycode"), Stamp(time))
                 Return Ok()
             Case "CYBL"
-                Dim zyh = A(op, "zylshID")
+                Dim zyh = ChildText(op, "zylshID")
                 Dim zy = Admission("hacccode=@p0 AND zycode=@p1", hosp, zyh)
                 Need(zy IsNot Nothing, "住院号[" & zyh & "]没有办理入院。")
                 Need(zy("cytime") Is Nothing, "住院号[" & zyh & "]已办理出院。")
                 Db.Exec("UPDATE nhs_zy SET cytime=@p2,cyzt=@p3,cyks=@p4,cyjb=@p5 WHERE hacccode=@p0 AND zycode=@p1",
-                        hosp, zyh, Stamp(Now), A(op, "cyZtbm"), A(op, "cyKs"), String.Join(",", Kid(op, "jbBm").Elements().Select(Function(j) j.Value)))
+                        hosp, zyh, Stamp(Now), ChildText(op, "cyZtbm"), ChildText(op, "cyKs"), String.Join(",", Kid(op, "jbBm").Elements().Select(Function(j) j.Value)))
                 Return Ok()
             Case "WriteQD1", "DeleteQD1"
                 Dim zy = Admission("hacccode=@p0 AND personcode=@p1", hosp, pc)
                 Need(zy IsNot Nothing, "个人编码[" & pc & "]没有办理入院。")
                 Need(Not Settled(hosp, zy("zycode")), "住院号[" & zy("zycode") & "]已结算，不能变动费用。")
                 If name = "DeleteQD1" Then
-                    Need(Db.Exec("DELETE FROM nhs_qd WHERE hacccode=@p0 AND zycode=@p1 AND hqdid=@p2", hosp, zy("zycode"), A(op, "hqdid")) > 0, "费用明细[" & A(op, "hqdid") & "]不存在。")
+                    Need(Db.Exec("DELETE FROM nhs_qd WHERE hacccode=@p0 AND zycode=@p1 AND hqdid=@p2", hosp, zy("zycode"), ChildText(op, "hqdid")) > 0, "费用明细[" & ChildText(op, "hqdid") & "]不存在。")
                     Return Ok()
                 End If
                 Dim lines = Kid(op, "qdinfo").Elements().ToList()
-                Dim errors = lines.Where(Function(q) Not Cat.ContainsKey(A(q, "DLB")) OrElse Db.Scalar("SELECT 1 FROM " & Cat(A(q, "DLB")) & "=@p0", A(q, "xmid")) Is Nothing).
-                    Select(Function(q) New XElement(T + "QDError", X("HQDID", A(q, "hqdid")), X("Error", "中心编码[" & A(q, "xmid") & "]不存在。"))).ToList()
-                If errors.Count > 0 Then Return {X("falsemessage"), X("qderror", errors), X("truemessage", "false")}
+                Dim errors = lines.Where(Function(q) Not Cat.ContainsKey(ChildText(q, "DLB")) OrElse Db.Scalar("SELECT 1 FROM " & Cat(ChildText(q, "DLB")) & "=@p0", ChildText(q, "xmid")) Is Nothing).
+                    Select(Function(q) New XElement(T + "QDError", Element("HQDID", ChildText(q, "hqdid")), Element("Error", "中心编码[" & ChildText(q, "xmid") & "]不存在。"))).ToList()
+                If errors.Count > 0 Then Return {Element("falsemessage"), Element("qderror", errors), Element("truemessage", "false")}
                 For Each q In lines
-                    Db.Exec("INSERT OR REPLACE INTO nhs_qd VALUES(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9)", hosp, CLng(A(q, "hqdid")), zy("zycode"), A(q, "DLB"), A(q, "xmid"),
-                            Double.Parse(A(q, "count"), Inv), Double.Parse(A(q, "zfund"), Inv), A(q, "reason"), A(q, "doctor"), A(q, "happentime"))
+                    Db.Exec("INSERT OR REPLACE INTO nhs_qd VALUES(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9)", hosp, CLng(ChildText(q, "hqdid")), zy("zycode"), ChildText(q, "DLB"), ChildText(q, "xmid"),
+                            Double.Parse(ChildText(q, "count"), Inv), Double.Parse(ChildText(q, "zfund"), Inv), ChildText(q, "reason"), ChildText(q, "doctor"), ChildText(q, "happentime"))
                 Next
                 Return Ok()
             Case "ZYFYFuHeTest", "ZYFYFuHe"
-                Dim zyh = A(op, "zyid")
+                Dim zyh = ChildText(op, "zyid")
                 Dim zy = Admission("hacccode=@p0 AND zycode=@p1", hosp, zyh)
                 Need(zy IsNot Nothing, "住院号[" & zyh & "]没有办理入院，不能结算。")
                 Need(Not Settled(hosp, zyh), "住院号[" & zyh & "]已结算。")
@@ -137,11 +137,11 @@ Module NhCentre
                 Dim bc = Math.Round(Math.Min(Double.Parse(Conf("NhCap"), Inv), Math.Max(0, hj - Double.Parse(Conf("NhDeductible"), Inv)) * Double.Parse(Conf("NhRatio"), Inv)), 2)
                 If name = "ZYFYFuHe" Then
                     Need(zy("cytime") IsNot Nothing, "住院号[" & zyh & "]未办理出院，不能结算。")
-                    Db.Exec("INSERT INTO nhs_js VALUES(@p0,@p1,@p2,@p3,@p4,@p5,@p6)", hosp, zyh, hj, bc, hj - bc, A(op, "UID"), Stamp(Now))
+                    Db.Exec("INSERT INTO nhs_js VALUES(@p0,@p1,@p2,@p3,@p4,@p5,@p6)", hosp, zyh, hj, bc, hj - bc, ChildText(op, "UID"), Stamp(Now))
                 End If
-                Return {X("falsemessage"), X("truemessage", "true"), X("bcfy", Money(bc)), X("zffy", Money(hj - bc))}
+                Return {Element("falsemessage"), Element("truemessage", "true"), Element("bcfy", Money(bc)), Element("zffy", Money(hj - bc))}
             Case "BCPZPrint"
-                Dim zyh = A(op, "zyid")
+                Dim zyh = ChildText(op, "zyid")
                 Dim js = Db.Rows("SELECT j.*, z.*, p.name AS pname, p.sex, p.birthday, p.cid, p.tele, h.name AS hname FROM nhs_js j JOIN nhs_zy z ON z.hacccode=j.hacccode AND z.zycode=j.zycode JOIN nhs_person p ON p.personcode=z.personcode " &
                                  "JOIN nhs_hosp h ON h.hacccode=j.hacccode WHERE j.hacccode=@p0 AND j.zycode=@p1", hosp, zyh).FirstOrDefault()
                 Need(js IsNot Nothing, "住院号[" & zyh & "]没有结算信息。")
@@ -154,7 +154,7 @@ Module NhCentre
                     Dim f = {"xyf", "zlf", "other"}(CInt(r("dlb")))
                     d(f) = Money(r("s")) : d("f" & f) = Money(r("s"))
                 Next
-                Return BcpzFields.Select(Function(f) X(f, If(d.ContainsKey(f), d(f), ""))).ToArray()
+                Return BcpzFields.Select(Function(f) Element(f, If(d.ContainsKey(f), d(f), ""))).ToArray()
             Case "QueryMed"
                 Return Catalogue("nhs_med", "Med", "commodityname medid usualname jixing guige inprice outprice producer batchnum sellertel remark bl")
             Case "QuerySW"
@@ -166,6 +166,6 @@ Module NhCentre
     End Function
 
     Private Function Catalogue(table As String, type As String, fields As String) As Object()
-        Return {X("falsemessage"), X("info", Db.Rows("SELECT * FROM " & table).Select(Function(r) New XElement(T + type, fields.Split(" "c).Select(Function(f) X(f, r(f))))))}
+        Return {Element("falsemessage"), Element("info", Db.Rows("SELECT * FROM " & table).Select(Function(r) New XElement(T + type, fields.Split(" "c).Select(Function(f) Element(f, r(f))))))}
     End Function
 End Module
