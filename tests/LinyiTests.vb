@@ -2,7 +2,7 @@
 ' stand-in (persons of stubs/Centres/Linyi.sql), the bank card terminal stand-in and the patients of
 ' stubs/HisDb/Sample_LY.sql.
 Public Class LinyiTests
-    Private Shared Function T(f As Form, name As String) As Control
+    Private Shared Function Named(f As Form, name As String) As Control
         Return Ui.Ctl(Of Control)(f, name)
     End Function
 
@@ -16,7 +16,7 @@ Public Class LinyiTests
 
     ''' <summary>Looks the diagnosis up and picks the first row with a double click.</summary>
     Private Shared Sub PickDiagnosis(f As Form, box As String, text As String, code As String)
-        T(f, box).Text = text
+        Named(f, box).Text = text
         Ui.Click(f, "btnJB")
         Ui.Grid(f, "dgvJB", "CellDoubleClick", 0)
         Assert.Equal(code, strJBBM)
@@ -27,7 +27,7 @@ Public Class LinyiTests
         Dim f = Ui.Open("FrmLY_ZYDJ", "26000401", "1")
         Ui.Ctl(Of RadioButton)(f, "rdbYK").Checked = True
         Ui.Click(f, "btnRead")
-        Assert.Equal("孙七", T(f, "txtYBXM").Text)
+        Assert.Equal("孙七", Named(f, "txtYBXM").Text)
         PickDiagnosis(f, "txtJBBM", "FY", "J18.900")
         Ui.Click(f, "btnZYDJ")
         Said("医保入院成功")
@@ -47,10 +47,10 @@ Public Class LinyiTests
     Public Sub CentreRefusesUnknownPersonSecondAdmissionAndSettlementWithoutLines()
         Dim f = Ui.Open("FrmLY_ZYDJ", "26000402", "1")
         Ui.Ctl(Of RadioButton)(f, "rdbGRBH").Checked = True
-        T(f, "txtSFZH").Text = "371302999999"
+        Named(f, "txtSFZH").Text = "371302999999"
         Ui.Click(f, "btnRead")
         Said("无此参保人员")
-        T(f, "txtSFZH").Text = "371302000402"
+        Named(f, "txtSFZH").Text = "371302000402"
         Ui.Click(f, "btnRead")
         PickDiagnosis(f, "txtJBBM", "FY", "J18.900")
         Ui.Click(f, "btnZYDJ")
@@ -65,9 +65,9 @@ Public Class LinyiTests
     <Fact>
     Public Sub ChargesAreUploadedWithdrawnAndReset()
         Dim f = Ui.Open("FrmLY_CFSB")
-        T(f, "txtZYH").Text = "26000402"
+        Named(f, "txtZYH").Text = "26000402"
         Ui.Key(f, "txtZYH", ChrW(13))
-        T(f, "txtZYH").Text = "26000403"                                  ' typed but not looked up: the listed patient's charges are sent
+        Named(f, "txtZYH").Text = "26000403"                                  ' typed but not looked up: the listed patient's charges are sent
         Ui.Click(f, "btnSC")
         Said("明细上报结束")
         Assert.Equal(3, Ui.Sql("SELECT * FROM yb_ly_cfsb WHERE zyh='26000402'").Count)
@@ -131,13 +131,13 @@ Public Class LinyiTests
     <Fact>
     Public Sub OutpatientVisitIsRegisteredUploadedTriedAndWithdrawn()
         Dim f = Ui.Open("FrmLY_MZBX", "2026121400000407")
-        T(f, "txtSFZH").Text = "371302198505050077"
+        Named(f, "txtSFZH").Text = "371302198505050077"
         Ui.Click(f, "btnRead")
         PickDiagnosis(f, "txtJBMC", "GXY", "I10")
         Ui.Click(f, "btnDJ")
         Assert.Equal("2026121400000407", Row("SELECT jzbh FROM 门诊收费记录表 WHERE ID=43")(0))
         Ui.Click(f, "btnMX")
-        Assert.Equal("明细上报成功。", T(f, "txtOut").Text)
+        Assert.Equal("明细上报成功。", Named(f, "txtOut").Text)
         Ui.Click(f, "btnYJS")
         Said("医疗费合计:45.00")
         Ui.Click(f, "btnMXCX")
@@ -151,14 +151,14 @@ Public Class LinyiTests
     Public Sub OutpatientVisitIsSettledDeductedAndCancelled()
         Dim f = Ui.Open("FrmLY_MZBX", "2026121400000404")
         Assert.Equal(2, Ui.Ctl(Of DataGridView)(f, "dgvInfo").RowCount)
-        T(f, "txtSFZH").Text = "371312199002020044"
+        Named(f, "txtSFZH").Text = "371312199002020044"
         Ui.Click(f, "btnRead")
         Ui.Ctl(Of CheckBox)(f, "chkZHZF").Checked = True
         Ui.Click(f, "btnJS")
         Said("医保费用结算成功")
         Assert.True(Ui.Printed())
         Assert.Equal("45.00|45.00|-1", String.Join("|", Row("SELECT c8,c9,c38 FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='0'").Row.ItemArray))
-        T(f, "txtLSH").Text = "2026121400000404"
+        Named(f, "txtLSH").Text = "2026121400000404"
         Ui.Click(f, "btnGZKK")
         Said("帐户支出扣款结果")
         Dim paid = Row("SELECT c38,CardTrans FROM yb_ly_jsxx2016 WHERE lsh='2026121400000404' AND zt='0'")
@@ -178,13 +178,13 @@ Public Class LinyiTests
     Public Sub ProvincialPlatformVisitIsSettledPrintedDeductedAndCancelled()
         Dim f = Ui.Open("FrmLY_MZBX", "2026121400000408")
         Ui.Ctl(Of CheckBox)(f, "chkZSPT").Checked = True                  ' the centre knows the visit as YD2026121400000408
-        T(f, "txtSFZH").Text = "371302198808080088"
+        Named(f, "txtSFZH").Text = "371302198808080088"
         Ui.Click(f, "btnRead")
         Ui.Ctl(Of CheckBox)(f, "chkZHZF").Checked = True
         Ui.Click(f, "btnJS")
         Said("医保费用结算成功")
         Assert.True(Ui.Printed())
-        T(f, "txtLSH").Text = "2026121400000408"
+        Named(f, "txtLSH").Text = "2026121400000408"
         Ui.Click(f, "btnGZKK")
         Assert.Equal("0", Row("SELECT c38 FROM yb_ly_jsxx2016 WHERE lsh='2026121400000408' AND zt='0'")(0))
         Ui.Key(f, "txtLSH", ChrW(13))
@@ -229,13 +229,13 @@ Public Class LinyiTests
         ' The centre's tabs, on what it stores (Linyi.sql): reconciliation, totals, lines, lock state,
         ' approval report and read-back, notices, settlement, audit deductions, items refused.
         Ui.Ctl(Of DateTimePicker)(f, "dtpBegin_hz").Value = #11/1/2026#
-        T(f, "txtYWZQH").Text = "202612"
-        T(f, "txtLSH_mx").Text = "26000105"
-        T(f, "txtGRBH_dy").Text = "371302000105"
+        Named(f, "txtYWZQH").Text = "202612"
+        Named(f, "txtLSH_mx").Text = "26000105"
+        Named(f, "txtGRBH_dy").Text = "371302000105"
         PickDiagnosis(f, "txtJBMC", "GXY", "I10")
         Ui.Ctl(Of ComboBox)(f, "cboSPLB").SelectedIndex = 0
-        T(f, "txtLSH_js").Text = "26000105"
-        T(f, "txtDJH_js").Text = "JS20261130001"
+        Named(f, "txtLSH_js").Text = "26000105"
+        Named(f, "txtDJH_js").Text = "JS20261130001"
         Ui.Ctl(Of DateTimePicker)(f, "dtpRQ_kk").Value = #12/1/2026#
         ' Each result grid is sorted, as a header click does, before the next query.
         For Each b In {"btnXXDZ dgvDZ", "btnHZCX_hz dgvHZ", "btnCX_tz dgvTZ", "btnCX_js dgvJS", "btnFind_kk dgvKK", "btnKKMX dgvJS", "btnFind_wtg dgvWTG",
