@@ -50,11 +50,11 @@ Namespace Normerel
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function getHospitalInfo(ByVal request As getHospitalInfoRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> getHospitalInfoResponse
         
-        <System.ServiceModel.OperationContractAttribute(Action:="cliCalculate", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="cliRegister", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function cliRegister(ByVal request As cliRegisterRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> cliRegisterResponse
         
-        <System.ServiceModel.OperationContractAttribute(Action:="updateLeechdom", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="cliDetailInput", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function cliDetailInput(ByVal request As cliDetailInputRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> cliDetailInputResponse
         
@@ -105,11 +105,11 @@ Namespace Normerel
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function cliStrikeBalance(ByVal request As cliStrikeBalanceRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> cliStrikeBalanceResponse
         
-        <System.ServiceModel.OperationContractAttribute(Action:="cliSingleCancleFee", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="inpRegister", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function inpRegister(ByVal request As inpRegisterRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> inpRegisterResponse
         
-        <System.ServiceModel.OperationContractAttribute(Action:="cliDetailInput", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="inpDetailInput", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function inpDetailInput(ByVal request As inpDetailInputRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> inpDetailInputResponse
         
@@ -145,7 +145,7 @@ Namespace Normerel
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function updateDisease(ByVal request As updateDiseaseRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="diseaseList")> updateDiseaseResponse
         
-        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+        <System.ServiceModel.OperationContractAttribute(Action:="updateLeechdom", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function updateLeechdom(ByVal request As updateLeechdomRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> updateLeechdomResponse
         

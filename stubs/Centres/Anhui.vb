@@ -1,6 +1,6 @@
 ' Stand-in for the Anhui NCMS centre (Normerel InpatientRedeemWebServiceImpPort): answers the SOAP
 ' requests that the program's generated client sends for the operations the FrmAH_* forms call.
-' It dispatches on the request's body element (some Action headers of the client are wrong), takes
+' It dispatches on the request's SOAPAction header, as the centre routes its calls, takes
 ' the arguments as Base64 text, keeps members, registrations, uploaded lines and settlements in the
 ' centres' SQLite file (seeded by Anhui.sql) and answers in the request's namespace with the element
 ' names the client reads. Amounts follow one rule from Centres.conf: the lines of catalogue items are
@@ -14,7 +14,7 @@ Module Anhui
 
     Public Function Answer(request As HttpListenerRequest, body As String) As String
         Op = Soap.BodyElement(body)
-        Dim name = Op.Name.LocalName
+        Dim name = request.Headers("SOAPAction").Trim(""""c)
         Dim content = If(name = "inpCancelFee" OrElse name = "cliCancelFee" OrElse name = "matchUpdate", Nothing, New XElement("return"))
         Select Case name
             Case "getPersonInfo"
