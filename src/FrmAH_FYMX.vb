@@ -99,13 +99,12 @@ Public Class FrmAH_FYMX
                         End Try
                     Next
 
-                    ' An unchanged header means no line failed. Only then is the list reloaded;
-                    ' after a partial failure the grid still shows lines that were already
-                    ' uploaded.
+                    ' An unchanged header means no line failed. The list is reloaded either way,
+                    ' so a retry sends only the lines that are still not uploaded.
                     If Str1 = "以下项目未上报成功：" & vbCrLf Then
                         Str1 = "明细上报成功。"
-                        Call btnMX_Click(Nothing, Nothing)
                     End If
+                    Call btnMX_Click(Nothing, Nothing)
 
                     Me.txtOut.Text = Str1
                 End If

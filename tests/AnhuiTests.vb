@@ -49,6 +49,13 @@ Public Class AnhuiTests
         Assert.Equal("明细上报成功。", Text(f, "txtOut"))
         Assert.Equal("3", Scalar("SELECT COUNT(*) FROM 病房收费记录表 WHERE 住院号='26000201' AND 统筹结帐='2' AND jylsh LIKE 'MX%'"))
         Assert.Equal(0, Ui.Ctl(Of DataGridView)(f, "dgvInfo").RowCount)
+        ' A new charge beside three reset ones that the centre already holds: after the partial upload only the refused three stay listed.
+        Call New NhInterface.Database().RunDelOrInsSQL("INSERT INTO 病房收费记录表 (ID,住院号,入院次数,日期,收费类别,收费项目,付数,数量,价格,金额,科室,医生,流水号,统筹结帐) VALUES (2099,'26000201',1,'2026-12-03 09:00:00','1','10001',1,2,12.5,25,'01','001','ZF002099','0')")
+        Ui.Click(f, "btnAll")
+        Ui.Key(f, "txtZYH", ChrW(13))
+        Ui.Click(f, "btnSC")
+        Assert.StartsWith("以下项目未上报成功：", Text(f, "txtOut"))
+        Assert.Equal(3, Ui.Ctl(Of DataGridView)(f, "dgvInfo").RowCount)
         Ui.Close(f)
     End Sub
 
