@@ -427,7 +427,7 @@ MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             iReturn = LySb.LySiDll.BUSINESS_HANDLE(strIn, strOut)
             If iReturn = 0 Then   ''成功
                 dvBankLSH = New DataView
-                dvBankLSH = db.RunSelectSQL("SELECT [CardTrans],[c9],[c34] FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlEsc(txtZYH.Text) & "' AND zt='0'")
+                dvBankLSH = db.RunSelectSQL("SELECT [CardTrans],[c9],[c34],[klx] FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlEsc(txtZYH.Text) & "' AND zt='0'")
                 Dim CTS As String = ""
                 If dvBankLSH.Count > 0 Then   ''是银医保交易
                     ' A non-empty CardTrans means the bank deduction was made, so it is refunded
@@ -439,18 +439,20 @@ MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                                 ' Mid is 1-based. This takes up to 52 characters from position 47
                                 ' of the stored deduction reply.
                                 Dim strPOS As String = Mid(dvBankLSH(0)("CardTrans").ToString, 47, 52)
-                                ' strKLX and strYHKH come from fields set earlier in this form
-                                ' session; the settlement number is the stored one the deduction used.
+                                ' strYHKH comes from a field set earlier in this form session; the
+                                ' card type and settlement number are the stored ones the deduction used.
                                 strJSH = dvBankLSH(0)("c34").ToString
-                                CTS = CardKK("02", strJYJE, strPOS, strKLX, CStr(GetJYSYH()), strYHKH, strJSH)  ''撤消之前扣款
+                                CTS = CardKK("02", strJYJE, strPOS, dvBankLSH(0)("klx").ToString, CStr(GetJYSYH()), strYHKH, strJSH)  ''撤消之前扣款
+                                If Strings.Left(CTS, 6) <> "000000" Then Throw New Exception(CTS)
                             Catch ex As Exception
                                 MsgBox(ex.Message)
+                                CTS = dvBankLSH(0)("CardTrans").ToString
                             End Try
                         End If
                     End If
                 End If
-                ' The record is marked 撤消 whether or not a refund ran. CardTrans is overwritten
-                ' with the refund reply, or emptied.
+                ' The record is marked 撤消 whether or not a refund ran. CardTrans takes the refund
+                ' reply, keeps the deduction reply when the refund fails, or is emptied.
                 db.RunDelOrInsSQL("UPDATE [yb_ly_jsxx2016] SET zt='撤消',CardTrans='" & SqlEsc(CTS) & "' WHERE lsh='" & SqlEsc(txtZYH.Text) & "' AND zt='0'")
                 MessageBox.Show("医保费用结算撤消成功。", Database.strDialog, MessageBoxButtons.OK, _
                                                      MessageBoxIcon.Information)
@@ -627,7 +629,7 @@ MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
         Try
             If txtZYH.Text <> "" Then
                 Dim dv As New DataView
-                dv = db.RunSelectSQL("SELECT [c9],[c34],[CardTrans] FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlEsc(txtZYH.Text) & "' AND zt='0'")
+                dv = db.RunSelectSQL("SELECT [c9],[c34],[CardTrans],[klx] FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlEsc(txtZYH.Text) & "' AND zt='0'")
                 If dv.Count > 0 Then
                     ' An empty CardTrans means only the insurer's side was settled. A filled one
                     ' blocks a repeated deduction.
@@ -638,9 +640,9 @@ MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                             Try
                                 Dim strRC As String = ""
                                 strJSH = dv(0)("c34").ToString
-                                ' "01" deducts the amount stored at settlement, using c34 as the
-                                ' settlement number.
-                                strRC = CardKK("01", strJYJE, "", strKLX, CStr(GetJYSYH()), strYHKH, strJSH)  ''只做了中心的这个金额是正数
+                                ' "01" deducts the amount stored at settlement, using the stored card
+                                ' type and c34 as the settlement number.
+                                strRC = CardKK("01", strJYJE, "", dv(0)("klx").ToString, CStr(GetJYSYH()), strYHKH, strJSH)  ''只做了中心的这个金额是正数
                                 MessageBox.Show("帐户支出扣款结果：" & vbCrLf & strRC)
                                 ' CardTrans is written only when the reply starts with "000000".
                                 ' After any other reply it stays empty, and the deduction can be

@@ -543,7 +543,7 @@ Private Shared Function CardTrans(ByVal InStr() As Byte, ByVal OutStr() As Byte)
 
             If iReturn = 0 Then
                 Dim dv As New DataView
-                dv = db.RunSelectSQL("SELECT [CardTrans],[c7],[c9] FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlText(txtLSH.Text) & "' AND zt='0'")
+                dv = db.RunSelectSQL("SELECT [CardTrans],[c7],[c9],[klx] FROM [yb_ly_jsxx2016] WHERE lsh='" & SqlText(txtLSH.Text) & "' AND zt='0'")
                 Dim strCardTrans As String = ""
                 If dv.Count > 0 Then
                     If dv(0).Item("CardTrans").ToString <> "" Then
@@ -553,9 +553,11 @@ Private Shared Function CardTrans(ByVal InStr() As Byte, ByVal OutStr() As Byte)
                             Try
                                 Dim strCardNo As String = Strings.Mid(dv(0).Item("CardTrans").ToString, 35 + 12, 52)
                                 strJSH = dv(0).Item("c7").ToString
-                                strCardTrans = CardKK("02", strJYJE, strCardNo, strKLX, GetJYSYH, strYHKH, strJSH)
+                                strCardTrans = CardKK("02", strJYJE, strCardNo, dv(0).Item("klx").ToString, GetJYSYH, strYHKH, strJSH)
+                                If Strings.Left(strCardTrans, 6) <> "000000" Then Throw New Exception(strCardTrans)
                             Catch ex As Exception
                                 MsgBox(ex.Message)
+                                strCardTrans = dv(0).Item("CardTrans").ToString
                             End Try
                         End If
                     End If

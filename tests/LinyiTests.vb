@@ -96,7 +96,9 @@ Public Class LinyiTests
         Assert.True(slip.Item2 > 0)
         Assert.Equal("196.00|50.00|116.00|30.00", String.Join("|", Row("SELECT c8,c9,c10,c14 FROM yb_ly_jsxx2016 WHERE lsh='26000403' AND zt='0'").Row.ItemArray))
         Ui.Click(f, "tsmGZKK")
-        Assert.StartsWith("000000", CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='26000403' AND zt='0'")(0)))
+        Dim paid = CStr(Row("SELECT CardTrans FROM yb_ly_jsxx2016 WHERE lsh='26000403' AND zt='0'")(0))
+        Assert.StartsWith("000000", paid)
+        Assert.Equal("P", Mid(paid, 98, 1))                                   ' the terminal's echo of the card type settled with
         Ui.Click(f, "tsmGZKK")
         Said("不能重复扣款")
         Ui.Close(f)
